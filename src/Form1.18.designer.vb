@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn61 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn62 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn63 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn120 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn121 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn122 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn123 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn12 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn242 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn13 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn243 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn171 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn172 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn175 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn176 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn173 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn174 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn177 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn181 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn182 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn187 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn188 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn189 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn266 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGSollentgelt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGIstentgelt As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGSollLstgSatz As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGIstLstgSatz As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGLstgSatz As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGGeld As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGAusfallStd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGKrankStd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGFeiertag As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGKrkgeldStd As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGKrankengeld As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents KUGAGZusch As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents NachnameLabel11 As System.Windows.Forms.Label
+    Friend WithEvents VornameLabel11 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents VWLAGTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PensionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VWLANTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel20 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents PensionEinTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZulageBAVTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DVeinmalTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DVlfdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel21 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents DVPVANEinTextBox As System.Windows.Forms.TextBox
+End Class
