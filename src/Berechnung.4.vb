@@ -1,11 +1,9 @@
 Partial Public Class Berechnung
 
-    Dim KVSatzAN As Double,
-        KVSatzAG As Double, PVSatzAN As Double, PVSatzAG As Double
+    Dim KVSatzAN As Double
 
 
-    Dim jwlsta As Double, jwlstn As Double, jwsolza As Double, jwsolzn As Double,
-        jwbka As Double, jwbkn As Double
+    Dim jwlsta As Double
     Private Sub mre4abz()
         Dim abfs As Double
         abfs = Form1.Test1DataSet.Personalstamm(index).Abfindung + Form1.Test1DataSet.Personalstamm(index).AbfindungVB

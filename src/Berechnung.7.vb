@@ -1,9 +1,6 @@
 Partial Public Class Berechnung
-    Public RVANAnteil, RVANAnteilLfd, RVANAnteilEin, RVAGAnteil, RVAGAnteilLfd, RVAGAnteilEin, RVBruttoGes,
-           RVBruttoLfd, RVBruttoEin, RVAVGleitbruttoAN, RVGleitbrutto, RVGleitLfd, RVGleitEin, RVANproz, RVAGproz, Insolproz, InsolGesamt, InsolLfd, InsolEinmal, Uml1proz,
-           Uml2proz, Uml1Gesamt, Uml2Gesamt, RVvoll, RVhalb, RVpauschale, AKBremen, AKSaar, KUGRVBruttoGes As Double
-    Public AVANAnteil, AVANAnteilLfd, AVANAnteilEin, AVAGAnteil, AVAGAnteilLfd, AVAGAnteilEin, AVBruttoGes,
-            AVBruttoLfd, AVBruttoEin, AVGleitbrutto, AVGleitLfd, AVGleitEin, AVANproz, AVAGproz, AVvoll, AVhalb, KUGAVBruttoGes As Double
+    Public RVANAnteil As Double
+    Public AVANAnteil As Double
 
     ''' <summary>
     ''' Computes pension contributions, the insolvency levy, U1/U2, chamber fees and the flat-rate

@@ -110,7 +110,7 @@ Public Class Firmenstamm
     Private Sub Firmenstamm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.Test1DataSet.Clear()
-        Me.Test1DataSet.ReadXml("PlGe.xml")
+        Me.Test1DataSet.ReadXml("PLGe.xml")
         ' Marks the rows just read as unchanged, otherwise HasChanges would be true at once and
         ' closing would always prompt.
         Me.Test1DataSet.AcceptChanges()

@@ -94,7 +94,106 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Speichern()
+    End Sub
+    'Fehlzeitenkalender: für den aktuellen Mitarbeiter die Zeile des gewählten Monats im Abrechnungsjahr anlegen, falls keine besteht
+    Private Sub ButtonKalenderladen_Click(sender As Object, e As EventArgs) Handles ButtonKalenderladen.Click
+        Try
+            If PersonalstammBindingSource.Current Is Nothing Then
+                Exit Sub
+            End If
+            Me.Validate()
+            Me.PersonalstammBindingSource.EndEdit()
+            Dim pers As Test1DataSet.PersonalstammRow = CType(CType(PersonalstammBindingSource.Current, DataRowView).Row, Test1DataSet.PersonalstammRow)
+            Dim kalJahr As Integer = AbrechnungDateTimePicker.Value.Year
+            Dim kalMonat As Integer = AbrechnungDateTimePicker.Value.Month
+            If ComboBox2.SelectedIndex >= 0 Then
+                kalMonat = ComboBox2.SelectedIndex + 1
+            End If
+            ' Monat wie in der Echtabrechnung: der volle Monatsname
+            Dim fz As Test1DataSet.FehlzeitenRow = Nothing
+            For Each row As Test1DataSet.FehlzeitenRow In pers.GetFehlzeitenRows()
+                If row("Jahr").ToString = kalJahr.ToString And row("Monat").ToString = MonthName(kalMonat, False) Then
+                    fz = row
+                End If
+            Next
+            If fz Is Nothing Then
+                fz = Test1DataSet.Fehlzeiten.NewFehlzeitenRow()
+                fz.Persnr = pers.PersNummer
+                fz.Jahr = kalJahr
+                fz.Monat = MonthName(kalMonat, False)
+                Test1DataSet.Fehlzeiten.Rows.Add(fz)
+            End If
+            For i As Integer = 0 To FehlzeitenBindingSource.Count - 1
+                If CType(FehlzeitenBindingSource(i), DataRowView).Row Is fz Then
+                    FehlzeitenBindingSource.Position = i
+                End If
+            Next
+            Kalenderzeigen(kalJahr, kalMonat)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    'Monatsauswahl: Kalender des Monats im Abrechnungsjahr zeigen
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        If ComboBox2.SelectedIndex >= 0 And ComboBox2.SelectedIndex < 12 Then
+            Kalenderzeigen(AbrechnungDateTimePicker.Value.Year, ComboBox2.SelectedIndex + 1)
+        End If
+    End Sub
+
+    'Gewählte Fehlzeitenzeile: Kalender ihres Monats zeigen
+    Private Sub FehlzeitenDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles FehlzeitenDataGridView.SelectionChanged
+        If FehlzeitenDataGridView.CurrentRow Is Nothing OrElse FehlzeitenDataGridView.CurrentRow.DataBoundItem Is Nothing Then
+            Exit Sub
+        End If
+        Dim fz As DataRow = CType(FehlzeitenDataGridView.CurrentRow.DataBoundItem, DataRowView).Row
+        If fz.IsNull("Jahr") Or fz.IsNull("Monat") Then
+            Exit Sub
+        End If
+        For kalMonat As Integer = 1 To 12
+            If MonthName(kalMonat, False) = fz("Monat").ToString Then
+                If ComboBox2.Items.Count >= 12 Then
+                    ComboBox2.SelectedIndex = kalMonat - 1
+                End If
+                Kalenderzeigen(CInt(fz("Jahr")), kalMonat)
+            End If
+        Next
+    End Sub
+
+    'Tageslabels des Kalenders (TableLayoutPanel11, Zeile für Zeile): Tag und Wochentag, Wochenende grau, Feiertage rot
+    Private Sub Kalenderzeigen(kalJahr As Integer, kalMonat As Integer)
+        ' Ostersonntag nach der Gaußschen Osterformel (gregorianischer Kalender)
+        Dim a As Integer = kalJahr Mod 19
+        Dim b As Integer = kalJahr \ 100
+        Dim c As Integer = kalJahr Mod 100
+        Dim h As Integer = (19 * a + b - b \ 4 - (b - (b + 8) \ 25 + 1) \ 3 + 15) Mod 30
+        Dim l As Integer = (32 + 2 * (b Mod 4) + 2 * (c \ 4) - h - c Mod 4) Mod 7
+        Dim m As Integer = (a + 11 * h + 22 * l) \ 451
+        Ostersonntag = New Date(kalJahr, (h + l - 7 * m + 114) \ 31, (h + l - 7 * m + 114) Mod 31 + 1)
+        ' Buß- und Bettag: der Mittwoch vor dem 23. November
+        Busstag = New Date(kalJahr, 11, 22)
+        Busstag = Busstag.AddDays(-((Busstag.DayOfWeek - DayOfWeek.Wednesday + 7) Mod 7))
+        Dim feiertage As New List(Of Date) From {New Date(kalJahr, 1, 1), Ostersonntag.AddDays(-2), Ostersonntag, Ostersonntag.AddDays(1), New Date(kalJahr, 5, 1),
+            Ostersonntag.AddDays(39), Ostersonntag.AddDays(49), Ostersonntag.AddDays(50), New Date(kalJahr, 10, 3), Busstag, New Date(kalJahr, 12, 25), New Date(kalJahr, 12, 26)}
+        Dim tage = (From lbl In TableLayoutPanel11.Controls.OfType(Of Label)() Where lbl IsNot Label20
+                    Order By TableLayoutPanel11.GetPositionFromControl(lbl).Row, TableLayoutPanel11.GetPositionFromControl(lbl).Column).ToList
+        For i As Integer = 0 To tage.Count - 1
+            If i < Date.DaysInMonth(kalJahr, kalMonat) Then
+                Dim tag As New Date(kalJahr, kalMonat, i + 1)
+                tage(i).Text = (i + 1).ToString & vbNewLine & Format(tag, "ddd")
+                If feiertage.Contains(tag) Then
+                    tage(i).BackColor = Color.LightCoral
+                ElseIf tag.DayOfWeek = DayOfWeek.Saturday Or tag.DayOfWeek = DayOfWeek.Sunday Then
+                    tage(i).BackColor = Color.LightGray
+                Else
+                    tage(i).BackColor = Color.Empty
+                End If
+            Else
+                tage(i).Text = ""
+                tage(i).BackColor = Color.Empty
+            End If
+        Next
     End Sub
 End Class

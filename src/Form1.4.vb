@@ -44,7 +44,7 @@ Partial Public Class Form1
                     ' PersNummer is the key, so this finds the loop's own row. index is set to its
                     ' position before the calculation call below.
                     zeile = Test1DataSet.Personalstamm.FindByPersNummer(PersStamm.PersNummer)
-                    index = Test1DataSet.Personalstamm.Rows.IndexOf(zeile)
+                    rechne.index = Test1DataSet.Personalstamm.Rows.IndexOf(zeile)
                     Dim stmonatAustritt, jahrmonatAustritt As Integer
                     jahrmonatAustritt = 0
                     Dim stmonatEintritt As Integer = DatePart(DateInterval.Month, (PersStamm.Eintritt))
@@ -312,7 +312,7 @@ Partial Public Class Form1
                             ' contribution values and so on) are form-level values, and they are
                             ' read only after this call. Moving the call below any copy would
                             ' store whatever those values held beforehand.
-                            abrechnung(echtabrechnung)
+                            rechne.abrechnung(echtabrechnung)
                             newLohnkontoRow.Firmennummer = PersStamm.Firmennummer
                             newLohnkontoRow.Firmenstrasse = dicFaStrasse.Item(PersStamm.Firmennummer)
                             newLohnkontoRow.FirmenPLZ = dicFaPLZ.Item(PersStamm.Firmennummer)
@@ -476,51 +476,51 @@ Partial Public Class Form1
                             newLohnkontoRow.StdlFaktor = PersStamm.StdlFaktor
                             ' Hours and factors come from the master record. The amounts are the
                             ' values present after the calculation call.
-                            newLohnkontoRow.StdlBetrag = Stundenlohn
+                            newLohnkontoRow.StdlBetrag = rechne.Stundenlohn
                             newLohnkontoRow.ÜzeitStd = PersStamm.ÜzeitStd
                             newLohnkontoRow.ÜzeitFaktor = PersStamm.ÜzeitFaktor
-                            newLohnkontoRow.ÜzeitBetrag = Überstd
+                            newLohnkontoRow.ÜzeitBetrag = rechne.Überstd
                             newLohnkontoRow.ÜzeitZStd = PersStamm.ÜzeitZStd
                             newLohnkontoRow.ÜzeitZFaktor = PersStamm.ÜzeitZFaktor
                             newLohnkontoRow.ÜzeitZProzent = PersStamm.ÜzeitZProzent
-                            newLohnkontoRow.ÜzeitZBetrag = ÜberstdZ
+                            newLohnkontoRow.ÜzeitZBetrag = rechne.ÜberstdZ
                             newLohnkontoRow.SamstagStd = PersStamm.SamstagStd
                             newLohnkontoRow.SamstagFaktor = PersStamm.SamstagFaktor
                             newLohnkontoRow.SamstagProzent = PersStamm.SamstagProzent
-                            newLohnkontoRow.SamstagBetrag = Samstag
+                            newLohnkontoRow.SamstagBetrag = rechne.Samstag
                             newLohnkontoRow.SonntagStd = PersStamm.SonntagStd
                             newLohnkontoRow.SonntagFaktor = PersStamm.SonntagFaktor
                             newLohnkontoRow.SonntagProzent = PersStamm.SonntagProzent
-                            newLohnkontoRow.SonntagBetrag = Sonntag
+                            newLohnkontoRow.SonntagBetrag = rechne.Sonntag
                             newLohnkontoRow.Sonntag1Std = PersStamm.Sonntag1Std
                             newLohnkontoRow.Sonntag1Faktor = PersStamm.Sonntag1Faktor
                             newLohnkontoRow.Sonntag1Prozent = PersStamm.Sonntag1Prozent
-                            newLohnkontoRow.Sonntag1Betrag = Sonntag1
+                            newLohnkontoRow.Sonntag1Betrag = rechne.Sonntag1
                             newLohnkontoRow.FeiertagStd = PersStamm.FeiertagStd
                             newLohnkontoRow.FeiertagFaktor = PersStamm.FeiertagFaktor
                             newLohnkontoRow.FeiertagProzent = PersStamm.FeiertagProzent
-                            newLohnkontoRow.FeiertagBetrag = Feiertag
+                            newLohnkontoRow.FeiertagBetrag = rechne.Feiertag
                             newLohnkontoRow.Feiertag1Std = PersStamm.Feiertag1Std
                             newLohnkontoRow.Feiertag1Faktor = PersStamm.Feiertag1Faktor
                             newLohnkontoRow.Feiertag1Prozent = PersStamm.Feiertag1Prozent
-                            newLohnkontoRow.Feiertag1Betrag = Feiertag1
+                            newLohnkontoRow.Feiertag1Betrag = rechne.Feiertag1
                             newLohnkontoRow.NachtStd = PersStamm.NachtStd
                             newLohnkontoRow.NachtFaktor = PersStamm.NachtFaktor
                             newLohnkontoRow.NachtProzent = PersStamm.NachtProzent
-                            newLohnkontoRow.NachtBetrag = Nacht
+                            newLohnkontoRow.NachtBetrag = rechne.Nacht
                             newLohnkontoRow.Nacht1Std = PersStamm.Nacht1Std
                             newLohnkontoRow.Nacht1Faktor = PersStamm.Nacht1Faktor
                             newLohnkontoRow.Nacht1Prozent = PersStamm.Nacht1Prozent
-                            newLohnkontoRow.Nacht1Betrag = Nacht1
+                            newLohnkontoRow.Nacht1Betrag = rechne.Nacht1
                             newLohnkontoRow.LFZUrlaubStd = PersStamm.LFZUrlaubStd
                             newLohnkontoRow.LFZUrlaubFaktor = PersStamm.LFZUrlaubFaktor
-                            newLohnkontoRow.LFZUrlaubBetrag = LFZUrlaub
+                            newLohnkontoRow.LFZUrlaubBetrag = rechne.LFZUrlaub
                             newLohnkontoRow.LFZKrankStd = PersStamm.LFZKrankStd
                             newLohnkontoRow.LFZKrankFaktor = PersStamm.LFZKrankFaktor
-                            newLohnkontoRow.LFZKrankBetrag = LFZKrank
+                            newLohnkontoRow.LFZKrankBetrag = rechne.LFZKrank
                             newLohnkontoRow.LFZFeiertagStd = PersStamm.LFZFeiertagStd
                             newLohnkontoRow.LFZFeiertagFaktor = PersStamm.LFZFeiertagFaktor
-                            newLohnkontoRow.LFZFeiertagBetrag = LFZFeiertag
+                            newLohnkontoRow.LFZFeiertagBetrag = rechne.LFZFeiertag
                             newLohnkontoRow.Zulage = PersStamm.Zulage
                             newLohnkontoRow.Provision = PersStamm.Provision
                             newLohnkontoRow.Fiwagen = PersStamm.Firmenwagen
@@ -536,8 +536,8 @@ Partial Public Class Form1
                             newLohnkontoRow.SachbezugEinmal = PersStamm.SachbezugEinmal
                             newLohnkontoRow.Abfindung = PersStamm.Abfindung
                             newLohnkontoRow.Jubiläum = PersStamm.Jubiläum
-                            newLohnkontoRow.Nettolfd = nettolfd
-                            newLohnkontoRow.Nettoeinmal = nettoeinmal
+                            newLohnkontoRow.Nettolfd = rechne.nettolfd
+                            newLohnkontoRow.Nettoeinmal = rechne.nettoeinmal
                             newLohnkontoRow.VWLAG = PersStamm.VWLAG
                             newLohnkontoRow.VWLAN = PersStamm.VWLAN
                             newLohnkontoRow.Pension = PersStamm.Pension
@@ -603,9 +603,9 @@ Partial Public Class Form1
                             ' Steuerbrutto equals SteuerbruttoLfd + SteuerbruttoEin +
                             ' SteuerbruttoMehr, term for term. Any item added to or removed from
                             ' one of these sums has to be changed in the matching part as well.
-                            newLohnkontoRow.Steuerbrutto = PersStamm.Gehalt + nettolfd + PersStamm.Einmalbezug + PersStamm.Abfindung + PersStamm.Samstag + PersStamm.Jubiläum + nettoeinmal + PersStamm.AbfindungEinmal + PersStamm.VWLAG + Stundenlohn + Samstag + Überstd + ÜberstdZ + PersStamm.Urlgeld + PersStamm.Weihngeld + PersStamm.Sachbezug + PersStamm.Zulage + PersStamm.Provision - PersStamm.Pension + PersStamm.FahrgeldPfl + PersStamm.JobTicketPfl + PersStamm.SachbezugEinmal + PersStamm.Urlabgeltung + PersStamm.LFZUrlaub + PersStamm.LFZKrank + PersStamm.LFZFeiertag + LFZUrlaub + LFZKrank + LFZFeiertag + PersStamm.Firmenwagen + PersStamm.KmVersteuerung + PersStamm.KUGFeiertag + PersStamm.ZulageBAV - PersStamm.DVlfd - PersStamm.DVPVAGlfd - PersStamm.DVPVANlfd - PersStamm.PensionEin - PersStamm.DVeinmal - PersStamm.DVPVAGEin - PersStamm.DVPVANEin + PersStamm.Energie
-                            newLohnkontoRow.SteuerbruttoLfd = PersStamm.Gehalt + nettolfd + PersStamm.VWLAG + PersStamm.Sachbezug + PersStamm.Zulage + PersStamm.Provision - PersStamm.Pension + Stundenlohn + Überstd + ÜberstdZ + PersStamm.FahrgeldPfl + PersStamm.JobTicketPfl + PersStamm.LFZUrlaub + PersStamm.LFZKrank + PersStamm.LFZFeiertag + LFZUrlaub + LFZKrank + LFZFeiertag + PersStamm.Firmenwagen + PersStamm.KmVersteuerung + PersStamm.Samstag + Samstag + PersStamm.KUGFeiertag + PersStamm.ZulageBAV - PersStamm.DVlfd - PersStamm.DVPVAGlfd - PersStamm.DVPVANlfd
-                            newLohnkontoRow.SteuerbruttoEin = PersStamm.Einmalbezug + PersStamm.AbfindungEinmal + nettoeinmal + PersStamm.Urlgeld + PersStamm.Weihngeld + PersStamm.SachbezugEinmal + PersStamm.Urlabgeltung - PersStamm.PensionEin - PersStamm.DVeinmal - PersStamm.DVPVAGEin - PersStamm.DVPVANEin + PersStamm.Energie
+                            newLohnkontoRow.Steuerbrutto = PersStamm.Gehalt + rechne.nettolfd + PersStamm.Einmalbezug + PersStamm.Abfindung + PersStamm.Samstag + PersStamm.Jubiläum + rechne.nettoeinmal + PersStamm.AbfindungEinmal + PersStamm.VWLAG + rechne.Stundenlohn + rechne.Samstag + rechne.Überstd + rechne.ÜberstdZ + PersStamm.Urlgeld + PersStamm.Weihngeld + PersStamm.Sachbezug + PersStamm.Zulage + PersStamm.Provision - PersStamm.Pension + PersStamm.FahrgeldPfl + PersStamm.JobTicketPfl + PersStamm.SachbezugEinmal + PersStamm.Urlabgeltung + PersStamm.LFZUrlaub + PersStamm.LFZKrank + PersStamm.LFZFeiertag + rechne.LFZUrlaub + rechne.LFZKrank + rechne.LFZFeiertag + PersStamm.Firmenwagen + PersStamm.KmVersteuerung + PersStamm.KUGFeiertag + PersStamm.ZulageBAV - PersStamm.DVlfd - PersStamm.DVPVAGlfd - PersStamm.DVPVANlfd - PersStamm.PensionEin - PersStamm.DVeinmal - PersStamm.DVPVAGEin - PersStamm.DVPVANEin + PersStamm.Energie
+                            newLohnkontoRow.SteuerbruttoLfd = PersStamm.Gehalt + rechne.nettolfd + PersStamm.VWLAG + PersStamm.Sachbezug + PersStamm.Zulage + PersStamm.Provision - PersStamm.Pension + rechne.Stundenlohn + rechne.Überstd + rechne.ÜberstdZ + PersStamm.FahrgeldPfl + PersStamm.JobTicketPfl + PersStamm.LFZUrlaub + PersStamm.LFZKrank + PersStamm.LFZFeiertag + rechne.LFZUrlaub + rechne.LFZKrank + rechne.LFZFeiertag + PersStamm.Firmenwagen + PersStamm.KmVersteuerung + PersStamm.Samstag + rechne.Samstag + PersStamm.KUGFeiertag + PersStamm.ZulageBAV - PersStamm.DVlfd - PersStamm.DVPVAGlfd - PersStamm.DVPVANlfd
+                            newLohnkontoRow.SteuerbruttoEin = PersStamm.Einmalbezug + PersStamm.AbfindungEinmal + rechne.nettoeinmal + PersStamm.Urlgeld + PersStamm.Weihngeld + PersStamm.SachbezugEinmal + PersStamm.Urlabgeltung - PersStamm.PensionEin - PersStamm.DVeinmal - PersStamm.DVPVAGEin - PersStamm.DVPVANEin + PersStamm.Energie
                             newLohnkontoRow.SteuerbruttoMehr = PersStamm.Abfindung + PersStamm.Jubiläum
                             ' Versorgungsbrutto follows the same rule: the running part
                             ' (Versorgungsbezug), plus the one-off part (Sterbegeld and SonstVB),
@@ -620,7 +620,7 @@ Partial Public Class Form1
                             ' flat taxes borne by the employee are subtracted as well, and the
                             ' items outside Steuerbrutto (Sonntag, Nacht, KUG, Mutterschutz and so
                             ' on) are added.
-                            newLohnkontoRow.Gesamtbrutto = newLohnkontoRow.Steuerbrutto + newLohnkontoRow.Versorgungsbrutto + newLohnkontoRow.Sonntag + newLohnkontoRow.Feiertag + newLohnkontoRow.Nacht - newLohnkontoRow.Sachbezug - newLohnkontoRow.SachbezugEinmal - newLohnkontoRow.JobTicketPfl + newLohnkontoRow.FahrgeldFrei + newLohnkontoRow.FahrgeldPVAG + newLohnkontoRow.FahrgeldPVAN + Sonntag + Sonntag1 + Feiertag + Feiertag1 + Nacht + Nacht1 + newLohnkontoRow.Üleiter + PersStamm.KUGGeld + PersStamm.KUGKrankengeld + PersStamm.KUGAGZusch + newLohnkontoRow.Mutterschutz + newLohnkontoRow.Haushalt + newLohnkontoRow.Verpflegung + newLohnkontoRow.AushilfePVAG + newLohnkontoRow.AushilfePVAN - (pauLstAN + pauSoliAN + pauKiStAN) + newLohnkontoRow.ErhBeihilfePVAN + newLohnkontoRow.ErhBeihilfePVAG + newLohnkontoRow.ZahlungSTSVFrei - PersStamm.Firmenwagen - PersStamm.KmVersteuerung + newLohnkontoRow.Inflation
+                            newLohnkontoRow.Gesamtbrutto = newLohnkontoRow.Steuerbrutto + newLohnkontoRow.Versorgungsbrutto + newLohnkontoRow.Sonntag + newLohnkontoRow.Feiertag + newLohnkontoRow.Nacht - newLohnkontoRow.Sachbezug - newLohnkontoRow.SachbezugEinmal - newLohnkontoRow.JobTicketPfl + newLohnkontoRow.FahrgeldFrei + newLohnkontoRow.FahrgeldPVAG + newLohnkontoRow.FahrgeldPVAN + rechne.Sonntag + rechne.Sonntag1 + rechne.Feiertag + rechne.Feiertag1 + rechne.Nacht + rechne.Nacht1 + newLohnkontoRow.Üleiter + PersStamm.KUGGeld + PersStamm.KUGKrankengeld + PersStamm.KUGAGZusch + newLohnkontoRow.Mutterschutz + newLohnkontoRow.Haushalt + newLohnkontoRow.Verpflegung + newLohnkontoRow.AushilfePVAG + newLohnkontoRow.AushilfePVAN - (rechne.pauLstAN + rechne.pauSoliAN + rechne.pauKiStAN) + newLohnkontoRow.ErhBeihilfePVAN + newLohnkontoRow.ErhBeihilfePVAG + newLohnkontoRow.ZahlungSTSVFrei - PersStamm.Firmenwagen - PersStamm.KmVersteuerung + newLohnkontoRow.Inflation
                             ' Gesamtbrutto has already been computed above, so zeroing the tax
                             ' gross fields for class 0 leaves it unchanged. NettolohnLfd and
                             ' NettolohnEin are built from the zeroed fields.
@@ -634,60 +634,60 @@ Partial Public Class Form1
                                 newLohnkontoRow.VersorgungsbruttoEin = 0
                                 newLohnkontoRow.VersorgungsbruttoMehr = 0
                             End If
-                            newLohnkontoRow.KVBrutto = KVBruttoGes
-                            newLohnkontoRow.KVBruttolfd = KVBruttoLfd
-                            newLohnkontoRow.KVBruttoein = KVBruttoEin
-                            newLohnkontoRow.KVANProzent = KVANproz
-                            newLohnkontoRow.KVAGProzent = KVAGproz
-                            newLohnkontoRow.KUGKVbrutto = KUGKVBruttoGes
-                            newLohnkontoRow.RVBrutto = RVBruttoGes
-                            newLohnkontoRow.RVBruttolfd = RVBruttoLfd
-                            newLohnkontoRow.RVBruttoein = RVBruttoEin
-                            newLohnkontoRow.RVANProzent = RVANproz
-                            newLohnkontoRow.RVAGProzent = RVAGproz
-                            newLohnkontoRow.KUGRVbrutto = KUGRVBruttoGes
-                            newLohnkontoRow.AVBrutto = AVBruttoGes
-                            newLohnkontoRow.AVBruttolfd = AVBruttoLfd
-                            newLohnkontoRow.AVBruttoein = AVBruttoEin
-                            newLohnkontoRow.AVANProzent = AVANproz
-                            newLohnkontoRow.AVAGProzent = AVAGproz
-                            newLohnkontoRow.KUGAVbrutto = KUGAVBruttoGes
-                            newLohnkontoRow.PVBrutto = PVBruttoGes
-                            newLohnkontoRow.PVBruttolfd = PVBruttoLfd
-                            newLohnkontoRow.PVBruttoein = PVBruttoEin
-                            newLohnkontoRow.PVANProzent = PVANproz
-                            newLohnkontoRow.PVAGProzent = PVAGproz
-                            newLohnkontoRow.KUGPVbrutto = KUGPVBruttoGes
+                            newLohnkontoRow.KVBrutto = rechne.KVBruttoGes
+                            newLohnkontoRow.KVBruttolfd = rechne.KVBruttoLfd
+                            newLohnkontoRow.KVBruttoein = rechne.KVBruttoEin
+                            newLohnkontoRow.KVANProzent = rechne.KVANproz
+                            newLohnkontoRow.KVAGProzent = rechne.KVAGproz
+                            newLohnkontoRow.KUGKVbrutto = rechne.KUGKVBruttoGes
+                            newLohnkontoRow.RVBrutto = rechne.RVBruttoGes
+                            newLohnkontoRow.RVBruttolfd = rechne.RVBruttoLfd
+                            newLohnkontoRow.RVBruttoein = rechne.RVBruttoEin
+                            newLohnkontoRow.RVANProzent = rechne.RVANproz
+                            newLohnkontoRow.RVAGProzent = rechne.RVAGproz
+                            newLohnkontoRow.KUGRVbrutto = rechne.KUGRVBruttoGes
+                            newLohnkontoRow.AVBrutto = rechne.AVBruttoGes
+                            newLohnkontoRow.AVBruttolfd = rechne.AVBruttoLfd
+                            newLohnkontoRow.AVBruttoein = rechne.AVBruttoEin
+                            newLohnkontoRow.AVANProzent = rechne.AVANproz
+                            newLohnkontoRow.AVAGProzent = rechne.AVAGproz
+                            newLohnkontoRow.KUGAVbrutto = rechne.KUGAVBruttoGes
+                            newLohnkontoRow.PVBrutto = rechne.PVBruttoGes
+                            newLohnkontoRow.PVBruttolfd = rechne.PVBruttoLfd
+                            newLohnkontoRow.PVBruttoein = rechne.PVBruttoEin
+                            newLohnkontoRow.PVANProzent = rechne.PVANproz
+                            newLohnkontoRow.PVAGProzent = rechne.PVAGproz
+                            newLohnkontoRow.KUGPVbrutto = rechne.KUGPVBruttoGes
                             ' The employee-side sliding-zone gross is shared between insurance
                             ' branches: KV and PV take KVPVGleitbruttoAN, and RV and AV take
                             ' RVAVGleitbruttoAN.
-                            newLohnkontoRow.KVGleitbrutto = KVGleitbrutto
-                            newLohnkontoRow.RVGleitbrutto = RVGleitbrutto
-                            newLohnkontoRow.AVGleitbrutto = AVGleitbrutto
-                            newLohnkontoRow.PVGleitbrutto = PVGleitbrutto
-                            newLohnkontoRow.KVANGleitbrutto = KVPVGleitbruttoAN
-                            newLohnkontoRow.RVANGleitbrutto = RVAVGleitbruttoAN
-                            newLohnkontoRow.AVANGleitbrutto = RVAVGleitbruttoAN
-                            newLohnkontoRow.PVANGleitbrutto = KVPVGleitbruttoAN
+                            newLohnkontoRow.KVGleitbrutto = rechne.KVGleitbrutto
+                            newLohnkontoRow.RVGleitbrutto = rechne.RVGleitbrutto
+                            newLohnkontoRow.AVGleitbrutto = rechne.AVGleitbrutto
+                            newLohnkontoRow.PVGleitbrutto = rechne.PVGleitbrutto
+                            newLohnkontoRow.KVANGleitbrutto = rechne.KVPVGleitbruttoAN
+                            newLohnkontoRow.RVANGleitbrutto = rechne.RVAVGleitbruttoAN
+                            newLohnkontoRow.AVANGleitbrutto = rechne.RVAVGleitbruttoAN
+                            newLohnkontoRow.PVANGleitbrutto = rechne.KVPVGleitbruttoAN
                             ' Lohnsteuer, KirchensteuerGes and Solizuschlag are each the sum of
                             ' their running, one-off and Mehr parts, matching the split of the
                             ' gross fields.
-                            newLohnkontoRow.Lohnsteuer = lstlzz + sts + stv
-                            newLohnkontoRow.LohnsteuerLfd = lstlzz
-                            newLohnkontoRow.LohnsteuerEin = sts
-                            newLohnkontoRow.LohnsteuerMehr = stv
+                            newLohnkontoRow.Lohnsteuer = rechne.lstlzz + rechne.sts + rechne.stv
+                            newLohnkontoRow.LohnsteuerLfd = rechne.lstlzz
+                            newLohnkontoRow.LohnsteuerEin = rechne.sts
+                            newLohnkontoRow.LohnsteuerMehr = rechne.stv
                             newBnachweisRow.Lohnsteuer = newLohnkontoRow.Lohnsteuer
-                            newLohnkontoRow.KirchensteuerGes = kistlzz + kists + kistv
-                            newLohnkontoRow.KirchensteuerLfd = kistlzz
-                            newLohnkontoRow.KirchensteuerEin = kists
-                            newLohnkontoRow.KirchensteuerMehr = kistv
+                            newLohnkontoRow.KirchensteuerGes = rechne.kistlzz + rechne.kists + rechne.kistv
+                            newLohnkontoRow.KirchensteuerLfd = rechne.kistlzz
+                            newLohnkontoRow.KirchensteuerEin = rechne.kists
+                            newLohnkontoRow.KirchensteuerMehr = rechne.kistv
                             ' The combined flat church tax of employer and employee is assigned to
                             ' the confession totals below only when pauKistVVGesamt is 0.
                             ' Otherwise it is counted here as 0, and the flat amount is stored
                             ' separately as PauschaleKiStVV.
                             Dim PausKiStAG As Double
-                            If pauKistVVGesamt = 0 Then
-                                PausKiStAG = pauKiStAG + pauKiStAN
+                            If rechne.pauKistVVGesamt = 0 Then
+                                PausKiStAG = rechne.pauKiStAG + rechne.pauKiStAN
                             Else
                                 PausKiStAG = 0
                             End If
@@ -722,25 +722,25 @@ Partial Public Class Form1
                                 ' remainder, so the two halves always add up to the total. For
                                 ' 25.01, PausKiStRK is myRound(12.505, 2), and PausKiStEV is 25.01
                                 ' minus that.
-                                PausKiStRK = myRound(PausKiStAG / 2, 2)
+                                PausKiStRK = rechne.myRound(PausKiStAG / 2, 2)
                                 PausKiStEV = PausKiStAG - PausKiStRK
                                 ' Only the mixed pairs rk/ev and ev/rk split the church tax
                                 ' between employee and spouse, using the same rounding as the flat
                                 ' amount. Each half is then credited to the confession of the
                                 ' person it belongs to.
                                 If newLohnkontoRow.Konfession = "rk" And newLohnkontoRow.KonfessionEhe = "ev" Then
-                                    newLohnkontoRow.KiStAN = myRound(newLohnkontoRow.KirchensteuerGes / 2, 2)
+                                    newLohnkontoRow.KiStAN = rechne.myRound(newLohnkontoRow.KirchensteuerGes / 2, 2)
                                     newLohnkontoRow.KiStEhe = newLohnkontoRow.KirchensteuerGes - newLohnkontoRow.KiStAN
-                                    newLohnkontoRow.KistANMehr = myRound(newLohnkontoRow.KirchensteuerMehr / 2, 2)
+                                    newLohnkontoRow.KistANMehr = rechne.myRound(newLohnkontoRow.KirchensteuerMehr / 2, 2)
                                     newLohnkontoRow.KistEheMehr = newLohnkontoRow.KirchensteuerMehr - newLohnkontoRow.KistANMehr
                                     newLohnkontoRow.KiStRK = newLohnkontoRow.KiStAN + PausKiStRK
                                     newLohnkontoRow.KiStEV = newLohnkontoRow.KiStEhe + PausKiStEV
                                     newBnachweisRow.KiStRK = newLohnkontoRow.KiStRK
                                     newBnachweisRow.KiStEV = newLohnkontoRow.KiStEV
                                 ElseIf newLohnkontoRow.Konfession = "ev" And newLohnkontoRow.KonfessionEhe = "rk" Then
-                                    newLohnkontoRow.KiStAN = myRound(newLohnkontoRow.KirchensteuerGes / 2, 2)
+                                    newLohnkontoRow.KiStAN = rechne.myRound(newLohnkontoRow.KirchensteuerGes / 2, 2)
                                     newLohnkontoRow.KiStEhe = newLohnkontoRow.KirchensteuerGes - newLohnkontoRow.KiStAN
-                                    newLohnkontoRow.KistANMehr = myRound(newLohnkontoRow.KirchensteuerMehr / 2, 2)
+                                    newLohnkontoRow.KistANMehr = rechne.myRound(newLohnkontoRow.KirchensteuerMehr / 2, 2)
                                     newLohnkontoRow.KistEheMehr = newLohnkontoRow.KirchensteuerMehr - newLohnkontoRow.KistANMehr
                                     newLohnkontoRow.KiStRK = newLohnkontoRow.KiStEhe + PausKiStRK
                                     newLohnkontoRow.KiStEV = newLohnkontoRow.KiStAN + PausKiStEV
@@ -769,67 +769,67 @@ Partial Public Class Form1
                                     End If
                                 End If
                             End If
-                            newLohnkontoRow.Solizuschlag = solzlzz + solzs + solzv
-                            newLohnkontoRow.SolizuschlagLfd = solzlzz
-                            newLohnkontoRow.SolizuschlagEin = solzs
-                            newLohnkontoRow.SolizuschlagMehr = solzv
+                            newLohnkontoRow.Solizuschlag = rechne.solzlzz + rechne.solzs + rechne.solzv
+                            newLohnkontoRow.SolizuschlagLfd = rechne.solzlzz
+                            newLohnkontoRow.SolizuschlagEin = rechne.solzs
+                            newLohnkontoRow.SolizuschlagMehr = rechne.solzv
                             newBnachweisRow.Solizuschlag = newLohnkontoRow.Solizuschlag
-                            newLohnkontoRow.NettobruttoLfd = nettolfd
-                            newLohnkontoRow.NettobruttoEin = nettoeinmal
-                            newLohnkontoRow.PausteuerAN = pauSteuerAN
-                            newLohnkontoRow.PausteuerANLfd = pauSteuerANLfd
-                            newLohnkontoRow.PausteuerANEin = pauSteuerANEin
-                            newLohnkontoRow.PausteuerAG = pauSteuerAG
-                            newLohnkontoRow.PausteuerAGLfd = pauSteuerAGLfd
-                            newLohnkontoRow.PausteuerAGEin = pauSteuerAGEin
-                            newBnachweisRow.Pausteuer = pauSteuerAN + pauSteuerAG
-                            newLohnkontoRow.PauLstAN = pauLstAN
-                            newLohnkontoRow.PauSoliAN = pauSoliAN
-                            newLohnkontoRow.PauKiStAN = pauKiStAN
-                            newLohnkontoRow.PauLstAG = pauLstAG
-                            newLohnkontoRow.PauSoliAG = pauSoliAG
-                            newLohnkontoRow.PauKiStAG = pauKiStAG
+                            newLohnkontoRow.NettobruttoLfd = rechne.nettolfd
+                            newLohnkontoRow.NettobruttoEin = rechne.nettoeinmal
+                            newLohnkontoRow.PausteuerAN = rechne.pauSteuerAN
+                            newLohnkontoRow.PausteuerANLfd = rechne.pauSteuerANLfd
+                            newLohnkontoRow.PausteuerANEin = rechne.pauSteuerANEin
+                            newLohnkontoRow.PausteuerAG = rechne.pauSteuerAG
+                            newLohnkontoRow.PausteuerAGLfd = rechne.pauSteuerAGLfd
+                            newLohnkontoRow.PausteuerAGEin = rechne.pauSteuerAGEin
+                            newBnachweisRow.Pausteuer = rechne.pauSteuerAN + rechne.pauSteuerAG
+                            newLohnkontoRow.PauLstAN = rechne.pauLstAN
+                            newLohnkontoRow.PauSoliAN = rechne.pauSoliAN
+                            newLohnkontoRow.PauKiStAN = rechne.pauKiStAN
+                            newLohnkontoRow.PauLstAG = rechne.pauLstAG
+                            newLohnkontoRow.PauSoliAG = rechne.pauSoliAG
+                            newLohnkontoRow.PauKiStAG = rechne.pauKiStAG
                             newBnachweisRow.PauschaleLst = newLohnkontoRow.PauLstAN + newLohnkontoRow.PauLstAG
                             ' This must come after the Solizuschlag assignment above, or the flat
                             ' solidarity surcharge of both sides would be overwritten instead of
                             ' added.
                             newBnachweisRow.Solizuschlag += newLohnkontoRow.PauSoliAG + newLohnkontoRow.PauSoliAN
-                            newBnachweisRow.PauschaleKiStVV = pauKistVVGesamt
+                            newBnachweisRow.PauschaleKiStVV = rechne.pauKistVVGesamt
                             newLohnkontoRow.PauschaleKiStVV = newBnachweisRow.PauschaleKiStVV
-                            newLohnkontoRow.KVANant = KVANAnteil
-                            newLohnkontoRow.KVANantlfd = KVANAnteilLfd
-                            newLohnkontoRow.KVANantein = KVANAnteilEin
-                            newLohnkontoRow.FrwKV = KVFreiwillig
-                            newBnachweisRow.KVallg = KVallg
-                            newBnachweisRow.KVerm = KVerm
-                            newBnachweisRow.KVpausch = KVpauschale
-                            newBnachweisRow.KVZusatz = KVZusatz
+                            newLohnkontoRow.KVANant = rechne.KVANAnteil
+                            newLohnkontoRow.KVANantlfd = rechne.KVANAnteilLfd
+                            newLohnkontoRow.KVANantein = rechne.KVANAnteilEin
+                            newLohnkontoRow.FrwKV = rechne.KVFreiwillig
+                            newBnachweisRow.KVallg = rechne.KVallg
+                            newBnachweisRow.KVerm = rechne.KVerm
+                            newBnachweisRow.KVpausch = rechne.KVpauschale
+                            newBnachweisRow.KVZusatz = rechne.KVZusatz
                             ' The additional contribution is reported in its own field, so KVfreiw
                             ' and KVfreiwZusatz together make up KVFreiwillig.
-                            newBnachweisRow.KVfreiw = KVFreiwillig - KVFreiwZusatz
-                            newBnachweisRow.KVfreiwZusatz = KVFreiwZusatz
-                            newLohnkontoRow.RVANant = RVANAnteil
-                            newLohnkontoRow.RVANantlfd = RVANAnteilLfd
-                            newLohnkontoRow.RVANantein = RVANAnteilEin
-                            newBnachweisRow.RVvoll = RVvoll
-                            newBnachweisRow.RVhalb = RVhalb
-                            newBnachweisRow.RVpausch = RVpauschale
-                            newLohnkontoRow.AVANant = AVANAnteil
-                            newLohnkontoRow.AVANantlfd = AVANAnteilLfd
-                            newLohnkontoRow.AVANantein = AVANAnteilEin
-                            newBnachweisRow.AVvoll = AVvoll
-                            newBnachweisRow.AVhalb = AVhalb
-                            newLohnkontoRow.PVANant = PVANAnteil
-                            newLohnkontoRow.PVANantlfd = PVANAnteilLfd
-                            newLohnkontoRow.PVANantein = PVANAnteilEin
-                            newLohnkontoRow.FrwPV = PVFreiwillig
-                            newBnachweisRow.PVvoll = PVvoll
-                            newBnachweisRow.PVhalb = PVhalb
-                            newBnachweisRow.PVfreiw = PVFreiwillig
-                            newLohnkontoRow.KVAGant = KVAGAnteil
-                            newLohnkontoRow.KVAGantlfd = KVAGAnteilLfd
-                            newLohnkontoRow.KVAGantein = KVAGAnteilEin
-                            newLohnkontoRow.AGZuschKV = KVAGZuschuss
+                            newBnachweisRow.KVfreiw = rechne.KVFreiwillig - rechne.KVFreiwZusatz
+                            newBnachweisRow.KVfreiwZusatz = rechne.KVFreiwZusatz
+                            newLohnkontoRow.RVANant = rechne.RVANAnteil
+                            newLohnkontoRow.RVANantlfd = rechne.RVANAnteilLfd
+                            newLohnkontoRow.RVANantein = rechne.RVANAnteilEin
+                            newBnachweisRow.RVvoll = rechne.RVvoll
+                            newBnachweisRow.RVhalb = rechne.RVhalb
+                            newBnachweisRow.RVpausch = rechne.RVpauschale
+                            newLohnkontoRow.AVANant = rechne.AVANAnteil
+                            newLohnkontoRow.AVANantlfd = rechne.AVANAnteilLfd
+                            newLohnkontoRow.AVANantein = rechne.AVANAnteilEin
+                            newBnachweisRow.AVvoll = rechne.AVvoll
+                            newBnachweisRow.AVhalb = rechne.AVhalb
+                            newLohnkontoRow.PVANant = rechne.PVANAnteil
+                            newLohnkontoRow.PVANantlfd = rechne.PVANAnteilLfd
+                            newLohnkontoRow.PVANantein = rechne.PVANAnteilEin
+                            newLohnkontoRow.FrwPV = rechne.PVFreiwillig
+                            newBnachweisRow.PVvoll = rechne.PVvoll
+                            newBnachweisRow.PVhalb = rechne.PVhalb
+                            newBnachweisRow.PVfreiw = rechne.PVFreiwillig
+                            newLohnkontoRow.KVAGant = rechne.KVAGAnteil
+                            newLohnkontoRow.KVAGantlfd = rechne.KVAGAnteilLfd
+                            newLohnkontoRow.KVAGantein = rechne.KVAGAnteilEin
+                            newLohnkontoRow.AGZuschKV = rechne.KVAGZuschuss
                             ' Only one of the two subsidy fields is written. The other keeps the
                             ' value the new row started with.
                             If newLohnkontoRow.FrwKV > 0 Then
@@ -837,33 +837,33 @@ Partial Public Class Form1
                             Else
                                 newLohnkontoRow.AGZuschKVPrivat = newLohnkontoRow.AGZuschKV
                             End If
-                            newLohnkontoRow.RVAGant = RVAGAnteil
-                            newLohnkontoRow.RVAGantlfd = RVAGAnteilLfd
-                            newLohnkontoRow.RVAGantein = RVAGAnteilEin
-                            newLohnkontoRow.AVAGant = AVAGAnteil
-                            newLohnkontoRow.AVAGantlfd = AVAGAnteilLfd
-                            newLohnkontoRow.AVAGantein = AVAGAnteilEin
-                            newLohnkontoRow.PVAGant = PVAGAnteil
-                            newLohnkontoRow.PVAGantlfd = PVAGAnteilLfd
-                            newLohnkontoRow.PVAGantein = PVAGAnteilEin
-                            newLohnkontoRow.AGZuschPV = PVAGZuschuss
-                            newLohnkontoRow.InsolvProzent = Insolproz
-                            newLohnkontoRow.InsolvenzGes = InsolGesamt
-                            newLohnkontoRow.InsolvenzLfd = InsolLfd
-                            newLohnkontoRow.InsolvenzEin = InsolEinmal
-                            newBnachweisRow.Insolvenz = InsolGesamt
-                            newLohnkontoRow.U1Prozent = Uml1proz
-                            newLohnkontoRow.U1Beitrag = Uml1Gesamt
-                            newLohnkontoRow.U2Prozent = Uml2proz
-                            newLohnkontoRow.U2Beitrag = Uml2Gesamt
-                            newBnachweisRow.UmlageU1 = Uml1Gesamt
-                            newBnachweisRow.UmlageU2 = Uml2Gesamt
-                            newLohnkontoRow.AKBremenBeitrag = AKBremen
-                            newLohnkontoRow.AKSaarBeitrag = AKSaar
-                            newBnachweisRow.AKBremenBeitrag = AKBremen
-                            newBnachweisRow.AKSaarBeitrag = AKSaar
-                            newLohnkontoRow.Mvp = mvp
-                            newLohnkontoRow.Afrei = alte
+                            newLohnkontoRow.RVAGant = rechne.RVAGAnteil
+                            newLohnkontoRow.RVAGantlfd = rechne.RVAGAnteilLfd
+                            newLohnkontoRow.RVAGantein = rechne.RVAGAnteilEin
+                            newLohnkontoRow.AVAGant = rechne.AVAGAnteil
+                            newLohnkontoRow.AVAGantlfd = rechne.AVAGAnteilLfd
+                            newLohnkontoRow.AVAGantein = rechne.AVAGAnteilEin
+                            newLohnkontoRow.PVAGant = rechne.PVAGAnteil
+                            newLohnkontoRow.PVAGantlfd = rechne.PVAGAnteilLfd
+                            newLohnkontoRow.PVAGantein = rechne.PVAGAnteilEin
+                            newLohnkontoRow.AGZuschPV = rechne.PVAGZuschuss
+                            newLohnkontoRow.InsolvProzent = rechne.Insolproz
+                            newLohnkontoRow.InsolvenzGes = rechne.InsolGesamt
+                            newLohnkontoRow.InsolvenzLfd = rechne.InsolLfd
+                            newLohnkontoRow.InsolvenzEin = rechne.InsolEinmal
+                            newBnachweisRow.Insolvenz = rechne.InsolGesamt
+                            newLohnkontoRow.U1Prozent = rechne.Uml1proz
+                            newLohnkontoRow.U1Beitrag = rechne.Uml1Gesamt
+                            newLohnkontoRow.U2Prozent = rechne.Uml2proz
+                            newLohnkontoRow.U2Beitrag = rechne.Uml2Gesamt
+                            newBnachweisRow.UmlageU1 = rechne.Uml1Gesamt
+                            newBnachweisRow.UmlageU2 = rechne.Uml2Gesamt
+                            newLohnkontoRow.AKBremenBeitrag = rechne.AKBremen
+                            newLohnkontoRow.AKSaarBeitrag = rechne.AKSaar
+                            newBnachweisRow.AKBremenBeitrag = rechne.AKBremen
+                            newBnachweisRow.AKSaarBeitrag = rechne.AKSaar
+                            newLohnkontoRow.Mvp = rechne.mvp
+                            newLohnkontoRow.Afrei = rechne.alte
                             ' Nettolohn starts from Gesamtbrutto. NettolohnLfd and NettolohnEin
                             ' start from the split tax and pension gross, so they include neither
                             ' the tax-free items nor Gesamtbrutto's deductions.
@@ -882,7 +882,7 @@ Partial Public Class Form1
                             ' Gesamtbrutto removed: Sachbezug, Firmenwagen, KmVersteuerung and the
                             ' flat taxes of the employee. It then removes pension, severance, fare
                             ' allowances, KUG amounts and Energie.
-                            newLohnkontoRow.BGBrutto = newLohnkontoRow.Gesamtbrutto + PersStamm.Sachbezug - PersStamm.Versorgungsbezug - PersStamm.Abfindung - PersStamm.AbfindungEinmal - newLohnkontoRow.FahrgeldFrei - newLohnkontoRow.FahrgeldPVAG - newLohnkontoRow.FahrgeldPVAN + (pauLstAN + pauSoliAN + pauKiStAN) + PersStamm.Firmenwagen + PersStamm.KmVersteuerung - PersStamm.KUGGeld - PersStamm.KUGFeiertag - PersStamm.KUGKrankengeld - PersStamm.KUGAGZusch - PersStamm.Energie
+                            newLohnkontoRow.BGBrutto = newLohnkontoRow.Gesamtbrutto + PersStamm.Sachbezug - PersStamm.Versorgungsbezug - PersStamm.Abfindung - PersStamm.AbfindungEinmal - newLohnkontoRow.FahrgeldFrei - newLohnkontoRow.FahrgeldPVAG - newLohnkontoRow.FahrgeldPVAN + (rechne.pauLstAN + rechne.pauSoliAN + rechne.pauKiStAN) + PersStamm.Firmenwagen + PersStamm.KmVersteuerung - PersStamm.KUGGeld - PersStamm.KUGFeiertag - PersStamm.KUGKrankengeld - PersStamm.KUGAGZusch - PersStamm.Energie
 
                             Dim Ersumme, Slsumme, Vbsumme, Alsumme, Nllfdsumme, Nleinsumme, Lssumme, Kslsumme, Solsumme, Stbsumme, Vbgsumme, Gbgsumme As Object
                             Dim Bgsumme, Anvsumme, Rvbsumme, Avbsumme, Pvbsumme, N1Ajsumme, N2Ajsumme, N3Ajsumme, N4Ajsumme As Object
@@ -1060,6 +1060,7 @@ Partial Public Class Form1
                 JahrDataGridView.DataSource = JahrgruppierungRows.ToList
                 DLSDataGridView.DataSource = JahrgruppierungRows.ToList
                 MonatJahrDataGridView.DataSource = MonatJahrgruppierungRows.ToList
+                Ansichtenaktualisieren()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try

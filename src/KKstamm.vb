@@ -93,7 +93,7 @@ Public Class KKstamm
     'Beim Laden des Forms
     Private Sub KKstamm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Test1DataSet.Clear()
-        Me.Test1DataSet.ReadXml("PlGe.xml")
+        Me.Test1DataSet.ReadXml("PLGe.xml")
         ' AcceptChanges makes the loaded rows the baseline, so HasChanges reports only edits made
         ' in this dialog.
         Me.Test1DataSet.AcceptChanges()

@@ -9,7 +9,7 @@ Partial Public Class Test1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddReportRow( _
+        Public Overloads Function AddReportRow( _
                     ByVal Persnr As Integer,  _
                     ByVal Jahr As Integer,  _
                     ByVal Monat As String,  _

@@ -6,7 +6,7 @@ Partial Public Class Test1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function AddLohnkontoRow( _
+        Public Overloads Function AddLohnkontoRow( _
                     ByVal parentPersonalstammRowByFK_Personalstamm_Lohnkonto As PersonalstammRow,  _
                     ByVal Jahr As Integer,  _
                     ByVal Monat As String,  _
