@@ -97,6 +97,7 @@ Partial Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Speichern()
     End Sub
+
     'Fehlzeitenkalender: für den aktuellen Mitarbeiter die Zeile des gewählten Monats im Abrechnungsjahr anlegen, falls keine besteht
     Private Sub ButtonKalenderladen_Click(sender As Object, e As EventArgs) Handles ButtonKalenderladen.Click
         Try
@@ -162,7 +163,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    'Tageslabels des Kalenders (TableLayoutPanel11, Zeile für Zeile): Tag und Wochentag, Wochenende grau, Feiertage rot
+    'Kalender des Monats in den Spaltenköpfen der Tage (Eins bis Dreieins): Tag und Wochentag, Wochenende grau, Feiertage rot
     Private Sub Kalenderzeigen(kalJahr As Integer, kalMonat As Integer)
         ' Ostersonntag nach der Gaußschen Osterformel (gregorianischer Kalender)
         Dim a As Integer = kalJahr Mod 19
@@ -177,22 +178,24 @@ Partial Public Class Form1
         Busstag = Busstag.AddDays(-((Busstag.DayOfWeek - DayOfWeek.Wednesday + 7) Mod 7))
         Dim feiertage As New List(Of Date) From {New Date(kalJahr, 1, 1), Ostersonntag.AddDays(-2), Ostersonntag, Ostersonntag.AddDays(1), New Date(kalJahr, 5, 1),
             Ostersonntag.AddDays(39), Ostersonntag.AddDays(49), Ostersonntag.AddDays(50), New Date(kalJahr, 10, 3), Busstag, New Date(kalJahr, 12, 25), New Date(kalJahr, 12, 26)}
-        Dim tage = (From lbl In TableLayoutPanel11.Controls.OfType(Of Label)() Where lbl IsNot Label20
-                    Order By TableLayoutPanel11.GetPositionFromControl(lbl).Row, TableLayoutPanel11.GetPositionFromControl(lbl).Column).ToList
-        For i As Integer = 0 To tage.Count - 1
+        For i As Integer = 0 To 30
+            Dim spalte As DataGridViewColumn = FehlzeitenDataGridView.Columns(Test1DataSet.Fehlzeiten.Columns(i + 3).ColumnName)
+            If spalte Is Nothing Then
+                Continue For
+            End If
             If i < Date.DaysInMonth(kalJahr, kalMonat) Then
                 Dim tag As New Date(kalJahr, kalMonat, i + 1)
-                tage(i).Text = (i + 1).ToString & vbNewLine & Format(tag, "ddd")
+                spalte.HeaderText = (i + 1).ToString & " " & Format(tag, "ddd")
                 If feiertage.Contains(tag) Then
-                    tage(i).BackColor = Color.LightCoral
+                    spalte.HeaderCell.Style.BackColor = Color.LightCoral
                 ElseIf tag.DayOfWeek = DayOfWeek.Saturday Or tag.DayOfWeek = DayOfWeek.Sunday Then
-                    tage(i).BackColor = Color.LightGray
+                    spalte.HeaderCell.Style.BackColor = Color.LightGray
                 Else
-                    tage(i).BackColor = Color.Empty
+                    spalte.HeaderCell.Style.BackColor = Color.Empty
                 End If
             Else
-                tage(i).Text = ""
-                tage(i).BackColor = Color.Empty
+                spalte.HeaderText = ""
+                spalte.HeaderCell.Style.BackColor = Color.Empty
             End If
         Next
     End Sub

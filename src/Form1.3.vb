@@ -691,4 +691,321 @@ Partial Public Class Form1
 
     End Sub
 
+    'Setzt den Color auf Gelb beim Eintragen
+    Private Sub VornameTextBox_Enter(sender As System.Object, e As System.EventArgs) _
+        Handles AbfindungEinmalTextBox.Enter, AbfindungTextBox.Enter, AbfindungVBTextBox.Enter,
+        AnzUTextBox.Enter, AushilfePVAGTextBox.Enter, AushilfePVANTextBox.Enter,
+        BICTextBox.Enter, BanknameTextBox.Enter, BasisPrivateKVTextBox.Enter,
+        BasisPrivatePVTextBox.Enter, BemerkungTextBox.Enter, DVPVAGEinTextBox.Enter,
+        DVPVAGlfdTextBox.Enter, DVPVANEinTextBox.Enter, DVPVANlfdTextBox.Enter,
+        DVeinmalTextBox.Enter, DVlfdTextBox.Enter, ETinTextBox.Enter,
+        EinmalbezugTextBox.Enter, EntfKMTextBox.Enter, ErhBeihilfePVAGTextBox.Enter,
+        ErhBeihilfePVANTextBox.Enter, FahrgeldFreiTextBox.Enter, FahrgeldPVAGTextBox.Enter,
+        FahrgeldPVANTextBox.Enter, FahrgeldPflTextBox.Enter, FaktorTextBox.Enter,
+        Feiertag1FaktorTextBox.Enter, Feiertag1ProzentTextBox.Enter, Feiertag1StdTextBox.Enter,
+        FeiertagFaktorTextBox.Enter, FeiertagProzentTextBox.Enter, FeiertagStdTextBox.Enter,
+        FeiertagTextBox.Enter, FirmenwagenTextBox.Enter, GeburtsnameTextBox.Enter,
+        GehaltTextBox.Enter, HaushaltTextBox.Enter, IbanTextBox.Enter,
+        JFreibetragTextBox.Enter, JobTicketFreiTextBox.Enter, JobTicketPVAGTextBox.Enter,
+        JobTicketPVANTextBox.Enter, JobTicketPflTextBox.Enter, JubiläumTextBox.Enter,
+        JubiläumVBTextBox.Enter, KUGAGZuschTextBox.Enter, KUGAusfallStdTextBox.Enter,
+        KUGFeiertagTextBox.Enter, KUGGeldTextBox.Enter, KUGIstLstgSatzTextBox.Enter,
+        KUGIstentgeltTextBox.Enter, KUGKrankStdTextBox.Enter, KUGKrankengeldTextBox.Enter,
+        KUGKrkgeldStdTextBox.Enter, KUGSollLstgSatzTextBox.Enter, KUGSollentgeltTextBox.Enter,
+        KmVersteuerungTextBox.Enter, LFZFeiertagFaktorTextBox.Enter, LFZFeiertagStdTextBox.Enter,
+        LFZFeiertagTextBox.Enter, LFZKrankFaktorTextBox.Enter, LFZKrankStdTextBox.Enter,
+        LFZKrankTextBox.Enter, LFZUrlaubFaktorTextBox.Enter, LFZUrlaubStdTextBox.Enter,
+        LFZUrlaubTextBox.Enter, MFreibetragTextBox.Enter, MutterschutzTextBox.Enter,
+        NachnameTextBox.Enter, Nacht1FaktorTextBox.Enter, Nacht1ProzentTextBox.Enter,
+        Nacht1StdTextBox.Enter, NachtFaktorTextBox.Enter, NachtProzentTextBox.Enter,
+        NachtStdTextBox.Enter, NachtTextBox.Enter, NettoausTextBox.Enter,
+        NettoeinTextBox.Enter, NettoeinmalTextBox.Enter, NettolfdTextBox.Enter,
+        OrtBOTextBox.Enter, OrtTextBox.Enter, PLZBOTextBox.Enter,
+        PLZTextBox.Enter, PensionEinTextBox.Enter, PensionTextBox.Enter,
+        PrivateKVTextBox.Enter, PrivatePVTextBox.Enter, ProvisionTextBox.Enter,
+        ResturlaubTextBox.Enter, SVBruttoVBTextBox.Enter, SachbezugEinmalTextBox.Enter,
+        SachbezugFreiTextBox.Enter, SachbezugTextBox.Enter, SamstagFaktorTextBox.Enter,
+        SamstagProzentTextBox.Enter, SamstagStdTextBox.Enter, SamstagTextBox.Enter,
+        Sonntag1FaktorTextBox.Enter, Sonntag1ProzentTextBox.Enter, Sonntag1StdTextBox.Enter,
+        SonntagFaktorTextBox.Enter, SonntagProzentTextBox.Enter, SonntagStdTextBox.Enter,
+        SonntagTextBox.Enter, SonstVBTextBox.Enter, SonsterstjahrTextBox.Enter,
+        StaatTextBox.Enter, StdlFaktorTextBox.Enter, StdlStundenTextBox.Enter,
+        SterbegeldTextBox.Enter, SteuerIDTextBox.Enter, StrasseBOTextBox.Enter,
+        StrasseTextBox.Enter, TaetigkeitTextBox.Enter, TaetigkeitTextBox1.Enter,
+        TitelTextBox.Enter, UgbZAGTextBox.Enter, UrlAnspruchTextBox.Enter,
+        UrlabgeltungTextBox.Enter, UrlgeldTextBox.Enter, VWLAGTextBox.Enter,
+        VWLANTextBox.Enter, VbezerstjahrTextBox.Enter, VerpflegungTextBox.Enter,
+        VersnrTextBox.Enter, VersorgungsbezugTextBox.Enter, VornameTextBox.Enter,
+        WeihngeldTextBox.Enter, Wert1TextBox.Enter, Wert2TextBox.Enter,
+        Wert3TextBox.Enter, Wert4TextBox.Enter, WoeAZTextBox.Enter,
+        ZahlungSTSVFreiTextBox.Enter, ZulageBAVTextBox.Enter, ZulageTextBox.Enter,
+        ÜleiterTextBox.Enter, ÜzeitFaktorTextBox.Enter, ÜzeitStdTextBox.Enter,
+        ÜzeitZFaktorTextBox.Enter, ÜzeitZProzentTextBox.Enter, ÜzeitZStdTextBox.Enter
+        CType(sender, Control).BackColor = Color.Yellow
+    End Sub
+
+    'Setzt den Color auf Weiß nach dem Validieren
+    Private Sub VornameTextBox_Validated(sender As System.Object, e As System.EventArgs) _
+        Handles AbfindungEinmalTextBox.Validated, AbfindungTextBox.Validated, AbfindungVBTextBox.Validated,
+        AnzUTextBox.Validated, AushilfePVAGTextBox.Validated, AushilfePVANTextBox.Validated,
+        BICTextBox.Validated, BanknameTextBox.Validated, BasisPrivateKVTextBox.Validated,
+        BasisPrivatePVTextBox.Validated, BemerkungTextBox.Validated, DVPVAGEinTextBox.Validated,
+        DVPVAGlfdTextBox.Validated, DVPVANEinTextBox.Validated, DVPVANlfdTextBox.Validated,
+        DVeinmalTextBox.Validated, DVlfdTextBox.Validated, ETinTextBox.Validated,
+        EinmalbezugTextBox.Validated, EntfKMTextBox.Validated, ErhBeihilfePVAGTextBox.Validated,
+        ErhBeihilfePVANTextBox.Validated, FahrgeldFreiTextBox.Validated, FahrgeldPVAGTextBox.Validated,
+        FahrgeldPVANTextBox.Validated, FahrgeldPflTextBox.Validated, FaktorTextBox.Validated,
+        Feiertag1FaktorTextBox.Validated, Feiertag1ProzentTextBox.Validated, Feiertag1StdTextBox.Validated,
+        FeiertagFaktorTextBox.Validated, FeiertagProzentTextBox.Validated, FeiertagStdTextBox.Validated,
+        FeiertagTextBox.Validated, FirmenwagenTextBox.Validated, GeburtsnameTextBox.Validated,
+        GehaltTextBox.Validated, HaushaltTextBox.Validated, IbanTextBox.Validated,
+        JFreibetragTextBox.Validated, JobTicketFreiTextBox.Validated, JobTicketPVAGTextBox.Validated,
+        JobTicketPVANTextBox.Validated, JobTicketPflTextBox.Validated, JubiläumTextBox.Validated,
+        JubiläumVBTextBox.Validated, KUGAGZuschTextBox.Validated, KUGAusfallStdTextBox.Validated,
+        KUGFeiertagTextBox.Validated, KUGGeldTextBox.Validated, KUGIstLstgSatzTextBox.Validated,
+        KUGIstentgeltTextBox.Validated, KUGKrankStdTextBox.Validated, KUGKrankengeldTextBox.Validated,
+        KUGKrkgeldStdTextBox.Validated, KUGSollLstgSatzTextBox.Validated, KUGSollentgeltTextBox.Validated,
+        KmVersteuerungTextBox.Validated, LFZFeiertagFaktorTextBox.Validated, LFZFeiertagStdTextBox.Validated,
+        LFZFeiertagTextBox.Validated, LFZKrankFaktorTextBox.Validated, LFZKrankStdTextBox.Validated,
+        LFZKrankTextBox.Validated, LFZUrlaubFaktorTextBox.Validated, LFZUrlaubStdTextBox.Validated,
+        LFZUrlaubTextBox.Validated, MFreibetragTextBox.Validated, MutterschutzTextBox.Validated,
+        NachnameTextBox.Validated, Nacht1FaktorTextBox.Validated, Nacht1ProzentTextBox.Validated,
+        Nacht1StdTextBox.Validated, NachtFaktorTextBox.Validated, NachtProzentTextBox.Validated,
+        NachtStdTextBox.Validated, NachtTextBox.Validated, NettoausTextBox.Validated,
+        NettoeinTextBox.Validated, NettoeinmalTextBox.Validated, NettolfdTextBox.Validated,
+        OrtBOTextBox.Validated, OrtTextBox.Validated, PLZBOTextBox.Validated,
+        PLZTextBox.Validated, PensionEinTextBox.Validated, PensionTextBox.Validated,
+        PrivateKVTextBox.Validated, PrivatePVTextBox.Validated, ProvisionTextBox.Validated,
+        ResturlaubTextBox.Validated, SVBruttoVBTextBox.Validated, SachbezugEinmalTextBox.Validated,
+        SachbezugFreiTextBox.Validated, SachbezugTextBox.Validated, SamstagFaktorTextBox.Validated,
+        SamstagProzentTextBox.Validated, SamstagStdTextBox.Validated, SamstagTextBox.Validated,
+        Sonntag1FaktorTextBox.Validated, Sonntag1ProzentTextBox.Validated, Sonntag1StdTextBox.Validated,
+        SonntagFaktorTextBox.Validated, SonntagProzentTextBox.Validated, SonntagStdTextBox.Validated,
+        SonntagTextBox.Validated, SonstVBTextBox.Validated, SonsterstjahrTextBox.Validated,
+        StaatTextBox.Validated, StdlFaktorTextBox.Validated, StdlStundenTextBox.Validated,
+        SterbegeldTextBox.Validated, SteuerIDTextBox.Validated, StrasseBOTextBox.Validated,
+        StrasseTextBox.Validated, TaetigkeitTextBox.Validated, TaetigkeitTextBox1.Validated,
+        TitelTextBox.Validated, UgbZAGTextBox.Validated, UrlAnspruchTextBox.Validated,
+        UrlabgeltungTextBox.Validated, UrlgeldTextBox.Validated, VWLAGTextBox.Validated,
+        VWLANTextBox.Validated, VbezerstjahrTextBox.Validated, VerpflegungTextBox.Validated,
+        VersnrTextBox.Validated, VersorgungsbezugTextBox.Validated, VornameTextBox.Validated,
+        WeihngeldTextBox.Validated, Wert1TextBox.Validated, Wert2TextBox.Validated,
+        Wert3TextBox.Validated, Wert4TextBox.Validated, WoeAZTextBox.Validated,
+        ZahlungSTSVFreiTextBox.Validated, ZulageBAVTextBox.Validated, ZulageTextBox.Validated,
+        ÜleiterTextBox.Validated, ÜzeitFaktorTextBox.Validated, ÜzeitStdTextBox.Validated,
+        ÜzeitZFaktorTextBox.Validated, ÜzeitZProzentTextBox.Validated, ÜzeitZStdTextBox.Validated
+        CType(sender, Control).BackColor = Color.White
+    End Sub
+
+    'Vor- und Nachname dürfen nicht leer sein
+    Private Sub VornameTextBox_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) _
+        Handles VornameTextBox.Validating, NachnameTextBox.Validating
+        ' Without a record on screen there is no name to check.
+        If PersonalstammBindingSource.Current IsNot Nothing And Trim(CType(sender, Control).Text) = "" Then
+            MessageBox.Show("Bitte Vor- und Nachnamen eingeben !",
+                            "Plausiprüfung",
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Exclamation)
+            e.Cancel = True
+        End If
+    End Sub
+
+    'Beträge der Stunden und Zuschläge für den Datensatz am Bildschirm, wie Berechnung.lst2010 sie rechnet
+    Private Sub StdlStundenTextBox_TextChanged(sender As System.Object, e As System.EventArgs) _
+        Handles StdlFaktorTextBox.TextChanged, StdlStundenTextBox.TextChanged, ÜzeitFaktorTextBox.TextChanged,
+        ÜzeitStdTextBox.TextChanged, ÜzeitZFaktorTextBox.TextChanged, ÜzeitZStdTextBox.TextChanged,
+        ÜzeitZProzentTextBox.TextChanged, SamstagFaktorTextBox.TextChanged, SamstagStdTextBox.TextChanged,
+        SamstagProzentTextBox.TextChanged, SonntagFaktorTextBox.TextChanged, SonntagStdTextBox.TextChanged,
+        SonntagProzentTextBox.TextChanged, Sonntag1FaktorTextBox.TextChanged, Sonntag1StdTextBox.TextChanged,
+        Sonntag1ProzentTextBox.TextChanged, FeiertagFaktorTextBox.TextChanged, FeiertagStdTextBox.TextChanged,
+        FeiertagProzentTextBox.TextChanged, Feiertag1FaktorTextBox.TextChanged, Feiertag1StdTextBox.TextChanged,
+        Feiertag1ProzentTextBox.TextChanged, NachtFaktorTextBox.TextChanged, NachtStdTextBox.TextChanged,
+        NachtProzentTextBox.TextChanged, Nacht1FaktorTextBox.TextChanged, Nacht1StdTextBox.TextChanged,
+        Nacht1ProzentTextBox.TextChanged, LFZUrlaubFaktorTextBox.TextChanged, LFZUrlaubStdTextBox.TextChanged,
+        LFZKrankFaktorTextBox.TextChanged, LFZKrankStdTextBox.TextChanged, LFZFeiertagFaktorTextBox.TextChanged,
+        LFZFeiertagStdTextBox.TextChanged, Feiertag1BetragTextBox.TextChanged, FeiertagBetragTextBox.TextChanged,
+        LFZFeiertagBetragTextBox.TextChanged, LFZKrankBetragTextBox.TextChanged, LFZUrlaubBetragTextBox.TextChanged,
+        Nacht1BetragTextBox.TextChanged, NachtBetragTextBox.TextChanged, SamstagBetragTextBox.TextChanged,
+        Sonntag1BetragTextBox.TextChanged, SonntagBetragTextBox.TextChanged, StdlBetragTextBox.TextChanged,
+        ÜstBetragTextBox.TextChanged, ÜstZBetragTextBox.TextChanged, NachnameLabel10.TextChanged,
+        NachnameLabel11.TextChanged, NachnameLabel2.TextChanged, NachnameLabel3.TextChanged,
+        NachnameLabel4.TextChanged, NachnameLabel5.TextChanged, NachnameLabel6.TextChanged,
+        NachnameLabel7.TextChanged, NachnameLabel8.TextChanged, NachnameLabel9.TextChanged,
+        VornameLabel10.TextChanged, VornameLabel11.TextChanged, VornameLabel2.TextChanged,
+        VornameLabel3.TextChanged, VornameLabel4.TextChanged, VornameLabel5.TextChanged,
+        VornameLabel6.TextChanged, VornameLabel7.TextChanged, VornameLabel8.TextChanged,
+        VornameLabel9.TextChanged
+        ' The bindings set texts before Form1_Load has created rechne.
+        If rechne Is Nothing Then Exit Sub
+        StdlBetragTextBox.Text = Betrag(StdlFaktorTextBox, StdlStundenTextBox)
+        ÜstBetragTextBox.Text = Betrag(ÜzeitFaktorTextBox, ÜzeitStdTextBox)
+        ÜstZBetragTextBox.Text = Betrag(ÜzeitZFaktorTextBox, ÜzeitZStdTextBox, ÜzeitZProzentTextBox)
+        SamstagBetragTextBox.Text = Betrag(SamstagFaktorTextBox, SamstagStdTextBox, SamstagProzentTextBox)
+        SonntagBetragTextBox.Text = Betrag(SonntagFaktorTextBox, SonntagStdTextBox, SonntagProzentTextBox)
+        Sonntag1BetragTextBox.Text = Betrag(Sonntag1FaktorTextBox, Sonntag1StdTextBox, Sonntag1ProzentTextBox)
+        FeiertagBetragTextBox.Text = Betrag(FeiertagFaktorTextBox, FeiertagStdTextBox, FeiertagProzentTextBox)
+        Feiertag1BetragTextBox.Text = Betrag(Feiertag1FaktorTextBox, Feiertag1StdTextBox, Feiertag1ProzentTextBox)
+        NachtBetragTextBox.Text = Betrag(NachtFaktorTextBox, NachtStdTextBox, NachtProzentTextBox)
+        Nacht1BetragTextBox.Text = Betrag(Nacht1FaktorTextBox, Nacht1StdTextBox, Nacht1ProzentTextBox)
+        LFZUrlaubBetragTextBox.Text = Betrag(LFZUrlaubFaktorTextBox, LFZUrlaubStdTextBox)
+        LFZKrankBetragTextBox.Text = Betrag(LFZKrankFaktorTextBox, LFZKrankStdTextBox)
+        LFZFeiertagBetragTextBox.Text = Betrag(LFZFeiertagFaktorTextBox, LFZFeiertagStdTextBox)
+    End Sub
+
+    ''' <summary>
+    ''' Hours times rate rounded to cents and, with a percent box, that percentage of it rounded
+    ''' again: the steps of Berechnung.lst2010 with its myRound. Unparsable text counts as 0.
+    ''' </summary>
+    Private Function Betrag(faktor As TextBox, stunden As TextBox, Optional prozent As TextBox = Nothing) As String
+        Dim f, s, p As Double
+        Double.TryParse(faktor.Text, f)
+        Double.TryParse(stunden.Text, s)
+        Dim b As Double = rechne.myRound(f * s, 2)
+        If prozent IsNot Nothing Then
+            Double.TryParse(prozent.Text, p)
+            b = rechne.myRound((b / 100) * p, 2)
+        End If
+        Return FormatNumber(b, 2)
+    End Function
+
+    'Eingaben in den Lohndaten sind noch nicht gespeichert
+    Private Sub GehaltTextBox_TextChanged(sender As System.Object, e As System.EventArgs) _
+        Handles AbfindungEinmalTextBox.TextChanged, AbfindungTextBox.TextChanged, AbfindungVBTextBox.TextChanged,
+        AushilfePVAGTextBox.TextChanged, AushilfePVANTextBox.TextChanged, DVPVAGEinTextBox.TextChanged,
+        DVPVAGlfdTextBox.TextChanged, DVPVANEinTextBox.TextChanged, DVPVANlfdTextBox.TextChanged,
+        DVeinmalTextBox.TextChanged, DVlfdTextBox.TextChanged, EinmalbezugTextBox.TextChanged,
+        ErhBeihilfePVAGTextBox.TextChanged, ErhBeihilfePVANTextBox.TextChanged, FahrgeldFreiTextBox.TextChanged,
+        FahrgeldPVAGTextBox.TextChanged, FahrgeldPVANTextBox.TextChanged, FahrgeldPflTextBox.TextChanged,
+        Feiertag1FaktorTextBox.TextChanged, Feiertag1ProzentTextBox.TextChanged, Feiertag1StdTextBox.TextChanged,
+        FeiertagFaktorTextBox.TextChanged, FeiertagProzentTextBox.TextChanged, FeiertagStdTextBox.TextChanged,
+        FeiertagTextBox.TextChanged, FirmenwagenTextBox.TextChanged, GehaltTextBox.TextChanged,
+        HaushaltTextBox.TextChanged, JobTicketFreiTextBox.TextChanged, JobTicketPVAGTextBox.TextChanged,
+        JobTicketPVANTextBox.TextChanged, JobTicketPflTextBox.TextChanged, JubiläumTextBox.TextChanged,
+        JubiläumVBTextBox.TextChanged, KUGAGZuschTextBox.TextChanged, KUGAusfallStdTextBox.TextChanged,
+        KUGFeiertagTextBox.TextChanged, KUGGeldTextBox.TextChanged, KUGIstLstgSatzTextBox.TextChanged,
+        KUGIstentgeltTextBox.TextChanged, KUGKrankStdTextBox.TextChanged, KUGKrankengeldTextBox.TextChanged,
+        KUGKrkgeldStdTextBox.TextChanged, KUGSollLstgSatzTextBox.TextChanged, KUGSollentgeltTextBox.TextChanged,
+        KmVersteuerungTextBox.TextChanged, LFZFeiertagFaktorTextBox.TextChanged, LFZFeiertagStdTextBox.TextChanged,
+        LFZFeiertagTextBox.TextChanged, LFZKrankFaktorTextBox.TextChanged, LFZKrankStdTextBox.TextChanged,
+        LFZKrankTextBox.TextChanged, LFZUrlaubFaktorTextBox.TextChanged, LFZUrlaubStdTextBox.TextChanged,
+        LFZUrlaubTextBox.TextChanged, MutterschutzTextBox.TextChanged, Nacht1FaktorTextBox.TextChanged,
+        Nacht1ProzentTextBox.TextChanged, Nacht1StdTextBox.TextChanged, NachtFaktorTextBox.TextChanged,
+        NachtProzentTextBox.TextChanged, NachtStdTextBox.TextChanged, NachtTextBox.TextChanged,
+        NettoausTextBox.TextChanged, NettoeinTextBox.TextChanged, NettoeinmalTextBox.TextChanged,
+        NettolfdTextBox.TextChanged, PensionEinTextBox.TextChanged, PensionTextBox.TextChanged,
+        ProvisionTextBox.TextChanged, SVBruttoVBTextBox.TextChanged, SachbezugEinmalTextBox.TextChanged,
+        SachbezugFreiTextBox.TextChanged, SachbezugTextBox.TextChanged, SamstagFaktorTextBox.TextChanged,
+        SamstagProzentTextBox.TextChanged, SamstagStdTextBox.TextChanged, SamstagTextBox.TextChanged,
+        Sonntag1FaktorTextBox.TextChanged, Sonntag1ProzentTextBox.TextChanged, Sonntag1StdTextBox.TextChanged,
+        SonntagFaktorTextBox.TextChanged, SonntagProzentTextBox.TextChanged, SonntagStdTextBox.TextChanged,
+        SonntagTextBox.TextChanged, SonstVBTextBox.TextChanged, SonsterstjahrTextBox.TextChanged,
+        StdlFaktorTextBox.TextChanged, StdlStundenTextBox.TextChanged, SterbegeldTextBox.TextChanged,
+        UrlabgeltungTextBox.TextChanged, UrlgeldTextBox.TextChanged, VWLAGTextBox.TextChanged,
+        VWLANTextBox.TextChanged, VbezerstjahrTextBox.TextChanged, VerpflegungTextBox.TextChanged,
+        VersorgungsbezugTextBox.TextChanged, WeihngeldTextBox.TextChanged, ZahlungSTSVFreiTextBox.TextChanged,
+        ZulageBAVTextBox.TextChanged, ZulageTextBox.TextChanged, ÜleiterTextBox.TextChanged,
+        ÜzeitFaktorTextBox.TextChanged, ÜzeitStdTextBox.TextChanged, ÜzeitZFaktorTextBox.TextChanged,
+        ÜzeitZProzentTextBox.TextChanged, ÜzeitZStdTextBox.TextChanged
+        ' Only typing counts: the bindings also set the texts when another record is shown.
+        If CType(sender, Control).Focused Then
+            ToolStripStatusLabel5.Text = "Nicht gespeichert"
+        End If
+    End Sub
+
+    'Ungespeicherte Änderungen nach Rückfrage verwerfen
+    Private Sub PersonalstammBindingNavigatorCancelItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles PersonalstammBindingNavigatorCancelItem.Click
+        Try
+            Me.Validate()
+            Me.PersonalstammBindingSource.EndEdit()
+            If Me.Test1DataSet.HasChanges() Then
+                If MessageBox.Show("Daten wurden geändert " + vbCrLf + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                    Me.Test1DataSet.RejectChanges()
+                    Me.PersonalstammBindingSource.ResetBindings(False)
+                End If
+            End If
+        Catch ex As System.Data.NoNullAllowedException
+            'Eingaben wurden bereits gelöscht
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    'Jahr für die Jahresberichte (Jahr2, LabelJahr4) und das Lohnkonto
+    Private Sub JahrDataGridView_SelectionChanged(sender As System.Object, e As System.EventArgs) _
+        Handles JahrDataGridView.SelectionChanged
+        ' A new DataSource without rows also raises SelectionChanged.
+        If JahrDataGridView.CurrentRow Is Nothing Then Exit Sub
+        Jahr2 = JahrDataGridView.CurrentRow.Cells(0).Value.ToString
+        LabelJahr4.Text = Jahr2
+        Lohnkontofiltern()
+    End Sub
+
+    'Monat des Lohnkontos
+    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) _
+        Handles ComboBox1.SelectedIndexChanged
+        Lohnkontofiltern()
+    End Sub
+
+    ''' <summary>
+    ''' The payroll-account grid shows the year chosen in JahrDataGridView and, unless ComboBox1
+    ''' stands on its first item (all months), only the month chosen there.
+    ''' </summary>
+    Private Sub Lohnkontofiltern()
+        Dim filter As String = ""
+        If Jahr2 <> "" Then
+            filter = "Jahr = " & Jahr2
+        End If
+        If ComboBox1.SelectedIndex > 0 Then
+            If filter <> "" Then
+                filter = filter & " and "
+            End If
+            filter = filter & "Monat = '" & ComboBox1.Text & "'"
+        End If
+        LohnkontoBindingSource.Filter = filter
+    End Sub
+
+    'KUG: Kurzarbeitergeld aus den rechnerischen Leistungssätzen, Krankengeld für die Krankengeldstunden
+    Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
+        If PersonalstammBindingSource.Current Is Nothing Then Exit Sub
+        Dim soll, ist, ausfallStd, krankStd, krkgeldStd As Double
+        Double.TryParse(KUGSollLstgSatzTextBox.Text, soll)
+        Double.TryParse(KUGIstLstgSatzTextBox.Text, ist)
+        Double.TryParse(KUGAusfallStdTextBox.Text, ausfallStd)
+        Double.TryParse(KUGKrankStdTextBox.Text, krankStd)
+        Double.TryParse(KUGKrkgeldStdTextBox.Text, krkgeldStd)
+        ' The difference of the two rates covers all lost hours. As in Berechnung.Kv, the hours
+        ' with sick pay take their share of it as KUGKrankengeld.
+        Dim kug As Double = Math.Max(rechne.myRound(soll - ist, 2), 0)
+        Dim krankengeld As Double = 0
+        If ausfallStd + krankStd + krkgeldStd > 0 Then
+            krankengeld = rechne.myRound(kug * krkgeldStd / (ausfallStd + krankStd + krkgeldStd), 2)
+        End If
+        Dim pers = CType(CType(PersonalstammBindingSource.Current, DataRowView).Row, Test1DataSet.PersonalstammRow)
+        pers.KUGGeld = kug - krankengeld
+        pers.KUGKrankengeld = krankengeld
+        ' The boxes show the new values, so the next EndEdit takes them over unchanged.
+        PersonalstammBindingSource.ResetBindings(False)
+    End Sub
+
+    'Registrierungsschlüssel erfassen; Berechnung.abrechnung vergleicht ihn
+    Private Sub RegistrierungToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles RegistrierungToolStripMenuItem.Click
+        Dim wert As String = InputBox("Bitte den Registrierungsschlüssel eingeben:", "Registrierung", My.Settings.Setting)
+        ' An empty answer (also Abbrechen) keeps the stored value.
+        If wert <> "" Then
+            My.Settings.Setting = wert.Trim
+            My.Settings.Save()
+        End If
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        Try
+            Process.Start("KUG.pdf")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message + "- KUG.pdf")
+        End Try
+    End Sub
+
 End Class

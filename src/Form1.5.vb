@@ -344,6 +344,7 @@ Partial Public Class Form1
     Private Sub MonatJahrDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles MonatJahrDataGridView.SelectionChanged
         ' Cell 0 holds the year and cell 1 the month. They are kept separately from Jahr and
         ' Monat.
+        If MonatJahrDataGridView.CurrentRow Is Nothing Then Exit Sub
         Jahr1 = MonatJahrDataGridView.CurrentRow.Cells(0).Value.ToString
         Monat1 = MonatJahrDataGridView.CurrentRow.Cells(1).Value.ToString
         LabelJahr.Text = Jahr1
@@ -496,5 +497,228 @@ Partial Public Class Form1
             Me.UmlageProLabel.Text = FormatNumber(CStr(dicU1(CInt(Me.KKnummerComboBox.SelectedItem))), 2) + "; " + FormatNumber(CStr(dicU2(CInt(Me.KKnummerComboBox.SelectedItem))), 2)
             Me.ZusatzbeiLabel.Text = FormatNumber(CStr(dicZu(CInt(Me.KKnummerComboBox.SelectedItem))), 2)
         End If
+    End Sub
+
+    ' Monatsberichte (ReportSV) für den in MonatJahrDataGridView gewählten Monat: Jahr1, Monat1
+    'Beitragsnachweise je Krankenkasse
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Beitragsnachweis.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
+            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
+            Dim prmArray() = {prmJahr, prmMonat}
+            ReportViewer2.LocalReport.SetParameters(prmArray)
+            ReportViewer2.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'Lohnsteueranmeldung
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Lohnsteueranmeldung.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
+            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
+            Dim prmArray() = {prmJahr, prmMonat}
+            ReportViewer2.LocalReport.SetParameters(prmArray)
+            ReportViewer2.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'Kirchensteuer
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Kirchensteuer.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
+            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
+            Dim prmArray() = {prmJahr, prmMonat}
+            ReportViewer2.LocalReport.SetParameters(prmArray)
+            ReportViewer2.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'Pauschalsteuer
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Pauschalsteuer.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
+            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
+            Dim prmArray() = {prmJahr, prmMonat}
+            ReportViewer2.LocalReport.SetParameters(prmArray)
+            ReportViewer2.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    ' Jahresberichte (ReportLstBesch) für das in JahrDataGridView gewählte Jahr: Jahr2
+    'Lohnsteuerbescheinigung
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer3.LocalReport.ReportEmbeddedResource = "CALRILIN.Lohnsteuerbescheinigung.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2)
+            Dim prmArray() = {prmJahr}
+            ReportViewer3.LocalReport.SetParameters(prmArray)
+            ReportViewer3.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'Jahreslohnjournal
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer3.LocalReport.ReportEmbeddedResource = "CALRILIN.Jahreslohnjournal.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2)
+            Dim prmArray() = {prmJahr}
+            ReportViewer3.LocalReport.SetParameters(prmArray)
+            ReportViewer3.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    ' DLS (ReportDLS) für das in DLSDataGridView gewählte Jahr: Jahr3
+    Private Sub DLSDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles DLSDataGridView.SelectionChanged
+        ' Cell 0 holds the year. An emptied grid has no current row.
+        If DLSDataGridView.CurrentRow IsNot Nothing Then
+            Jahr3 = DLSDataGridView.CurrentRow.Cells(0).Value.ToString
+            LabelJahrDLS.Text = Jahr3
+        End If
+    End Sub
+
+    'DLS Arbeitgeberstammdaten
+    Private Sub ButtonDLSAGStamm_Click(sender As Object, e As EventArgs) Handles ButtonDLSAGStamm.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSAGStamm.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
+            Dim prmArray() = {prmJahr}
+            ReportViewer4.LocalReport.SetParameters(prmArray)
+            ReportViewer4.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'DLS Arbeitnehmerstammdaten
+    Private Sub ButtonDLSANStamm_Click(sender As Object, e As EventArgs) Handles ButtonDLSANStamm.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSANStamm.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
+            Dim prmArray() = {prmJahr}
+            ReportViewer4.LocalReport.SetParameters(prmArray)
+            ReportViewer4.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'DLS Lohnarten
+    Private Sub ButtonDLSLohnarten_Click(sender As Object, e As EventArgs) Handles ButtonDLSLohnarten.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSLohnarten.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
+            Dim prmArray() = {prmJahr}
+            ReportViewer4.LocalReport.SetParameters(prmArray)
+            ReportViewer4.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'DLS Lohnkonten
+    Private Sub ButtonDLSLohnkonten_Click(sender As Object, e As EventArgs) Handles ButtonDLSLohnkonten.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSLohnkonten.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
+            Dim prmArray() = {prmJahr}
+            ReportViewer4.LocalReport.SetParameters(prmArray)
+            ReportViewer4.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'DLS Sozialversicherung
+    Private Sub ButtonDLSSozial_Click(sender As Object, e As EventArgs) Handles ButtonDLSSozial.Click
+        Cursor.Current = Cursors.WaitCursor
+        Try
+            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSSozial.rdlc"
+            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
+            Dim prmArray() = {prmJahr}
+            ReportViewer4.LocalReport.SetParameters(prmArray)
+            ReportViewer4.RefreshReport()
+        Catch ex As Exception
+            MessageBox.Show(ex.InnerException.ToString)
+        End Try
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    'ReportSV: eine Zeile je Beitragsnachweis mit den gleichnamigen Spalten aus Bnachweis, Firmenstamm und KKstamm
+    Private Sub ReportSVfuellen()
+        Test1DataSet.ReportSV.Clear()
+        For Each bn As Test1DataSet.BnachweisRow In Test1DataSet.Bnachweis.Rows
+            If bn.RowState <> DataRowState.Deleted Then
+                Zeileuebernehmen(Test1DataSet.ReportSV, bn, Test1DataSet.Firmenstamm.FindByFirmennummer(bn.Firmennummer), Test1DataSet.KKstamm.FindByKKnummer(bn.KKnummer))
+            End If
+        Next
+    End Sub
+
+    'ReportLstBesch: eine Zeile je Lohnsteuerbescheinigung mit den Summen der Lohnkonten ihres Jahres
+    '(übrige Spalten aus dem letzten Lohnkonto des Jahres), Personalstamm und Firmenstamm
+    Private Sub ReportLstBeschfuellen()
+        Test1DataSet.ReportLstBesch.Clear()
+        Dim summen As DataTable = Test1DataSet.Lohnkonto.Clone()
+        For Each lst As Test1DataSet.LstBeschRow In Test1DataSet.LstBesch.Rows
+            If lst.RowState = DataRowState.Deleted Then Continue For
+            Dim monate = (From lk In Test1DataSet.Lohnkonto
+                          Where lk.RowState <> DataRowState.Deleted AndAlso lk.Persnr = lst.Persnr AndAlso lk.Jahr = lst.Jahr
+                          Order By CInt(lk(Test1DataSet.Lohnkonto.LktoIDColumn))).ToList()
+            If monate.Count = 0 Then Continue For
+            summen.Clear()
+            summen.ImportRow(monate.Last())
+            Dim summe As DataRow = summen.Rows(0)
+            For Each spalte As DataColumn In summen.Columns
+                If spalte.DataType Is GetType(Double) AndAlso Test1DataSet.ReportLstBesch.Columns.Contains(spalte.ColumnName) Then
+                    summe(spalte) = monate.Sum(Function(lk) If(lk.IsNull(spalte.ColumnName), 0, CDbl(lk(spalte.ColumnName))))
+                End If
+            Next
+            Zeileuebernehmen(Test1DataSet.ReportLstBesch, lst, summe, Test1DataSet.Personalstamm.FindByPersNummer(lst.Persnr), Test1DataSet.Firmenstamm.FindByFirmennummer(monate.Last().Firmennummer))
+        Next
+    End Sub
+
+    'ReportDLS: eine Zeile je Lohnkonto-Zeile mit den gleichnamigen Spalten aus Lohnkonto, Personalstamm, Firmenstamm und KKstamm
+    Private Sub ReportDLSfuellen()
+        Test1DataSet.ReportDLS.Clear()
+        For Each lk As Test1DataSet.LohnkontoRow In Test1DataSet.Lohnkonto.Rows
+            If lk.RowState <> DataRowState.Deleted Then
+                Zeileuebernehmen(Test1DataSet.ReportDLS, lk, Test1DataSet.Personalstamm.FindByPersNummer(lk.Persnr), Test1DataSet.Firmenstamm.FindByFirmennummer(lk.Firmennummer), Test1DataSet.KKstamm.FindByKKnummer(lk.KKnummer))
+            End If
+        Next
     End Sub
 End Class

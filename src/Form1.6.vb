@@ -72,6 +72,8 @@ Partial Public Class Form1
             MessageBox.Show(ex.Message)
         End Try
         Stammlistenfuellen()
+        'Die Auswahllisten sind erst jetzt gefüllt: Firmen- und Kassennummer neu anzeigen
+        Me.PersonalstammBindingSource.ResetBindings(False)
         Ansichtenaktualisieren()
     End Sub
 
@@ -210,18 +212,4 @@ Partial Public Class Form1
         ziel.LoadDataRow(werte, True)
     End Sub
 
-    'Unter Mono finden die Kind-Listen der Relationen FK_Personalstamm_* ihre Tabelle erst, wenn es
-    'Mitarbeiter gibt, und folgen einem neu gelesenen Personalstamm nicht: sie werden neu verbunden.
-    Private Sub PersonalstammBindingSource_Kinderbinden(sender As Object, e As EventArgs) Handles PersonalstammBindingSource.CurrentChanged, PersonalstammBindingSource.ListChanged
-        If TypeOf e Is System.ComponentModel.ListChangedEventArgs AndAlso CType(e, System.ComponentModel.ListChangedEventArgs).ListChangedType = System.ComponentModel.ListChangedType.ItemChanged Then Exit Sub
-        If PersonalstammBindingSource.Count = 0 Then Exit Sub
-        For Each bs As BindingSource In {LohnkontoBindingSource, FehlzeitenBindingSource, BnachweisBindingSource, LstBeschBindingSource}
-            Dim relation As String = bs.DataMember
-            bs.RaiseListChangedEvents = False
-            bs.DataMember = ""
-            bs.DataMember = relation
-            bs.RaiseListChangedEvents = True
-            bs.ResetBindings(True)
-        Next
-    End Sub
 End Class

@@ -839,23 +839,23 @@ Partial Class Form1
         '
         'LohnkontoBindingSource
         '
-        Me.LohnkontoBindingSource.DataMember = "FK_Personalstamm_Lohnkonto"
         Me.LohnkontoBindingSource.DataSource = Me.PersonalstammBindingSource
+        Me.LohnkontoBindingSource.DataMember = "FK_Personalstamm_Lohnkonto"
         '
         'FehlzeitenBindingSource
         '
-        Me.FehlzeitenBindingSource.DataMember = "FK_Personalstamm_Fehlzeiten"
         Me.FehlzeitenBindingSource.DataSource = Me.PersonalstammBindingSource
+        Me.FehlzeitenBindingSource.DataMember = "FK_Personalstamm_Fehlzeiten"
         '
         'BnachweisBindingSource
         '
-        Me.BnachweisBindingSource.DataMember = "FK_Personalstamm_Bnachweis"
         Me.BnachweisBindingSource.DataSource = Me.PersonalstammBindingSource
+        Me.BnachweisBindingSource.DataMember = "FK_Personalstamm_Bnachweis"
         '
         'LstBeschBindingSource
         '
-        Me.LstBeschBindingSource.DataMember = "FK_Personalstamm_LstBesch"
         Me.LstBeschBindingSource.DataSource = Me.PersonalstammBindingSource
+        Me.LstBeschBindingSource.DataMember = "FK_Personalstamm_LstBesch"
         '
         'MenuStrip1
         '
@@ -5623,6 +5623,7 @@ Partial Class Form1
         '
         Me.FehlzeitenDataGridView.AllowUserToAddRows = False
         Me.FehlzeitenDataGridView.DataSource = Me.FehlzeitenBindingSource
+        Me.FehlzeitenDataGridView.EnableHeadersVisualStyles = False
         Me.FehlzeitenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FehlzeitenDataGridView.Location = New System.Drawing.Point(12, 56)
         Me.FehlzeitenDataGridView.Name = "FehlzeitenDataGridView"

@@ -17,6 +17,7 @@ Friend Module Programm
         Directory.SetCurrentDirectory(ordner)
         Meldungen.Clear()
         antwortListe.Clear()
+        Antworten()
         Dim f = Global.CALRILIN.My.MyProject.Forms.Form1
         f.Show()
         Application.DoEvents()
