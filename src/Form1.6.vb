@@ -190,6 +190,9 @@ Partial Public Class Form1
                 End If
                 Zeileuebernehmen(Test1DataSet.Report, lk, ps, fs, kk)
             Next
+            ReportSVfuellen()
+            ReportLstBeschfuellen()
+            ReportDLSfuellen()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
