@@ -500,7 +500,7 @@ Partial Class Firmenstamm
         '
         Me.PauKistVVCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TableLayoutPanel1.SetColumnSpan(Me.PauKistVVCheckBox, 2)
-        Me.PauKistVVCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.FirmenstammBindingSource, "PauKistVV", True))
+        Me.PauKistVVCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.FirmenstammBindingSource, "PauKistVV", True))
         Me.PauKistVVCheckBox.ForeColor = System.Drawing.SystemColors.ControlText
         Me.PauKistVVCheckBox.Location = New System.Drawing.Point(372, 177)
         Me.PauKistVVCheckBox.Name = "PauKistVVCheckBox"

@@ -223,4 +223,11 @@ Public Class Firmenstamm
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
+
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    Private Sub FirmenstammBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FirmenstammBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FirmenstammBindingSource(e.NewIndex), DataRowView).IsNew Then
+            FirmenstammBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 End Class

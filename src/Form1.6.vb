@@ -215,4 +215,10 @@ Partial Public Class Form1
         ziel.LoadDataRow(werte, True)
     End Sub
 
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    Private Sub PersonalstammBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles PersonalstammBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(PersonalstammBindingSource(e.NewIndex), DataRowView).IsNew Then
+            PersonalstammBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 End Class

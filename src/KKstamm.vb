@@ -243,4 +243,11 @@ Public Class KKstamm
             Me.Label3.Text = ""
         End If
     End Sub
+
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    Private Sub KKstammBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles KKstammBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(KKstammBindingSource(e.NewIndex), DataRowView).IsNew Then
+            KKstammBindingSource.Position = e.NewIndex
+        End If
+    End Sub
 End Class

@@ -122,39 +122,12 @@ Public Class BerichteTests
         ds.LstBesch.Rows.Add(lst)
     End Sub
 
-    ' Jede noch leere Spalte bekommt den leeren Wert ihres Typs, wie Pflichtfelder es für die Pflichtspalten tut.
-    Private Shared Sub Leerwerte(row As DataRow)
-        Pflichtfelder(row)
-        For Each col As DataColumn In row.Table.Columns
-            If row.IsNull(col) AndAlso Not col.AutoIncrement Then
-                If col.DataType Is GetType(String) Then
-                    row(col) = ""
-                ElseIf col.DataType Is GetType(Date) Then
-                    row(col) = New Date(2000, 1, 1)
-                Else
-                    row(col) = Activator.CreateInstance(col.DataType)
-                End If
-            End If
-        Next
-    End Sub
-
     Private Shared Function Starten() As Form1
         Dim f = Programm.Starten(Datenbestand())
         Programm.Antworten()
         Application.DoEvents()
         Return f
     End Function
-
-    ' Bringt die Seite des Steuerelements nach vorn, wie ein Benutzer sie anwählt.
-    Private Shared Sub Zeigen(c As Control)
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then
-                CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            End If
-            c = c.Parent
-        End While
-        Application.DoEvents()
-    End Sub
 
     ' Wählt in der Auswahltabelle die Zeile, deren erste Zellen die Werte haben.
     Private Shared Sub Waehlen(grid As DataGridView, ParamArray werte() As String)

@@ -8,14 +8,14 @@ Public Class DatenbestandTests
         pers.Vorname = "Anna"
         pers.Nachname = "Becker"
         pers.Gehalt = 3000
-        Pflichtfelder(pers)
+        Leerwerte(pers)
         ds.Personalstamm.Rows.Add(pers)
         Dim lk = ds.Lohnkonto.NewLohnkontoRow()
         lk.PersonalstammRow = pers
         lk.Jahr = 2026
         lk.Monat = "Dezember"
         lk.Gesamtbrutto = 3000
-        Pflichtfelder(lk)
+        Leerwerte(lk)
         ds.Lohnkonto.Rows.Add(lk)
 
         Dim datei = Path.Combine(Path.GetTempPath(), "PLGe-" & Guid.NewGuid().ToString() & ".xml")

@@ -21,7 +21,7 @@ Public Class Form1EreignisseTests
             lk.Firmennummer = 1
             lk.Jahr = konto.Jahr
             lk.Monat = konto.Monat
-            Pflichtfelder(lk)
+            Leerwerte(lk)
             ds.Lohnkonto.Rows.Add(lk)
         Next
         Return ds
@@ -39,7 +39,7 @@ Public Class Form1EreignisseTests
         pers.StdlStunden = stunden
         pers.Eintritt = New Date(2020, 1, 1)
         pers.Austritt = ""
-        Pflichtfelder(pers)
+        Leerwerte(pers)
         ds.Personalstamm.Rows.Add(pers)
     End Sub
 
@@ -49,27 +49,6 @@ Public Class Form1EreignisseTests
         Application.DoEvents()
         Return f
     End Function
-
-    ' Bringt die Seite des Steuerelements nach vorn, wie ein Benutzer sie anwählt.
-    Private Shared Sub Zeigen(c As Control)
-        Dim seite = TryCast(c, TabPage)
-        If seite IsNot Nothing AndAlso TypeOf seite.Parent Is TabControl Then
-            CType(seite.Parent, TabControl).SelectedTab = seite
-        End If
-        If c.Parent IsNot Nothing Then
-            Zeigen(c.Parent)
-        End If
-        Application.DoEvents()
-    End Sub
-
-    ' Geht in das Feld, wie ein Benutzer es anklickt, und trägt den Text ein.
-    Private Shared Sub Eintragen(box As TextBox, text As String)
-        Zeigen(box)
-        box.Select()
-        Application.DoEvents()
-        box.Text = text
-        Application.DoEvents()
-    End Sub
 
     Private Shared Sub Verlassen(c As Control)
         Zeigen(c)

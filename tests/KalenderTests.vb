@@ -52,32 +52,9 @@ Public Class KalenderTests
         Return ds
     End Function
 
-    ' Jede noch leere Spalte bekommt den leeren Wert ihres Typs, wie Pflichtfelder es für die Pflichtspalten tut.
-    Private Shared Sub Leerwerte(row As DataRow)
-        Pflichtfelder(row)
-        For Each col As DataColumn In row.Table.Columns
-            If row.IsNull(col) AndAlso Not col.AutoIncrement Then
-                If col.DataType Is GetType(String) Then
-                    row(col) = ""
-                ElseIf col.DataType Is GetType(Date) Then
-                    row(col) = New Date(2000, 1, 1)
-                Else
-                    row(col) = Activator.CreateInstance(col.DataType)
-                End If
-            End If
-        Next
-    End Sub
-
     ' Zeigt die Seite des Knopfs, wie ein Benutzer sie anwählt, und klickt ihn.
     Private Shared Sub Klicken(knopf As Button)
-        Dim c As Control = knopf
-        While c IsNot Nothing
-            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then
-                CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            End If
-            c = c.Parent
-        End While
-        Application.DoEvents()
+        Zeigen(knopf)
         knopf.PerformClick()
         Application.DoEvents()
     End Sub

@@ -31,6 +31,26 @@ Friend Module Programm
         End If
     End Sub
 
+    ' Bringt die Seite des Steuerelements nach vorn, wie ein Benutzer sie anwählt.
+    Friend Sub Zeigen(c As Control)
+        While c IsNot Nothing
+            If TypeOf c Is TabPage AndAlso TypeOf c.Parent Is TabControl Then
+                CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            End If
+            c = c.Parent
+        End While
+        Application.DoEvents()
+    End Sub
+
+    ' Geht in das Feld, wie ein Benutzer es anklickt, und trägt den Text ein.
+    Friend Sub Eintragen(box As Control, text As String)
+        Zeigen(box)
+        box.Select()
+        Application.DoEvents()
+        box.Text = text
+        Application.DoEvents()
+    End Sub
+
     ' Jede folgende Meldung wird der Reihe nach mit der nächsten Antwort geschlossen, sonst mit OK.
     Friend Sub Antworten(ParamArray antworten() As DialogResult)
         For Each a In antworten

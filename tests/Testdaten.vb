@@ -1,9 +1,9 @@
-' Hilfen der Tests: Pflichtspalten ohne Vorgabewert bekommen den leeren Wert ihres Typs.
+' Hilfe der Tests: jede noch leere Spalte (außer den fortlaufenden Nummern) bekommt den leeren Wert ihres Typs.
 Friend Module Testdaten
 
-    Friend Sub Pflichtfelder(row As DataRow)
+    Friend Sub Leerwerte(row As DataRow)
         For Each col As DataColumn In row.Table.Columns
-            If Not col.AllowDBNull AndAlso Not col.AutoIncrement AndAlso row.IsNull(col) Then
+            If Not col.AutoIncrement AndAlso row.IsNull(col) Then
                 If col.DataType Is GetType(String) Then
                     row(col) = ""
                 ElseIf col.DataType Is GetType(Date) Then

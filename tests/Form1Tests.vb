@@ -1,0 +1,461 @@
+Imports System.Reflection
+
+' Das Hauptfenster durch den Start des Programms (Standardinstanz Form1 auf einer PLGe.xml, die der
+' Test schreibt): gebundene Felder, Laden, Vorschau, Echtabrechnung, Speichern und Reload, die
+' Stammdaten-Dialoge, die gesetzlichen Werte, die Berichte von Form1.5.vb, die Abfrage, Anlegen,
+' Verwerfen und Löschen von Mitarbeitern und die Plausiprüfungen von Form1.3.vb.
+<Collection("Form1")>
+Public Class Form1Tests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each dlg In Application.OpenForms.Cast(Of Form)().Where(Function(x) TypeOf x Is Firmenstamm OrElse TypeOf x Is KKstamm OrElse TypeOf x Is Dialog1).ToList()
+            dlg.Dispose()
+        Next
+        Programm.Beenden()
+    End Sub
+
+    ' Firma 1 und 2, Kassen 1 und 2; Anna (Persnr 1, Firma 1, Kasse 1) und Bernd (Persnr 2, Firma 2,
+    ' Kasse 2) mit Monatsgehalt; Lohnkonten nur, wenn mitLohnkonten (Januar und Februar 2023 für beide).
+    Private Shared Function Datenbestand(Optional mitLohnkonten As Boolean = False) As Test1DataSet
+        Dim ds As New Test1DataSet()
+        For Each firma In {New With {.Nr = 1, .Name = "Muster GmbH"}, New With {.Nr = 2, .Name = "Zweite KG"}}
+            Dim fa = ds.Firmenstamm.NewFirmenstammRow()
+            fa.Firmennummer = firma.Nr
+            fa.Firmenname = firma.Name
+            fa.Stnummer = "143/123/45678"
+            fa.Finanzamt = "München"
+            fa.FiamtNr = 9143
+            fa.KistVV = "7% Bayern"
+            fa.LstAnmeldung = "monatlich"
+            Leerwerte(fa)
+            ds.Firmenstamm.Rows.Add(fa)
+        Next
+        For Each kasse In {New With {.Nr = 1, .Name = "AOK"}, New With {.Nr = 2, .Name = "TK"}}
+            Dim kk = ds.KKstamm.NewKKstammRow()
+            kk.KKnummer = kasse.Nr
+            kk.KKname = kasse.Name
+            kk.ProzentU1 = 1.6
+            kk.ProzentU2 = 0.45
+            kk.Zusatzbeitrag = 1.6
+            Leerwerte(kk)
+            ds.KKstamm.Rows.Add(kk)
+        Next
+        Person(ds, 1, "Anna", "Becker", 3000)
+        Person(ds, 2, "Bernd", "Schulz", 2500)
+        If mitLohnkonten Then
+            For Each persnr In {1, 2}
+                For Each monat In {"Januar", "Februar"}
+                    Dim pers = ds.Personalstamm.FindByPersNummer(persnr)
+                    Dim lk = ds.Lohnkonto.NewLohnkontoRow()
+                    lk.Persnr = persnr
+                    lk.Vorname = pers.Vorname
+                    lk.Nachname = pers.Nachname
+                    lk.Firmennummer = pers.Firmennummer
+                    lk.KKnummer = pers.KKnummer
+                    lk.Jahr = 2023
+                    lk.Monat = monat
+                    lk.Gehalt = pers.Gehalt
+                    lk.Gesamtbrutto = pers.Gehalt
+                    Leerwerte(lk)
+                    ds.Lohnkonto.Rows.Add(lk)
+                Next
+            Next
+        End If
+        Return ds
+    End Function
+
+    Private Shared Sub Person(ds As Test1DataSet, persnr As Integer, vorname As String, nachname As String, gehalt As Double)
+        Dim pers = ds.Personalstamm.NewPersonalstammRow()
+        pers.PersNummer = persnr
+        pers.Vorname = vorname
+        pers.Nachname = nachname
+        pers.Firmennummer = persnr
+        pers.KKnummer = persnr
+        pers.Gehalt = gehalt
+        pers.Steuerklasse = 1
+        pers.Kinderfreibetrag = 0.5
+        pers.MFreibetrag = 100
+        pers.JFreibetrag = 1200
+        pers.Geburtsdatum = New Date(1980, 5, 5)
+        pers.Eintritt = New Date(2020, 1, 1)
+        pers.Austritt = ""
+        pers.Konfession = "--"
+        pers.KonfessionEhe = "--"
+        pers.Kirchensteuer = "8% Bayern"
+        pers.BgruppeKV = "1 Allg. Beitrag"
+        pers.BgruppeRV = "1 Voller Beitrag"
+        pers.BgruppeAV = "1 Voller Beitrag"
+        pers.BgruppePV = "1 Voller Beitrag"
+        pers.Persgruppe = "101"
+        pers.SVTage = 30
+        pers.Steuertage = 30
+        pers.Erstbezugsjahr = 2020
+        pers.Geschlecht = "weiblich"
+        pers.Staat = "000"
+        pers.Iban = "DE12500105170648489890"
+        pers.Strasse = "Hauptstraße 1"
+        pers.Ort = "München"
+        pers.UrlAnspruch = 30
+        pers.Resturlaub = 12
+        Leerwerte(pers)
+        ds.Personalstamm.Rows.Add(pers)
+    End Sub
+
+    Private Shared Function Starten(Optional mitLohnkonten As Boolean = False) As Form1
+        Programm.Antworten()
+        Dim f = Programm.Starten(Datenbestand(mitLohnkonten))
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' Verlässt das Feld zu einem Nachbarfeld derselben Gruppe.
+    Private Shared Sub Verlassen(c As Control)
+        Dim nachbar = c.Parent.Controls.OfType(Of TextBox)().First(Function(x) x IsNot c AndAlso x.Enabled AndAlso x.Visible)
+        nachbar.Select()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function Steuerelement(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True).Single()
+    End Function
+
+    Private Shared Function AktuelleZeile(f As Form1) As Test1DataSet.PersonalstammRow
+        Return CType(CType(f.PersonalstammBindingSource.Current, DataRowView).Row, Test1DataSet.PersonalstammRow)
+    End Function
+
+    ' Werte einer Spalte eines Rasters, die Spalte nach ihrem Datenfeld gesucht.
+    Private Shared Function Spaltenwerte(grid As DataGridView, feld As String) As List(Of String)
+        Dim spalte = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = feld OrElse c.Name = feld)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Convert.ToString(r.Cells(spalte.Index).Value)).ToList()
+    End Function
+
+    Private Shared Function Vorschauzeile(f As Form1, beschreibung As String) As DataGridViewRow
+        Return f.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(0).Value) = beschreibung)
+    End Function
+
+    Private Shared Function Rechnung(f As Form1) As Berechnung
+        Return CType(GetType(Form1).GetField("rechne", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Berechnung)
+    End Function
+
+    Private Shared Function Gelesen() As Test1DataSet
+        Dim ds As New Test1DataSet()
+        ds.ReadXml("PLGe.xml")
+        Return ds
+    End Function
+
+    ' Issue 4: jedes an PersonalstammBindingSource gebundene Feld zeigt den Wert der aktuellen Zeile.
+    <Fact>
+    Public Sub JedesGebundeneFeldZeigtDenWertDesAktuellenMitarbeiters()
+        Dim f = Starten()
+        Dim zeile As DataRow = AktuelleZeile(f)
+        Dim abweichungen As New List(Of String)
+        Dim anzahl = 0
+        Dim stapel As New Stack(Of Control)({f})
+        While stapel.Count > 0
+            Dim c = stapel.Pop()
+            For Each kind As Control In c.Controls
+                stapel.Push(kind)
+            Next
+            For Each b As Binding In c.DataBindings
+                If b.DataSource IsNot f.PersonalstammBindingSource Then Continue For
+                anzahl += 1
+                Dim spalte = b.BindingMemberInfo.BindingField
+                Dim wert = zeile(spalte)
+                Dim gezeigt = ComponentModel.TypeDescriptor.GetProperties(c)(b.PropertyName).GetValue(c)
+                Dim gleich As Boolean
+                Try
+                    If TypeOf wert Is Date Then
+                        gleich = CDate(gezeigt).Date = CDate(wert).Date
+                    ElseIf TypeOf wert Is Boolean Then
+                        gleich = CBool(gezeigt) = CBool(wert)
+                    ElseIf TypeOf wert Is String Then
+                        gleich = Convert.ToString(gezeigt) = CStr(wert)
+                    Else
+                        gleich = Math.Abs(CDbl(gezeigt) - CDbl(wert)) < 0.005
+                    End If
+                Catch ex As Exception
+                    gleich = False
+                End Try
+                If Not gleich Then
+                    abweichungen.Add(c.Name & "." & b.PropertyName & " = '" & Convert.ToString(gezeigt) & "', " & spalte & " = '" & Convert.ToString(wert) & "'")
+                End If
+            Next
+        End While
+        Assert.True(anzahl > 100, "nur " & anzahl & " gebundene Felder")
+        Assert.True(abweichungen.Count = 0, String.Join("; ", abweichungen))
+    End Sub
+
+    <Fact>
+    Public Sub FensterLaedtDieMitarbeiter()
+        Dim f = Starten()
+        Assert.Equal({"Becker", "Schulz"}, Spaltenwerte(f.PersonalstammDataGridView, "Nachname").OrderBy(Function(s) s).ToArray())
+        Assert.Equal("Muster GmbH", f.dic(1))
+        Assert.Equal("TK", f.dicKK(2))
+        Assert.Empty(Programm.Meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub VorschauFuelltDieAbrechnungMitLohnsteuerUndBeitraegen()
+        Dim f = Starten()
+        Assert.Equal(1, AktuelleZeile(f).PersNummer)
+        f.AbrechnungDateTimePicker.Value = New Date(2023, 3, 15)
+        Application.DoEvents()
+
+        Dim r = Rechnung(f)
+        Assert.True(r.lstlzz > 0)
+        Assert.Equal(3000.0, CDbl(Vorschauzeile(f, "Bruttolohn").Cells(2).Value))
+        Assert.Equal(-r.lstlzz, CDbl(Vorschauzeile(f, "Lohnsteuer").Cells(3).Value), 2)
+        ' 7,3 % allgemeiner Beitrag und die Hälfte des Zusatzbeitrags von 1,6 %; RV 9,3 %; AV 1,3 % (2023)
+        Assert.Equal(-243.0, CDbl(Vorschauzeile(f, "KV-AN-Anteil").Cells(2).Value), 2)
+        Assert.Equal(-279.0, CDbl(Vorschauzeile(f, "RV-AN-Anteil").Cells(2).Value), 2)
+        Assert.Equal(-39.0, CDbl(Vorschauzeile(f, "AV-AN-Anteil").Cells(2).Value), 2)
+        Assert.True(f.ButtonEchtabrechnung.Enabled)
+        Assert.Empty(Programm.Meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub EchtabrechnungLegtJeMitarbeiterDieZeilenAnUndDerMonatIstDannGesperrt()
+        Dim f = Starten()
+        f.AbrechnungDateTimePicker.Value = New Date(2023, 3, 15)
+        Application.DoEvents()
+        Zeigen(f.ButtonEchtabrechnung)
+        Programm.Antworten(DialogResult.Yes)
+        f.ButtonEchtabrechnung.PerformClick()
+        Application.DoEvents()
+
+        Assert.Single(Programm.Meldungen)
+        For Each persnr In {1, 2}
+            Dim nr = persnr
+            Dim konto = f.Test1DataSet.Lohnkonto.Where(Function(k) k.Persnr = nr).ToList()
+            Assert.Single(konto)
+            Assert.Equal(2023, konto(0).Jahr)
+            Assert.Equal("März", konto(0).Monat)
+            Assert.True(konto(0).Lohnsteuer > 0)
+            Assert.Single(f.Test1DataSet.Bnachweis.Where(Function(b) b.Persnr = nr AndAlso b.Monat = "März"))
+            Assert.Single(f.Test1DataSet.LstBesch.Where(Function(l) l.Persnr = nr AndAlso l.Jahr = 2023))
+        Next
+
+        f.AbrechnungDateTimePicker.Value = New Date(2023, 3, 20)
+        Application.DoEvents()
+        Assert.Contains("Monat bereits abgerechnet", f.Label55.Text)
+        Assert.False(f.ButtonEchtabrechnung.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SpeichernSchreibtPLGeXmlUndReloadLiestSieZurueck()
+        Dim f = Starten()
+        AktuelleZeile(f).Gehalt = 4321
+        f.Speichern()
+        Assert.Equal(4321.0, Gelesen().Personalstamm.FindByPersNummer(1).Gehalt)
+        Assert.False(f.Test1DataSet.HasChanges())
+
+        Dim ds = Gelesen()
+        ds.Personalstamm.FindByPersNummer(2).Nachname = "Neumann"
+        ds.Firmenstamm.FindByFirmennummer(2).Firmenname = "Umbenannt KG"
+        ds.WriteXml("PLGe.xml")
+        f.Reload()
+        Application.DoEvents()
+        Assert.Equal("Neumann", f.Test1DataSet.Personalstamm.FindByPersNummer(2).Nachname)
+        Assert.Equal("Umbenannt KG", f.dic(2))
+        Assert.Contains("Neumann", Spaltenwerte(f.PersonalstammDataGridView, "Nachname"))
+        Assert.Empty(Programm.Meldungen)
+    End Sub
+
+    <Fact>
+    Public Sub FirmenstammSpeichertEineNeueFirmaUndLoeschtKeineVerwendete()
+        Dim f = Starten()
+        Dim dlg As New Firmenstamm()
+        dlg.Show()
+        Application.DoEvents()
+        dlg.BindingNavigatorAddNewItem.PerformClick()
+        Application.DoEvents()
+        dlg.FirmennameTextBox.Select()
+        dlg.FirmennameTextBox.Text = "Neue Firma"
+        Verlassen(dlg.FirmennameTextBox)
+        dlg.FirmenstammBindingNavigatorSaveItem.PerformClick()
+        Application.DoEvents()
+        Dim neu = Gelesen().Firmenstamm.Single(Function(r) r.Firmenname = "Neue Firma")
+        Assert.Equal("Neue Firma", f.dic(neu.Firmennummer))
+
+        dlg.FirmenstammBindingSource.Position = dlg.FirmenstammBindingSource.Find("Firmennummer", 2)
+        Application.DoEvents()
+        dlg.BindingNavigatorDeleteItem.PerformClick()
+        Application.DoEvents()
+        Assert.Contains(Programm.Meldungen, Function(m) m.StartsWith("Firmenstamm kann nicht gelöscht werden !"))
+        dlg.Close()
+        Application.DoEvents()
+        Assert.Equal(3, Gelesen().Firmenstamm.Count)
+        Assert.Contains(CObj(neu.Firmennummer), f.FirmennummerComboBox.Items.Cast(Of Object)().ToList())
+    End Sub
+
+    <Fact>
+    Public Sub KKstammSpeichertEineNeueKasseUndLoeschtKeineVerwendete()
+        Dim f = Starten()
+        Dim dlg As New KKstamm()
+        dlg.Show()
+        Application.DoEvents()
+        dlg.BindingNavigatorAddNewItem.PerformClick()
+        Application.DoEvents()
+        dlg.KKnameTextBox.Select()
+        dlg.KKnameTextBox.Text = "Neue Kasse"
+        Verlassen(dlg.KKnameTextBox)
+        dlg.KKstammBindingNavigatorSaveItem.PerformClick()
+        Application.DoEvents()
+        Dim neu = Gelesen().KKstamm.Single(Function(r) r.KKname = "Neue Kasse")
+        Assert.Equal("Neue Kasse", f.dicKK(neu.KKnummer))
+
+        dlg.KKstammBindingSource.Position = dlg.KKstammBindingSource.Find("KKnummer", 2)
+        Application.DoEvents()
+        dlg.BindingNavigatorDeleteItem.PerformClick()
+        Application.DoEvents()
+        Assert.Contains(Programm.Meldungen, Function(m) m.StartsWith("Krankenkassenstamm kann nicht gelöscht werden !"))
+        dlg.Close()
+        Application.DoEvents()
+        Assert.Equal(3, Gelesen().KKstamm.Count)
+        Assert.Contains(CObj(neu.KKnummer), f.KKnummerComboBox.Items.Cast(Of Object)().ToList())
+    End Sub
+
+    <Fact>
+    Public Sub GesetzlicheWerteZeigenDieWerteEinesJahres()
+        Starten()
+        Dim dlg As New Dialog1()
+        dlg.Show()
+        Application.DoEvents()
+        dlg.ComboBox1.SelectedItem = "2023"
+        Application.DoEvents()
+        Dim kv = dlg.DataGridView1.Rows(0)
+        Assert.Equal("Krankenversicherung", kv.Cells(0).Value)
+        Assert.Equal(59850.0, CDbl(kv.Cells(1).Value))
+        Assert.Equal(4987.5, CDbl(kv.Cells(2).Value))
+        Dim av = dlg.DataGridView2.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Arbeitslosenversicherung")
+        Assert.Equal(2.6, CDbl(av.Cells(1).Value), 3)
+        Assert.Equal(1.3, CDbl(av.Cells(2).Value), 3)
+        dlg.Close()
+    End Sub
+
+    ' Gewählt ist Anna (Persnr 1), Februar 2023; je Mitarbeiter und Monat gibt es ein Lohnkonto.
+    <Theory>
+    <InlineData("Button7", "1", "", 2)>
+    <InlineData("Button8", "", "Februar", 2)>
+    <InlineData("Button9", "1", "", 2)>
+    <InlineData("Button10", "1", "", 2)>
+    <InlineData("Button11", "1", "Februar", 1)>
+    <InlineData("Button12", "", "Februar", 2)>
+    <InlineData("Button13", "", "Februar", 2)>
+    Public Sub BerichtZeigtNurDenGewaehltenMitarbeiterOderMonat(knopf As String, persnr As String, monat As String, anzahl As Integer)
+        Dim f = Starten(mitLohnkonten:=True)
+        Zeigen(f.ReportDataGridView)
+        Dim zeile = f.ReportDataGridView.Rows.Cast(Of DataGridViewRow)().First(
+            Function(r) CStr(r.Cells(0).Value) = "1" AndAlso CStr(r.Cells(3).Value) = "2023" AndAlso CStr(r.Cells(4).Value) = "Februar")
+        f.ReportDataGridView.CurrentCell = zeile.Cells(0)
+        Application.DoEvents()
+        Dim b = CType(Steuerelement(f, knopf), Button)
+        Zeigen(b)
+        b.PerformClick()
+        Application.DoEvents()
+
+        Assert.Empty(Programm.Meldungen)
+        Dim zeilen = f.ReportViewer1.ShownRows.Rows.Cast(Of DataRow)().ToList()
+        Assert.Equal(anzahl, zeilen.Count)
+        Assert.All(zeilen, Sub(r) Assert.Equal("2023", Convert.ToString(r("Jahr"))))
+        If persnr <> "" Then Assert.All(zeilen, Sub(r) Assert.Equal(persnr, Convert.ToString(r("Persnr"))))
+        If monat <> "" Then Assert.All(zeilen, Sub(r) Assert.Equal(monat, Convert.ToString(r("Monat"))))
+    End Sub
+
+    <Fact>
+    Public Sub AbfrageFiltertDieZeilenUndWeistEinenFalschenAusdruckAb()
+        Dim f = Starten(mitLohnkonten:=True)
+        Zeigen(f.DataGridView1)
+        Assert.Equal(4, Spaltenwerte(f.DataGridView1, "Persnr").Count)
+        f.Spalte1ComboBox.SelectedItem = "Persnr"
+        f.Operator1ComboBox.SelectedItem = "="
+        f.Wert1TextBox.Text = "2"
+        f.Logisch1ComboBox.SelectedIndex = 0
+        f.Button5.PerformClick()
+        Application.DoEvents()
+        Assert.Equal({"2", "2"}, Spaltenwerte(f.DataGridView1, "Persnr").ToArray())
+        Assert.Empty(Programm.Meldungen)
+
+        f.Wert1TextBox.Text = ""
+        f.Button5.PerformClick()
+        Application.DoEvents()
+        Assert.Single(Programm.Meldungen)
+        Assert.Equal({"2", "2"}, Spaltenwerte(f.DataGridView1, "Persnr").ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub MitarbeiterAnlegenVerwerfenUndLoeschen()
+        Dim f = Starten()
+        Zeigen(f.VornameTextBox)
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(3, f.PersonalstammBindingSource.Count)
+        Assert.True(CType(f.PersonalstammBindingSource.Current, DataRowView).IsNew)
+        Eintragen(f.VornameTextBox, "Clara")
+        Eintragen(f.NachnameTextBox, "Neu")
+        Verlassen(f.NachnameTextBox)
+        f.Speichern()
+        Dim clara = Gelesen().Personalstamm.Single(Function(p) p.Vorname = "Clara")
+        Assert.Equal(1, clara.Steuerklasse)
+        Assert.Equal("DE", clara.Iban)
+        Assert.Equal(30, clara.SVTage)
+
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Application.DoEvents()
+        Eintragen(f.VornameTextBox, "Dora")
+        Eintragen(f.NachnameTextBox, "Weg")
+        Verlassen(f.NachnameTextBox)
+        Programm.Antworten(DialogResult.Yes)
+        f.PersonalstammBindingNavigatorCancelItem.PerformClick()
+        Application.DoEvents()
+        Assert.Single(Programm.Meldungen)
+        Assert.Equal(3, f.Test1DataSet.Personalstamm.Count)
+        Assert.DoesNotContain(f.Test1DataSet.Personalstamm, Function(p) p.Vorname = "Dora")
+
+        f.PersonalstammBindingSource.Position = f.PersonalstammBindingSource.Find("Vorname", "Clara")
+        Programm.Antworten(DialogResult.No)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(3, f.PersonalstammBindingSource.Count)
+        Programm.Antworten(DialogResult.Yes)
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Application.DoEvents()
+        Assert.Equal(3, Programm.Meldungen.Count)
+        Assert.Equal(2, f.PersonalstammBindingSource.Count)
+        Assert.DoesNotContain(f.PersonalstammBindingSource.Cast(Of DataRowView), Function(p) p("Vorname").ToString = "Clara")
+    End Sub
+
+    ' Je Regelgruppe von Form1.3.vb eine falsche Eingabe: Beträge, Freibeträge, Steuer-ID.
+    <Theory>
+    <InlineData("GehaltTextBox", "Gehalt", "-5", "Bitte nur positive Werte eingeben !")>
+    <InlineData("JFreibetragTextBox", "JFreibetrag", "-100", "Die Freibeträge müssen beide positiv oder negativ sein !")>
+    <InlineData("SteuerIDTextBox", "SteuerID", "abc", "Bitte nur nummerische Werte eingeben !")>
+    Public Sub PlausipruefungWeistFalscheEingabeAb(feld As String, spalte As String, eingabe As String, meldung As String)
+        Dim f = Starten()
+        Dim box = CType(Steuerelement(f, feld), TextBox)
+        Eintragen(box, eingabe)
+        Verlassen(box)
+        Assert.Equal({meldung}, Programm.Meldungen.ToArray())
+        Assert.Equal("0", box.Text)
+        Assert.NotEqual(eingabe, Convert.ToString(AktuelleZeile(f)(spalte)))
+    End Sub
+
+    <Fact>
+    Public Sub GeringverdienerOhneGleitzoneWirdAbgewiesen()
+        Dim f = Starten()
+        Zeigen(f.GeringCheckBox)
+        f.GleitzoneCheckBox.Select()
+        f.GleitzoneCheckBox.Checked = True
+        Application.DoEvents()
+        f.GeringCheckBox.Select()
+        Application.DoEvents()
+        f.GeringCheckBox.Checked = True
+        f.GleitzoneCheckBox.Select()
+        Application.DoEvents()
+        Assert.Contains("Keine Gleitzone oder Minijob bei Geringverdienern", Programm.Meldungen)
+        Assert.True(f.GeringCheckBox.Checked)
+        Assert.False(f.GleitzoneCheckBox.Checked)
+    End Sub
+
+End Class
