@@ -224,10 +224,8 @@ Public Class Firmenstamm
         Me.Close()
     End Sub
 
-    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor (Form1.Neuenzeigen)
     Private Sub FirmenstammBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles FirmenstammBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FirmenstammBindingSource(e.NewIndex), DataRowView).IsNew Then
-            FirmenstammBindingSource.Position = e.NewIndex
-        End If
+        Form1.Neuenzeigen(FirmenstammBindingSource, e)
     End Sub
 End Class

@@ -1045,21 +1045,6 @@ Partial Public Class Form1
                         End If
                     Next
                 Next
-                ' Sorting before grouping puts the newest year first, because each group appears
-                ' in the order its first row is met. Inside a year, months appear in the order
-                ' their rows were added.
-                Dim JahrgruppierungRows = From row In Test1DataSet.Lohnkonto Order By row.Jahr Descending
-                                          Group By Jahr = row.Jahr
-                                          Into ToList()
-                Dim MonatJahrgruppierungRows = From row In Test1DataSet.Lohnkonto Order By row.Jahr Descending
-                                               Group By row.Jahr, row.Monat
-                                               Into ToList()
-                Dim DLSgruppierungRows = From row In Test1DataSet.Lohnkonto Order By row.Jahr Descending
-                                         Group By row.Persnr, row.Vorname, row.Nachname, row.Jahr, row.Monat
-                                         Into ToList()
-                JahrDataGridView.DataSource = JahrgruppierungRows.ToList
-                DLSDataGridView.DataSource = JahrgruppierungRows.ToList
-                MonatJahrDataGridView.DataSource = MonatJahrgruppierungRows.ToList
                 Ansichtenaktualisieren()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)

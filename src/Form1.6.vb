@@ -164,6 +164,9 @@ Partial Public Class Form1
     'Abgeleitete Ansichten: Jahre, Monate, Abrechnungen und die Tabelle Report für Berichte und Abfrage
     Private Sub Ansichtenaktualisieren()
         Try
+            ' Sorting before grouping puts the newest year first, because each group appears
+            ' in the order its first row is met. Inside a year, months appear in the order
+            ' their rows were added.
             Dim JahrgruppierungRows = From row In Test1DataSet.Lohnkonto Order By row.Jahr Descending
                                       Group By Jahr = row.Jahr
                                       Into ToList()
@@ -215,10 +218,15 @@ Partial Public Class Form1
         ziel.LoadDataRow(werte, True)
     End Sub
 
-    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor
     Private Sub PersonalstammBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles PersonalstammBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(PersonalstammBindingSource(e.NewIndex), DataRowView).IsNew Then
-            PersonalstammBindingSource.Position = e.NewIndex
+        Neuenzeigen(PersonalstammBindingSource, e)
+    End Sub
+
+    'Mono rückt nach AddNew anders als .NET nicht auf die neue Zeile vor; auch für Firmenstamm und KKstamm
+    Friend Shared Sub Neuenzeigen(bs As BindingSource, e As System.ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then
+            bs.Position = e.NewIndex
         End If
     End Sub
 End Class

@@ -206,7 +206,6 @@ Partial Class Form1
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
-        Me.PersonalstammBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.PersonalstammBindingNavigatorCancelItem = New System.Windows.Forms.ToolStripButton()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -968,7 +967,7 @@ Partial Class Form1
         Me.PersonalstammBindingNavigator.BindingSource = Me.PersonalstammBindingSource
         Me.PersonalstammBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.PersonalstammBindingNavigator.DeleteItem = Nothing
-        Me.PersonalstammBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.PersonalstammBindingNavigatorSaveItem, Me.PersonalstammBindingNavigatorCancelItem})
+        Me.PersonalstammBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.PersonalstammBindingNavigatorCancelItem})
         Me.PersonalstammBindingNavigator.Location = New System.Drawing.Point(0, 24)
         Me.PersonalstammBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.PersonalstammBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -1062,13 +1061,6 @@ Partial Class Form1
         Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
         Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(71, 22)
         Me.BindingNavigatorDeleteItem.Text = "Löschen"
-        '
-        'PersonalstammBindingNavigatorSaveItem
-        '
-        Me.PersonalstammBindingNavigatorSaveItem.Image = CType(resources.GetObject("PersonalstammBindingNavigatorSaveItem.Image"), System.Drawing.Image)
-        Me.PersonalstammBindingNavigatorSaveItem.Name = "PersonalstammBindingNavigatorSaveItem"
-        Me.PersonalstammBindingNavigatorSaveItem.Size = New System.Drawing.Size(78, 22)
-        Me.PersonalstammBindingNavigatorSaveItem.Text = "Speichern"
         '
         'PersonalstammBindingNavigatorCancelItem
         '

@@ -244,10 +244,8 @@ Public Class KKstamm
         End If
     End Sub
 
-    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor, was Mono anders als .NET nicht selbst tut
+    'Neuer Datensatz (AddNew): die Position rückt auf ihn vor (Form1.Neuenzeigen)
     Private Sub KKstammBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles KKstammBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(KKstammBindingSource(e.NewIndex), DataRowView).IsNew Then
-            KKstammBindingSource.Position = e.NewIndex
-        End If
+        Form1.Neuenzeigen(KKstammBindingSource, e)
     End Sub
 End Class
