@@ -458,4 +458,109 @@ Public Class Form1Tests
         Assert.False(f.GleitzoneCheckBox.Checked)
     End Sub
 
+    ' Setzt Werte des gewählten Mitarbeiters und zeigt sie in den gebundenen Feldern.
+    Private Shared Sub Stammdaten(f As Form1, aendern As Action(Of Test1DataSet.PersonalstammRow))
+        aendern(AktuelleZeile(f))
+        f.PersonalstammBindingSource.ResetCurrentItem()
+        Application.DoEvents()
+    End Sub
+
+    ' Wählt einen Eintrag, wie ein Benutzer es tut, und verlässt das Feld.
+    Private Shared Sub Auswaehlen(box As ComboBox, index As Integer)
+        Zeigen(box)
+        box.Select()
+        Application.DoEvents()
+        box.SelectedIndex = index
+        Application.DoEvents()
+        Verlassen(box)
+    End Sub
+
+    ' Ruft die Prüfung direkt auf: unter Mono setzt die Bindung e.Cancel beim Verlassen zurück.
+    Private Shared Function Abgewiesen(f As Form1, feld As String) As Boolean
+        Dim e As New ComponentModel.CancelEventArgs()
+        GetType(Form1).GetMethod(feld & "_Validating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Steuerelement(f, feld), e})
+        Application.DoEvents()
+        Return e.Cancel
+    End Function
+
+    ' Faktor und Steuerklasse: jede Regel setzt das Feld zurück, das nicht zur Steuerklasse passt.
+    <Theory>
+    <InlineData(4, 0.9, 0.5, 0, "SteuerklasseComboBox", "1", "Faktor nur bei Steuerklasse 4 zulässig !", "FaktorTextBox")>
+    <InlineData(1, 0, 0.5, 0, "SteuerklasseComboBox", "5", "Kein Kinderfreibetrag bei Steuerklasse 5", "KinderfreibetragComboBox")>
+    <InlineData(1, 0, 0, -100, "SteuerklasseComboBox", "6", "Kein Hinzurechnungsbetrag bei Steuerklasse 6 !", "MFreibetragTextBox")>
+    <InlineData(4, 0, 0, 0, "FaktorTextBox", "abc", "Bitte nur nummerische Werte eingeben !", "FaktorTextBox")>
+    <InlineData(4, 0, 0, 0, "FaktorTextBox", "1,5", "Eingaben nur von 0,001 bis 0,999 erlaubt !", "FaktorTextBox")>
+    <InlineData(4, 0, 0, 100, "FaktorTextBox", "0,9", "Kein Freibetrag bei Faktorverfahren !", "MFreibetragTextBox")>
+    Public Sub FaktorUndSteuerklasseWerdenAbgeglichen(steuerklasse As Integer, faktor As Double, kinder As Double, freibetrag As Double,
+                                                      feld As String, eingabe As String, meldung As String, zurueckgesetzt As String)
+        Dim f = Starten()
+        Stammdaten(f, Sub(p)
+                          p.Steuerklasse = steuerklasse
+                          p.Faktor = faktor
+                          p.Kinderfreibetrag = kinder
+                          p.MFreibetrag = freibetrag
+                          p.JFreibetrag = 12 * freibetrag
+                      End Sub)
+        If feld = "SteuerklasseComboBox" Then
+            Auswaehlen(f.SteuerklasseComboBox, CInt(eingabe))
+        Else
+            Dim box = CType(Steuerelement(f, feld), TextBox)
+            Eintragen(box, eingabe)
+            Verlassen(box)
+        End If
+        Assert.Equal({meldung}, Programm.Meldungen.ToArray())
+        Assert.Equal("0", Steuerelement(f, zurueckgesetzt).Text)
+    End Sub
+
+    ' Beitragsgruppen: Minijob, Gleitzone und Regelaltersgrenze (Form1.nyearsrente) lassen nur
+    ' bestimmte Gruppen zu; eine falsche wird ersetzt und abgewiesen.
+    <Theory>
+    <InlineData("BgruppeKVComboBox", "BgruppeKV", 1, True, False, 1980, "Minijob in der KV: " & vbCrLf & "Beitragsgruppe 1 Allg. Beitrag ist ungültig.", 3)>
+    <InlineData("BgruppeKVComboBox", "BgruppeKV", 3, False, True, 1980, "Gleitzone in der KV: " & vbCrLf & "Beitragsgruppe 6 nur für Übergangsgregelung Gleitzone 2012", 1)>
+    <InlineData("BgruppeKVComboBox", "BgruppeKV", 3, False, False, 1980, "Kein Minijob in der KV: " & vbCrLf & "Beitragsgruppe 6 Pausch.Beitrag ist ungültig.", 1)>
+    <InlineData("BgruppeRVComboBox", "BgruppeRV", 3, False, False, 1980, "Kein Minijob in der RV: " & vbCrLf & "Beitragsgruppe 5 Pausch.Beitrag ist ungültig.", 1)>
+    <InlineData("BgruppePVComboBox", "BgruppePV", 1, True, False, 1980, "Minijob in der PV: " & vbCrLf & "Beitragsgruppe 1 Voller Beitrag ist ungültig.", 0)>
+    <InlineData("BgruppeAVComboBox", "BgruppeAV", 1, True, False, 1980, "Minijob in der AV: " & vbCrLf & "Beitragsgruppe 1 Voller Beitrag ist ungültig.", 0)>
+    <InlineData("BgruppeAVComboBox", "BgruppeAV", 1, False, False, 1950, "Regelaltersgrenze erreicht, nur halber Beitragssatz in der AV" & vbCrLf & " (Vom 01.01.17 - 31.12.21 kein Beitrag zur AV)", 2)>
+    <InlineData("BgruppeAVComboBox", "BgruppeAV", 2, False, False, 1980, "Regelaltersgrenze noch nicht erreicht, kein halber Beitragssatz in der AV", 1)>
+    Public Sub FalscheBeitragsgruppeWirdErsetzt(feld As String, spalte As String, index As Integer, minijob As Boolean, gleitzone As Boolean,
+                                                geburtsjahr As Integer, meldung As String, ersetzt As Integer)
+        Dim f = Starten()
+        Stammdaten(f, Sub(p)
+                          p.Minijob = minijob
+                          p.Gleitzone = gleitzone
+                      End Sub)
+        f.GeburtsdatumDateTimePicker.Value = New Date(geburtsjahr, 5, 5)
+        f.Altersermittlung()
+        Dim box = CType(Steuerelement(f, feld), ComboBox)
+        Auswaehlen(box, index)
+        Assert.Equal({meldung}, Programm.Meldungen.ToArray())
+        Assert.Equal(ersetzt, box.SelectedIndex)
+        Assert.Equal(box.Items(ersetzt), AktuelleZeile(f)(spalte))
+        box.SelectedIndex = index
+        Assert.True(Abgewiesen(f, feld))
+        Assert.Equal(ersetzt, box.SelectedIndex)
+    End Sub
+
+    ' Personengruppe 109 gilt genau bei Minijob oder Gleitzone-Besitzstand.
+    <Theory>
+    <InlineData(0, True, False, "Bei Minijob ist nur Personengruppe 109 zulässig", 8)>
+    <InlineData(0, False, True, "Bei Minijob ist nur Personengruppe 109 zulässig", 8)>
+    <InlineData(8, False, False, "Kein Minijob, Personengruppe 109 ist ungültig", 0)>
+    Public Sub PersonengruppePasstZumMinijob(index As Integer, minijob As Boolean, besitzstand As Boolean, meldung As String, ersetzt As Integer)
+        Dim f = Starten()
+        Stammdaten(f, Sub(p)
+                          p.Minijob = minijob
+                          p.Gleitzone = besitzstand
+                          p.GleitzoneBesitz = besitzstand
+                      End Sub)
+        Auswaehlen(f.PersgruppeComboBox, index)
+        Assert.Equal({meldung}, Programm.Meldungen.ToArray())
+        Assert.Equal(ersetzt, f.PersgruppeComboBox.SelectedIndex)
+        Assert.Equal(f.PersgruppeComboBox.Items(ersetzt), AktuelleZeile(f).Persgruppe)
+        f.PersgruppeComboBox.SelectedIndex = index
+        Assert.True(Abgewiesen(f, "PersgruppeComboBox"))
+        Assert.Equal(ersetzt, f.PersgruppeComboBox.SelectedIndex)
+    End Sub
+
 End Class
