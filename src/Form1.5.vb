@@ -96,8 +96,8 @@ Partial Public Class Form1
         LohnkontoDataGridView.Columns("Solizuschlag").Visible = True
         LohnkontoDataGridView.Columns("PausteuerAN").Visible = True
         LohnkontoDataGridView.Columns("KVANant").Visible = True
-        LohnkontoDataGridView.Columns("RVANAnt").Visible = True
-        LohnkontoDataGridView.Columns("AVANAnt").Visible = True
+        LohnkontoDataGridView.Columns("RVANant").Visible = True
+        LohnkontoDataGridView.Columns("AVANant").Visible = True
         LohnkontoDataGridView.Columns("PVANant").Visible = True
         LohnkontoDataGridView.Columns("Netto").Visible = True
         LohnkontoDataGridView.Columns("VWLAN").Visible = True
@@ -119,10 +119,10 @@ Partial Public Class Form1
         LohnkontoDataGridView.Columns("KirchensteuerLfd").Visible = True
         LohnkontoDataGridView.Columns("SolizuschlagLfd").Visible = True
         LohnkontoDataGridView.Columns("PausteuerANLfd").Visible = True
-        LohnkontoDataGridView.Columns("KVANAntLfd").Visible = True
-        LohnkontoDataGridView.Columns("RVANAntLfd").Visible = True
-        LohnkontoDataGridView.Columns("AVANAntLfd").Visible = True
-        LohnkontoDataGridView.Columns("PVANantLfd").Visible = True
+        LohnkontoDataGridView.Columns("KVANantlfd").Visible = True
+        LohnkontoDataGridView.Columns("RVANantlfd").Visible = True
+        LohnkontoDataGridView.Columns("AVANantlfd").Visible = True
+        LohnkontoDataGridView.Columns("PVANantlfd").Visible = True
         LohnkontoDataGridView.Columns("NettolohnLfd").Visible = True
         LohnkontoDataGridView.Columns("VWLAN").Visible = True
         LohnkontoDataGridView.Columns("FrwKV").Visible = True
@@ -166,10 +166,10 @@ Partial Public Class Form1
         LohnkontoDataGridView.Columns("SolizuschlagEin").Visible = True
         LohnkontoDataGridView.Columns("SolizuschlagMehr").Visible = True
         LohnkontoDataGridView.Columns("PausteuerANEin").Visible = True
-        LohnkontoDataGridView.Columns("KVANAntEin").Visible = True
-        LohnkontoDataGridView.Columns("RVANAntEin").Visible = True
-        LohnkontoDataGridView.Columns("AVANAntEin").Visible = True
-        LohnkontoDataGridView.Columns("PVANantEin").Visible = True
+        LohnkontoDataGridView.Columns("KVANantein").Visible = True
+        LohnkontoDataGridView.Columns("RVANantein").Visible = True
+        LohnkontoDataGridView.Columns("AVANantein").Visible = True
+        LohnkontoDataGridView.Columns("PVANantein").Visible = True
         LohnkontoDataGridView.Columns("AuszahlungEin").Visible = True
 
     End Sub
@@ -287,6 +287,8 @@ Partial Public Class Form1
 
     Private Sub GesetzlicheWerteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GesetzlicheWerteToolStripMenuItem.Click
         Dialog1.ShowDialog()
+        ' Jedes Öffnen beginnt wie das erste: ohne gewähltes Jahr und mit leeren Rastern.
+        Dialog1.Dispose()
     End Sub
 
     Private Sub InhaltToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InhaltToolStripMenuItem.Click

@@ -9041,6 +9041,10 @@ Partial Public Class Test1DataSet
             Me.columnKKnummer.AutoIncrementSeed = 1
             Me.columnKKnummer.AllowDBNull = false
             Me.columnKKnummer.Unique = true
+            Me.columnBetriebsnummer.DefaultValue = CType(0,Long)
+            Me.columnProzentU1.DefaultValue = CType(0,Double)
+            Me.columnProzentU2.DefaultValue = CType(0,Double)
+            Me.columnZusatzbeitrag.DefaultValue = CType(0,Double)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -10627,6 +10631,14 @@ Partial Public Class Test1DataSet
         
         Private columnMonat As Global.System.Data.DataColumn
         
+        Private columnBBGOst As Global.System.Data.DataColumn
+        
+        Private columnKVallg As Global.System.Data.DataColumn
+        
+        Private columnKVerm As Global.System.Data.DataColumn
+        
+        Private columnKVpausch As Global.System.Data.DataColumn
+        
         Private columnRVvoll As Global.System.Data.DataColumn
         
         Private columnRVhalb As Global.System.Data.DataColumn
@@ -10769,6 +10781,38 @@ Partial Public Class Test1DataSet
         Public ReadOnly Property MonatColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnMonat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property BBGOstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBBGOst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KVallgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKVallg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KVermColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKVerm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property KVpauschColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKVpausch
             End Get
         End Property
         
@@ -11089,9 +11133,9 @@ Partial Public Class Test1DataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddReportSVRow(ByVal Persnr As Integer, ByVal Firmennummer As Integer, ByVal KKnummer As Integer, ByVal Jahr As Integer, ByVal Monat As String, ByVal RVvoll As Double, ByVal RVhalb As Double, ByVal RVpausch As Double, ByVal AVvoll As Double, ByVal AVhalb As Double, ByVal PVvoll As Double, ByVal PVhalb As Double, ByVal KVfreiw As Double, ByVal PVfreiw As Double, ByVal Insolvenz As Double, ByVal UmlageU1 As Double, ByVal UmlageU2 As Double, ByVal Pausteuer As Double, ByVal KKname As String, ByVal Firmenname As String, ByVal Strasse As String, ByVal Ort As String, ByVal Plz As String, ByVal Zusatz As String, ByVal Expr1 As String, ByVal Expr2 As String, ByVal Expr3 As String, ByVal Steuernummer As Long, ByVal Betriebsnummer As Long, ByVal Lohnsteuer As Double, ByVal Solizuschlag As Double, ByVal KiStRK As Double, ByVal KiStEV As Double, ByVal KVZusatz As Double, ByVal KVfreiwZusatz As Double, ByVal PauschaleLst As Double, ByVal PauschaleKiStVV As Double, ByVal AKSaarBeitrag As Double, ByVal AKBremenBeitrag As Double, ByVal LstAnmeldung As Integer) As ReportSVRow
+        Public Overloads Function AddReportSVRow(ByVal Persnr As Integer, ByVal Firmennummer As Integer, ByVal KKnummer As Integer, ByVal Jahr As Integer, ByVal Monat As String, ByVal BBGOst As Boolean, ByVal KVallg As Double, ByVal KVerm As Double, ByVal KVpausch As Double, ByVal RVvoll As Double, ByVal RVhalb As Double, ByVal RVpausch As Double, ByVal AVvoll As Double, ByVal AVhalb As Double, ByVal PVvoll As Double, ByVal PVhalb As Double, ByVal KVfreiw As Double, ByVal PVfreiw As Double, ByVal Insolvenz As Double, ByVal UmlageU1 As Double, ByVal UmlageU2 As Double, ByVal Pausteuer As Double, ByVal KKname As String, ByVal Firmenname As String, ByVal Strasse As String, ByVal Ort As String, ByVal Plz As String, ByVal Zusatz As String, ByVal Expr1 As String, ByVal Expr2 As String, ByVal Expr3 As String, ByVal Steuernummer As Long, ByVal Betriebsnummer As Long, ByVal Lohnsteuer As Double, ByVal Solizuschlag As Double, ByVal KiStRK As Double, ByVal KiStEV As Double, ByVal KVZusatz As Double, ByVal KVfreiwZusatz As Double, ByVal PauschaleLst As Double, ByVal PauschaleKiStVV As Double, ByVal AKSaarBeitrag As Double, ByVal AKBremenBeitrag As Double, ByVal LstAnmeldung As Integer) As ReportSVRow
             Dim rowReportSVRow As ReportSVRow = CType(Me.NewRow,ReportSVRow)
-            Dim columnValuesArray() As Object = New Object() {Persnr, Firmennummer, KKnummer, Jahr, Monat, RVvoll, RVhalb, RVpausch, AVvoll, AVhalb, PVvoll, PVhalb, KVfreiw, PVfreiw, Insolvenz, UmlageU1, UmlageU2, Pausteuer, KKname, Firmenname, Strasse, Ort, Plz, Zusatz, Expr1, Expr2, Expr3, Steuernummer, Betriebsnummer, Lohnsteuer, Solizuschlag, KiStRK, KiStEV, KVZusatz, KVfreiwZusatz, PauschaleLst, PauschaleKiStVV, AKSaarBeitrag, AKBremenBeitrag, LstAnmeldung}
+            Dim columnValuesArray() As Object = New Object() {Persnr, Firmennummer, KKnummer, Jahr, Monat, BBGOst, KVallg, KVerm, KVpausch, RVvoll, RVhalb, RVpausch, AVvoll, AVhalb, PVvoll, PVhalb, KVfreiw, PVfreiw, Insolvenz, UmlageU1, UmlageU2, Pausteuer, KKname, Firmenname, Strasse, Ort, Plz, Zusatz, Expr1, Expr2, Expr3, Steuernummer, Betriebsnummer, Lohnsteuer, Solizuschlag, KiStRK, KiStEV, KVZusatz, KVfreiwZusatz, PauschaleLst, PauschaleKiStVV, AKSaarBeitrag, AKBremenBeitrag, LstAnmeldung}
             rowReportSVRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowReportSVRow)
             Return rowReportSVRow
@@ -11119,6 +11163,10 @@ Partial Public Class Test1DataSet
             Me.columnKKnummer = MyBase.Columns("KKnummer")
             Me.columnJahr = MyBase.Columns("Jahr")
             Me.columnMonat = MyBase.Columns("Monat")
+            Me.columnBBGOst = MyBase.Columns("BBGOst")
+            Me.columnKVallg = MyBase.Columns("KVallg")
+            Me.columnKVerm = MyBase.Columns("KVerm")
+            Me.columnKVpausch = MyBase.Columns("KVpausch")
             Me.columnRVvoll = MyBase.Columns("RVvoll")
             Me.columnRVhalb = MyBase.Columns("RVhalb")
             Me.columnRVpausch = MyBase.Columns("RVpausch")
@@ -11169,6 +11217,14 @@ Partial Public Class Test1DataSet
             MyBase.Columns.Add(Me.columnJahr)
             Me.columnMonat = New Global.System.Data.DataColumn("Monat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMonat)
+            Me.columnBBGOst = New Global.System.Data.DataColumn("BBGOst", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBBGOst)
+            Me.columnKVallg = New Global.System.Data.DataColumn("KVallg", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKVallg)
+            Me.columnKVerm = New Global.System.Data.DataColumn("KVerm", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKVerm)
+            Me.columnKVpausch = New Global.System.Data.DataColumn("KVpausch", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKVpausch)
             Me.columnRVvoll = New Global.System.Data.DataColumn("RVvoll", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRVvoll)
             Me.columnRVhalb = New Global.System.Data.DataColumn("RVhalb", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
@@ -11449,6 +11505,66 @@ Partial Public Class Test1DataSet
             End Get
             Set
                 Me(Me.tableReportSV.MonatColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BBGOst() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableReportSV.BBGOstColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte BBGOst in Tabelle ReportSV ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReportSV.BBGOstColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property KVallg() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableReportSV.KVallgColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte KVallg in Tabelle ReportSV ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReportSV.KVallgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property KVerm() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableReportSV.KVermColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte KVerm in Tabelle ReportSV ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReportSV.KVermColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property KVpausch() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableReportSV.KVpauschColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte KVpausch in Tabelle ReportSV ist DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReportSV.KVpauschColumn) = value
             End Set
         End Property
         

@@ -38,9 +38,9 @@ Public Class BerichteTests
         Lohnkonto(ds, 1, 2026, "Dezember", 1, 4000, 520)
         Lohnkonto(ds, 2, 2026, "Dezember", 2, 2500, 240)
 
-        Beitragsnachweis(ds, 1, 1, 2026, "Dezember", 372, 49.5)
-        Beitragsnachweis(ds, 2, 2, 2026, "Dezember", 232.5, 31.25)
-        Beitragsnachweis(ds, 1, 1, 2026, "November", 999, 99)
+        Beitragsnachweis(ds, 1, 1, 2026, "Dezember", 372, 49.5, 438)
+        Beitragsnachweis(ds, 2, 2, 2026, "Dezember", 232.5, 31.25, 365)
+        Beitragsnachweis(ds, 1, 1, 2026, "November", 999, 99, 999)
 
         Lohnsteuerbescheinigung(ds, 1, 2025, 3)
         Lohnsteuerbescheinigung(ds, 1, 2026, 1)
@@ -96,7 +96,7 @@ Public Class BerichteTests
         ds.Lohnkonto.Rows.Add(lk)
     End Sub
 
-    Private Shared Sub Beitragsnachweis(ds As Test1DataSet, persnr As Integer, kasse As Integer, jahr As Integer, monat As String, rvvoll As Double, kvzusatz As Double)
+    Private Shared Sub Beitragsnachweis(ds As Test1DataSet, persnr As Integer, kasse As Integer, jahr As Integer, monat As String, rvvoll As Double, kvzusatz As Double, kvallg As Double)
         Dim bn = ds.Bnachweis.NewBnachweisRow()
         bn.Persnr = persnr
         bn.Firmennummer = 1
@@ -105,6 +105,7 @@ Public Class BerichteTests
         bn.Monat = monat
         bn.RVvoll = rvvoll
         bn.KVZusatz = kvzusatz
+        bn.KVallg = kvallg
         bn.Firmenname = "Muster GmbH"
         bn.KKName = ds.KKstamm.FindByKKnummer(kasse).KKname
         Leerwerte(bn)
@@ -160,8 +161,10 @@ Public Class BerichteTests
         Assert.All(zeilen, Sub(r) Assert.Equal("Dezember", r("Monat").ToString))
         Assert.Equal(372.0, CDbl(zeilen(0)("RVvoll")))
         Assert.Equal(49.5, CDbl(zeilen(0)("KVZusatz")))
+        Assert.Equal(438.0, CDbl(zeilen(0)("KVallg")))
         Assert.Equal(232.5, CDbl(zeilen(1)("RVvoll")))
         Assert.Equal(31.25, CDbl(zeilen(1)("KVZusatz")))
+        Assert.Equal(365.0, CDbl(zeilen(1)("KVallg")))
         Assert.Equal("Muster GmbH", zeilen(0)("Firmenname").ToString)
     End Sub
 

@@ -132,7 +132,6 @@ Public Class Form1EreignisseTests
         f.PersonalstammBindingNavigatorCancelItem.PerformClick()
         Application.DoEvents()
 
-        Console.WriteLine("DBG " & String.Join(vbLf, Programm.Meldungen))
         Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Änderungen wirklich verwerfen"))
         Assert.Equal(3000.0, f.Test1DataSet.Personalstamm(0).Gehalt)
         Assert.Equal(3000.0, Double.Parse(f.GehaltTextBox.Text))
@@ -152,6 +151,13 @@ Public Class Form1EreignisseTests
         Assert.Equal("2025", f.LabelJahr4.Text)
         Assert.Equal(1, f.LohnkontoBindingSource.Count)
         Assert.Equal(2025, CType(f.LohnkontoBindingSource(0), DataRowView)("Jahr"))
+
+        ' Die Spaltensätze Gesamt, Laufend und Einmalig laufen bis zu ihrer letzten Spalte durch.
+        Zeigen(f.LohnkontoDataGridView)
+        For Each satz In {(f.Button2, "Auszahlung"), (f.Button3, "AuszahlungLfd"), (f.Button4, "AuszahlungEin")}
+            satz.Item1.PerformClick()
+            Assert.True(f.LohnkontoDataGridView.Columns(satz.Item2).Visible, satz.Item2)
+        Next
     End Sub
 
     <Fact>

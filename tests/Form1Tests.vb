@@ -242,6 +242,24 @@ Public Class Form1Tests
         Assert.False(f.ButtonEchtabrechnung.Enabled)
     End Sub
 
+    ' Issue 12: die Sicherungskopie des zweiten Monats enthält den ersten, weil vorher gespeichert wird.
+    <Fact>
+    Public Sub EchtabrechnungSpeichertVorDerSicherungskopie()
+        Dim f = Starten()
+        For Each monat In {3, 4}
+            f.AbrechnungDateTimePicker.Value = New Date(2023, monat, 15)
+            Application.DoEvents()
+            Zeigen(f.ButtonEchtabrechnung)
+            Programm.Antworten(DialogResult.Yes)
+            f.ButtonEchtabrechnung.PerformClick()
+            Application.DoEvents()
+        Next
+
+        Dim kopie As New Test1DataSet()
+        kopie.ReadXml(Directory.GetFiles(".", "SvE Apr 2023 *.xml").Single())
+        Assert.Equal({"März", "März"}, kopie.Lohnkonto.Select(Function(k) k.Monat).ToArray())
+    End Sub
+
     <Fact>
     Public Sub SpeichernSchreibtPLGeXmlUndReloadLiestSieZurueck()
         Dim f = Starten()
@@ -268,6 +286,11 @@ Public Class Form1Tests
         Dim dlg As New Firmenstamm()
         dlg.Show()
         Application.DoEvents()
+        ' Issue 14: die Beschriftungen PLZ und Ort stehen in der Zeile ihres Felds.
+        For Each feld In {dlg.PlzTextBox, dlg.OrtTextBox}
+            Dim tabelle = CType(feld.Parent, TableLayoutPanel)
+            Assert.Equal(tabelle.GetRow(feld), tabelle.GetRow(Steuerelement(dlg, feld.Name.Replace("TextBox", "Label"))))
+        Next
         dlg.BindingNavigatorAddNewItem.PerformClick()
         Application.DoEvents()
         dlg.FirmennameTextBox.Select()
@@ -304,6 +327,9 @@ Public Class Form1Tests
         Application.DoEvents()
         Dim neu = Gelesen().KKstamm.Single(Function(r) r.KKname = "Neue Kasse")
         Assert.Equal("Neue Kasse", f.dicKK(neu.KKnummer))
+        ' Issue 14: die leeren Zahlenfelder der neuen Kasse sind 0, die Listen vollständig.
+        Assert.Equal(0.0, f.dicZu(neu.KKnummer))
+        Assert.Equal(ComboBoxStyle.DropDownList, f.KKnummerComboBox.DropDownStyle)
 
         dlg.KKstammBindingSource.Position = dlg.KKstammBindingSource.Find("KKnummer", 2)
         Application.DoEvents()
@@ -314,6 +340,7 @@ Public Class Form1Tests
         Application.DoEvents()
         Assert.Equal(3, Gelesen().KKstamm.Count)
         Assert.Contains(CObj(neu.KKnummer), f.KKnummerComboBox.Items.Cast(Of Object)().ToList())
+        Assert.DoesNotContain(Programm.Meldungen, Function(m) m.Contains("DBNull"))
     End Sub
 
     <Fact>
@@ -332,6 +359,31 @@ Public Class Form1Tests
         Assert.Equal(2.6, CDbl(av.Cells(1).Value), 3)
         Assert.Equal(1.3, CDbl(av.Cells(2).Value), 3)
         dlg.Close()
+    End Sub
+
+    ' Issue 14: über das Menü zweimal geöffnet, beim ersten Mal 2023 gewählt und mit OK geschlossen.
+    <Fact>
+    Public Sub GesetzlicheWerteOeffnenBeimZweitenMalWieBeimErsten()
+        Dim f = Starten()
+        Dim geoeffnet As New List(Of String)
+        Dim uhr As New Timer With {.Interval = 50}
+        AddHandler uhr.Tick,
+            Sub()
+                Dim dlg = Application.OpenForms.OfType(Of Dialog1)().FirstOrDefault(Function(x) x.Visible)
+                If dlg Is Nothing Then Return
+                uhr.Stop()
+                geoeffnet.Add(dlg.ComboBox1.SelectedIndex & "/" & dlg.DataGridView1.Rows.Count)
+                dlg.ComboBox1.SelectedItem = "2023"
+                dlg.OK_Button.PerformClick()
+            End Sub
+        For i = 1 To 2
+            uhr.Start()
+            f.GesetzlicheWerteToolStripMenuItem.PerformClick()
+            Application.DoEvents()
+        Next
+        uhr.Dispose()
+        Assert.Equal(2, geoeffnet.Count)
+        Assert.Equal(geoeffnet(0), geoeffnet(1))
     End Sub
 
     ' Gewählt ist Anna (Persnr 1), Februar 2023; je Mitarbeiter und Monat gibt es ein Lohnkonto.
