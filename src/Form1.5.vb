@@ -504,97 +504,33 @@ Partial Public Class Form1
     ' Monatsberichte (ReportSV) für den in MonatJahrDataGridView gewählten Monat: Jahr1, Monat1
     'Beitragsnachweise je Krankenkasse
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Beitragsnachweis.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
-            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
-            Dim prmArray() = {prmJahr, prmMonat}
-            ReportViewer2.LocalReport.SetParameters(prmArray)
-            ReportViewer2.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer2, "CALRILIN.Beitragsnachweis.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1), New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1))
     End Sub
 
     'Lohnsteueranmeldung
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Lohnsteueranmeldung.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
-            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
-            Dim prmArray() = {prmJahr, prmMonat}
-            ReportViewer2.LocalReport.SetParameters(prmArray)
-            ReportViewer2.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer2, "CALRILIN.Lohnsteueranmeldung.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1), New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1))
     End Sub
 
     'Kirchensteuer
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Kirchensteuer.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
-            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
-            Dim prmArray() = {prmJahr, prmMonat}
-            ReportViewer2.LocalReport.SetParameters(prmArray)
-            ReportViewer2.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer2, "CALRILIN.Kirchensteuer.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1), New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1))
     End Sub
 
     'Pauschalsteuer
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer2.LocalReport.ReportEmbeddedResource = "CALRILIN.Pauschalsteuer.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1)
-            Dim prmMonat As New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1)
-            Dim prmArray() = {prmJahr, prmMonat}
-            ReportViewer2.LocalReport.SetParameters(prmArray)
-            ReportViewer2.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer2, "CALRILIN.Pauschalsteuer.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr1), New Microsoft.Reporting.WinForms.ReportParameter("prmMonat", Monat1))
     End Sub
 
     ' Jahresberichte (ReportLstBesch) für das in JahrDataGridView gewählte Jahr: Jahr2
     'Lohnsteuerbescheinigung
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer3.LocalReport.ReportEmbeddedResource = "CALRILIN.Lohnsteuerbescheinigung.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2)
-            Dim prmArray() = {prmJahr}
-            ReportViewer3.LocalReport.SetParameters(prmArray)
-            ReportViewer3.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer3, "CALRILIN.Lohnsteuerbescheinigung.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2))
     End Sub
 
     'Jahreslohnjournal
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer3.LocalReport.ReportEmbeddedResource = "CALRILIN.Jahreslohnjournal.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2)
-            Dim prmArray() = {prmJahr}
-            ReportViewer3.LocalReport.SetParameters(prmArray)
-            ReportViewer3.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer3, "CALRILIN.Jahreslohnjournal.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr2))
     End Sub
 
     ' DLS (ReportDLS) für das in DLSDataGridView gewählte Jahr: Jahr3
@@ -608,73 +544,36 @@ Partial Public Class Form1
 
     'DLS Arbeitgeberstammdaten
     Private Sub ButtonDLSAGStamm_Click(sender As Object, e As EventArgs) Handles ButtonDLSAGStamm.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSAGStamm.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
-            Dim prmArray() = {prmJahr}
-            ReportViewer4.LocalReport.SetParameters(prmArray)
-            ReportViewer4.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer4, "CALRILIN.DLSAGStamm.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3))
     End Sub
 
     'DLS Arbeitnehmerstammdaten
     Private Sub ButtonDLSANStamm_Click(sender As Object, e As EventArgs) Handles ButtonDLSANStamm.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSANStamm.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
-            Dim prmArray() = {prmJahr}
-            ReportViewer4.LocalReport.SetParameters(prmArray)
-            ReportViewer4.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer4, "CALRILIN.DLSANStamm.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3))
     End Sub
 
     'DLS Lohnarten
     Private Sub ButtonDLSLohnarten_Click(sender As Object, e As EventArgs) Handles ButtonDLSLohnarten.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSLohnarten.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
-            Dim prmArray() = {prmJahr}
-            ReportViewer4.LocalReport.SetParameters(prmArray)
-            ReportViewer4.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer4, "CALRILIN.DLSLohnarten.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3))
     End Sub
 
     'DLS Lohnkonten
     Private Sub ButtonDLSLohnkonten_Click(sender As Object, e As EventArgs) Handles ButtonDLSLohnkonten.Click
-        Cursor.Current = Cursors.WaitCursor
-        Try
-            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSLohnkonten.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
-            Dim prmArray() = {prmJahr}
-            ReportViewer4.LocalReport.SetParameters(prmArray)
-            ReportViewer4.RefreshReport()
-        Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
-        End Try
-        Cursor.Current = Cursors.Default
+        Berichtzeigen(ReportViewer4, "CALRILIN.DLSLohnkonten.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3))
     End Sub
 
     'DLS Sozialversicherung
     Private Sub ButtonDLSSozial_Click(sender As Object, e As EventArgs) Handles ButtonDLSSozial.Click
+        Berichtzeigen(ReportViewer4, "CALRILIN.DLSSozial.rdlc", New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3))
+    End Sub
+
+    'Bericht im Viewer mit den Parametern zeigen, wie die Abrechnungsberichte oben
+    Private Sub Berichtzeigen(viewer As Microsoft.Reporting.WinForms.ReportViewer, bericht As String, ParamArray parameter() As Microsoft.Reporting.WinForms.ReportParameter)
         Cursor.Current = Cursors.WaitCursor
         Try
-            ReportViewer4.LocalReport.ReportEmbeddedResource = "CALRILIN.DLSSozial.rdlc"
-            Dim prmJahr As New Microsoft.Reporting.WinForms.ReportParameter("prmJahr", Jahr3)
-            Dim prmArray() = {prmJahr}
-            ReportViewer4.LocalReport.SetParameters(prmArray)
-            ReportViewer4.RefreshReport()
+            viewer.LocalReport.ReportEmbeddedResource = bericht
+            viewer.LocalReport.SetParameters(parameter)
+            viewer.RefreshReport()
         Catch ex As Exception
             MessageBox.Show(ex.InnerException.ToString)
         End Try
