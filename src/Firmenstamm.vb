@@ -23,7 +23,47 @@ Public Class Firmenstamm
                 ' Tells FormClosing that the main window still has to be reloaded.
                 gespeichert = True
 
-                Form1.Firmenlistenfuellen(Me.Test1DataSet.Firmenstamm)
+                Form1.dic.Clear()
+                Form1.dicFaStrasse.Clear()
+                Form1.dicFaPLZ.Clear()
+                Form1.dicFaOrt.Clear()
+                Form1.dicFaTelefon.Clear()
+                Form1.dicFaFax.Clear()
+                Form1.dicFaMail.Clear()
+                Form1.dicFaStnummer.Clear()
+                Form1.dicFaBetrnummer.Clear()
+                Form1.dicFaFinanzamt.Clear()
+                Form1.dicFaFiamtnr.Clear()
+                Form1.dicPauKistVV.Clear()
+                Form1.dicKistVV.Clear()
+                Form1.dicLstAn.Clear()
+
+
+                ' The main window's combo is switched to DropDown while its items are replaced,
+                ' then set back to DropDownList below.
+                Form1.FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
+                Form1.FirmennummerComboBox.Items.Clear()
+                Dim row As Test1DataSet.FirmenstammRow
+                For Each row In Me.Test1DataSet.Firmenstamm.Rows
+                    Form1.FirmennummerComboBox.Items.Add(row.Firmennummer)
+                    ' Each Firmennummer must be unique. A duplicate makes Dictionary.Add throw,
+                    ' the Catch shows the message, and the lookups stay only partly refilled.
+                    Form1.dic.Add(row.Firmennummer, row.Firmenname)
+                    Form1.dicFaStrasse.Add(row.Firmennummer, row.Strasse)
+                    Form1.dicFaPLZ.Add(row.Firmennummer, row.Plz)
+                    Form1.dicFaOrt.Add(row.Firmennummer, row.Ort)
+                    Form1.dicFaTelefon.Add(row.Firmennummer, row.Telefon)
+                    Form1.dicFaFax.Add(row.Firmennummer, row.Telefax)
+                    Form1.dicFaMail.Add(row.Firmennummer, row.EMail)
+                    Form1.dicFaStnummer.Add(row.Firmennummer, row.Stnummer)
+                    Form1.dicFaBetrnummer.Add(row.Firmennummer, row.Betriebsnummer)
+                    Form1.dicFaFinanzamt.Add(row.Firmennummer, row.Finanzamt)
+                    Form1.dicFaFiamtnr.Add(row.Firmennummer, row.FiamtNr)
+                    Form1.dicPauKistVV.Add(row.Firmennummer, row.PauKistVV)
+                    Form1.dicKistVV.Add(row.Firmennummer, row.KistVV)
+                    Form1.dicLstAn.Add(row.Firmennummer, row.LstAnmeldung)
+                Next
+                Form1.FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
 
             End If
 

@@ -5,7 +5,20 @@ Partial Public Class Form1
     Private Sub ButtonEchtabrechnung_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEchtabrechnung.Click
         If MessageBox.Show("Vor einer Echtabrechnung werden alle Änderungen in der Datenbank gespeichert sowie die Datenbank gesichert." & ControlChars.NewLine & "Möchten Sie fortfahren ?", "Echtabrechnung durchführen", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' A failure here only shows a message, and the payroll run still continues.
-            Speichern()
+            Try
+                ' Validate pushes the value of the focused control into its binding, and EndEdit
+                ' then commits pending edits into the rows, so the run reads the values on screen.
+                Me.Validate()
+                Me.PersonalstammBindingSource.EndEdit()
+                Me.LohnkontoBindingSource.EndEdit()
+                Me.BnachweisBindingSource.EndEdit()
+                Me.LstBeschBindingSource.EndEdit()
+                Me.FehlzeitenBindingSource.EndEdit()
+                Me.Test1DataSet.WriteXml("PLGe.xml")
+                Me.Test1DataSet.AcceptChanges()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
             ' A failed backup only shows a message, and the run continues without a copy.
             Try
                 Dim Monat As String = MonthName(AbrechnungDateTimePicker.Value.Month, False).Substring(0, 3)

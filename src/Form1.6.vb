@@ -80,88 +80,68 @@ Partial Public Class Form1
     'Dictionaries und Auswahllisten aus Firmenstamm und KKstamm füllen
     Private Sub Stammlistenfuellen()
         Try
-            Firmenlistenfuellen(Me.Test1DataSet.Firmenstamm)
-            Kassenlistenfuellen(Me.Test1DataSet.KKstamm)
+            dic.Clear()
+            dicFaStrasse.Clear()
+            dicFaPLZ.Clear()
+            dicFaOrt.Clear()
+            dicFaTelefon.Clear()
+            dicFaFax.Clear()
+            dicFaMail.Clear()
+            dicFaStnummer.Clear()
+            dicFaBetrnummer.Clear()
+            dicFaFinanzamt.Clear()
+            dicFaFiamtnr.Clear()
+            dicPauKistVV.Clear()
+            dicKistVV.Clear()
+            dicLstAn.Clear()
+            FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
+            FirmennummerComboBox.Items.Clear()
+            For Each row As Test1DataSet.FirmenstammRow In Me.Test1DataSet.Firmenstamm.Rows
+                FirmennummerComboBox.Items.Add(row.Firmennummer)
+                dic.Add(row.Firmennummer, row.Firmenname)
+                dicFaStrasse.Add(row.Firmennummer, row.Strasse)
+                dicFaPLZ.Add(row.Firmennummer, row.Plz)
+                dicFaOrt.Add(row.Firmennummer, row.Ort)
+                dicFaTelefon.Add(row.Firmennummer, row.Telefon)
+                dicFaFax.Add(row.Firmennummer, row.Telefax)
+                dicFaMail.Add(row.Firmennummer, row.EMail)
+                dicFaStnummer.Add(row.Firmennummer, row.Stnummer)
+                dicFaBetrnummer.Add(row.Firmennummer, row.Betriebsnummer)
+                dicFaFinanzamt.Add(row.Firmennummer, row.Finanzamt)
+                dicFaFiamtnr.Add(row.Firmennummer, row.FiamtNr)
+                dicPauKistVV.Add(row.Firmennummer, row.PauKistVV)
+                dicKistVV.Add(row.Firmennummer, row.KistVV)
+                dicLstAn.Add(row.Firmennummer, row.LstAnmeldung)
+            Next
+            FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
+
+            dicKK.Clear()
+            dicKKZusatz.Clear()
+            dicKKStrasse.Clear()
+            dicKKPlz.Clear()
+            dicKKOrt.Clear()
+            dicKKBetrnummer.Clear()
+            dicU1.Clear()
+            dicU2.Clear()
+            dicZu.Clear()
+            KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
+            KKnummerComboBox.Items.Clear()
+            For Each dr As Test1DataSet.KKstammRow In Me.Test1DataSet.KKstamm.Rows
+                KKnummerComboBox.Items.Add(dr.KKnummer)
+                dicKK.Add(dr.KKnummer, dr.KKname)
+                dicKKZusatz.Add(dr.KKnummer, dr.Zusatz)
+                dicKKStrasse.Add(dr.KKnummer, dr.Strasse)
+                dicKKPlz.Add(dr.KKnummer, dr.PLZ)
+                dicKKOrt.Add(dr.KKnummer, dr.Ort)
+                dicKKBetrnummer.Add(dr.KKnummer, dr.Betriebsnummer)
+                dicU1.Add(dr.KKnummer, dr.ProzentU1)
+                dicU2.Add(dr.KKnummer, dr.ProzentU2)
+                dicZu.Add(dr.KKnummer, dr.Zusatzbeitrag)
+            Next
+            KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-    End Sub
-
-    'Nachschlagelisten und Auswahlliste der Firmen, auch nach dem Speichern in Firmenstamm
-    Friend Sub Firmenlistenfuellen(firmen As Test1DataSet.FirmenstammDataTable)
-        dic.Clear()
-        dicFaStrasse.Clear()
-        dicFaPLZ.Clear()
-        dicFaOrt.Clear()
-        dicFaTelefon.Clear()
-        dicFaFax.Clear()
-        dicFaMail.Clear()
-        dicFaStnummer.Clear()
-        dicFaBetrnummer.Clear()
-        dicFaFinanzamt.Clear()
-        dicFaFiamtnr.Clear()
-        dicPauKistVV.Clear()
-        dicKistVV.Clear()
-        dicLstAn.Clear()
-
-        ' The main window's combo is switched to DropDown while its items are replaced,
-        ' then set back to DropDownList below.
-        FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
-        FirmennummerComboBox.Items.Clear()
-        Dim row As Test1DataSet.FirmenstammRow
-        For Each row In firmen.Rows
-            FirmennummerComboBox.Items.Add(row.Firmennummer)
-            ' Each Firmennummer must be unique. A duplicate makes Dictionary.Add throw,
-            ' the Catch shows the message, and the lookups stay only partly refilled.
-            dic.Add(row.Firmennummer, row.Firmenname)
-            dicFaStrasse.Add(row.Firmennummer, row.Strasse)
-            dicFaPLZ.Add(row.Firmennummer, row.Plz)
-            dicFaOrt.Add(row.Firmennummer, row.Ort)
-            dicFaTelefon.Add(row.Firmennummer, row.Telefon)
-            dicFaFax.Add(row.Firmennummer, row.Telefax)
-            dicFaMail.Add(row.Firmennummer, row.EMail)
-            dicFaStnummer.Add(row.Firmennummer, row.Stnummer)
-            dicFaBetrnummer.Add(row.Firmennummer, row.Betriebsnummer)
-            dicFaFinanzamt.Add(row.Firmennummer, row.Finanzamt)
-            dicFaFiamtnr.Add(row.Firmennummer, row.FiamtNr)
-            dicPauKistVV.Add(row.Firmennummer, row.PauKistVV)
-            dicKistVV.Add(row.Firmennummer, row.KistVV)
-            dicLstAn.Add(row.Firmennummer, row.LstAnmeldung)
-        Next
-        FirmennummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
-    End Sub
-
-    'Nachschlagelisten und Auswahlliste der Krankenkassen, auch nach dem Speichern in KKstamm
-    Friend Sub Kassenlistenfuellen(kassen As Test1DataSet.KKstammDataTable)
-        dicKK.Clear()
-        dicKKZusatz.Clear()
-        dicKKStrasse.Clear()
-        dicKKPlz.Clear()
-        dicKKOrt.Clear()
-        dicKKBetrnummer.Clear()
-        dicU1.Clear()
-        dicU2.Clear()
-        dicZu.Clear()
-
-        KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
-        KKnummerComboBox.Items.Clear()
-        ' Dictionary.Add throws on a duplicate key, so every KKnummer must be unique. On a
-        ' duplicate, the catch shows the message and leaves the lists only partly filled.
-        For Each dr As Test1DataSet.KKstammRow In kassen.Rows
-            KKnummerComboBox.Items.Add(dr.KKnummer)
-            dicKK.Add(dr.KKnummer, dr.KKname)
-            dicKKZusatz.Add(dr.KKnummer, dr.Zusatz)
-            dicKKStrasse.Add(dr.KKnummer, dr.Strasse)
-            dicKKPlz.Add(dr.KKnummer, dr.PLZ)
-            dicKKOrt.Add(dr.KKnummer, dr.Ort)
-            dicKKBetrnummer.Add(dr.KKnummer, dr.Betriebsnummer)
-            dicU1.Add(dr.KKnummer, dr.ProzentU1)
-            dicU2.Add(dr.KKnummer, dr.ProzentU2)
-            dicZu.Add(dr.KKnummer, dr.Zusatzbeitrag)
-        Next
-        ' DropDownList is restored only after all items are added; if an Add throws, the
-        ' combo box stays in DropDown style.
-        KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
     End Sub
 
     'Alter des aktuellen Mitarbeiters im Abrechnungsmonat

@@ -21,7 +21,35 @@ Public Class KKstamm
                 Me.Test1DataSet.AcceptChanges()
                 gespeichert = True
 
-                Form1.Kassenlistenfuellen(Me.Test1DataSet.KKstamm)
+                Form1.dicKK.Clear()
+                Form1.dicKKZusatz.Clear()
+                Form1.dicKKStrasse.Clear()
+                Form1.dicKKPlz.Clear()
+                Form1.dicKKOrt.Clear()
+                Form1.dicKKBetrnummer.Clear()
+                Form1.dicU1.Clear()
+                Form1.dicU2.Clear()
+                Form1.dicZu.Clear()
+
+                Form1.KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDown
+                Form1.KKnummerComboBox.Items.Clear()
+                ' Dictionary.Add throws on a duplicate key, so every KKnummer must be unique. On a
+                ' duplicate, the catch shows the message and leaves the lists only partly filled.
+                For Each dr As Test1DataSet.KKstammRow In Me.Test1DataSet.KKstamm.Rows
+                    Form1.KKnummerComboBox.Items.Add(dr.KKnummer)
+                    Form1.dicKK.Add(dr.KKnummer, dr.KKname)
+                    Form1.dicKKZusatz.Add(dr.KKnummer, dr.Zusatz)
+                    Form1.dicKKStrasse.Add(dr.KKnummer, dr.Strasse)
+                    Form1.dicKKPlz.Add(dr.KKnummer, dr.PLZ)
+                    Form1.dicKKOrt.Add(dr.KKnummer, dr.Ort)
+                    Form1.dicKKBetrnummer.Add(dr.KKnummer, dr.Betriebsnummer)
+                    Form1.dicU1.Add(dr.KKnummer, dr.ProzentU1)
+                    Form1.dicU2.Add(dr.KKnummer, dr.ProzentU2)
+                    Form1.dicZu.Add(dr.KKnummer, dr.Zusatzbeitrag)
+                Next
+                ' DropDownList is restored only after all items are added; if an Add throws, the
+                ' combo box stays in DropDown style.
+                Form1.KKnummerComboBox.DropDownStyle = ComboBoxStyle.DropDownList
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
