@@ -247,7 +247,7 @@ Partial Public Class Berechnung
 
             'Übergangsregelung
             'monatliche Auswertung erst ab Okt 2022
-            If jahr = 2022 And monat <= 9 Then
+            If jahr < 2022 Or (jahr = 2022 And monat <= 9) Then
                 ' Before October 2022 only the employee Gleitzone rows 45 and 46 are hidden. Rows
                 ' 43 and 44 follow the rules above.
                 .Rows(45).Visible = False
