@@ -848,11 +848,11 @@ Partial Public Class Berechnung
         wbjahr = Form1.Test1DataSet.Personalstamm(index).Sonsterstjahr
         wjahr = DatePart(DateInterval.Year, Form1.AbrechnungDateTimePicker.Value)
         ' Age is counted as completed at the start of the billing year. A 63-year-old born in
-        ' January on a day where Weekday returns 1 is moved up to 64.
+        ' January on the first day of the month is moved up to 64.
         wjahralt = wjahr - Year(Form1.Test1DataSet.Personalstamm(index).Geburtsdatum) - 1
         If wjahralt = 63 And
             Month(Form1.Test1DataSet.Personalstamm(index).Geburtsdatum) = 1 And
-            Weekday(Form1.Test1DataSet.Personalstamm(index).Geburtsdatum) = 1 Then
+            DateAndTime.Day(Form1.Test1DataSet.Personalstamm(index).Geburtsdatum) = 1 Then
             wjahralt += 1
         End If
         ' Under 64 the year becomes 9999, which maps to index 36. There both the share and the cap
