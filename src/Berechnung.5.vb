@@ -253,10 +253,10 @@ Partial Public Class Berechnung
             ' 678.975, floored to 678, which is 6.78.
             solzv = Math.Floor(stv * 5.5) / 100.0
             kistv = Math.Floor(stv * kistproz) / 100.0
-            ' From 2021 the surcharge is set to zero unless stv / 100 plus jbmg exceeds solzfrei.
+            ' From 2021 the surcharge is set to zero unless stv plus jbmg exceeds solzfrei.
             ' Before 2021 it is always charged.
             If jahr >= 2021 Then
-                If stv / 100.0 + jbmg > solzfrei Then
+                If stv + jbmg > solzfrei Then
                     solzv = Math.Floor(stv * 5.5) / 100.0
                 Else
                     solzv = 0.0
