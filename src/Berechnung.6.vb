@@ -680,6 +680,7 @@ Partial Public Class Berechnung
                     KVagLfd = 0
                     KVagEin = 0
                     KVagLfdZ = 0
+                    KVagEinZ = 0
 
                     ' Only the gap between geringbruttomax and geringbrutto is employer-only.
                     ' Example: 325 - 300 leaves 25, so a one-off of 100 splits into 25
@@ -836,7 +837,7 @@ Partial Public Class Berechnung
                 KVallg = KVANAnteil + KVAGAnteil - KVZusatz
             Case "3 Erm. Beitrag"
                 KVZusatz = KVanLfdZ + KVanEinZ + VbruttoAgg + GleitbruttoAgN + KVAGBetragZ + KVagLfdZ + KVagEinZ +
-                     KVANZb + Kvangekürz1 + KVAGbetragGGZ + KvagbemessGGNZ
+                     KVANZb + Kvangekürz1 + KVAGbetragGGZ + KUGKVAGbemess + KvagbemessGGNZ
                 KVerm = KVANAnteil + KVAGAnteil - KVZusatz
             Case "6 Pausch.Beitrag"
                 KVpauschale = KVANAnteil + KVAGAnteil
