@@ -868,7 +868,7 @@ Partial Public Class Berechnung
             Case "1 Voller Beitrag"
                 AVvoll = AVANAnteil + AVAGAnteil
             Case "2 Halber Beitrag"
-                AVhalb = AVANAnteil + AVAGAnteil + kugAnteil
+                AVhalb = AVANAnteil + AVAGAnteil
         End Select
 
     End Sub
