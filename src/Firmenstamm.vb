@@ -89,6 +89,10 @@ Public Class Firmenstamm
                                       MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
 
                     updateFirmenstamm()
+                    If Me.Test1DataSet.HasChanges() Then
+                        e.Cancel = True
+                        Return
+                    End If
                     Form1.Reload()
                     ' Reset because Reload has just run, so the check below does not reload a
                     ' second time.
@@ -172,7 +176,7 @@ Public Class Firmenstamm
         ' Firmennummer 1 can never be deleted from this dialog.
         If Me.FirmennummerTextBox.Text = "1" Then
             Me.BindingNavigatorDeleteItem.Enabled = False
-        Else
+        ElseIf Me.FirmenstammBindingSource.Count() <> 1 Then
             Me.BindingNavigatorDeleteItem.Enabled = True
         End If
 
@@ -214,6 +218,11 @@ Public Class Firmenstamm
 
             End If
         Catch ex As NoNullAllowedException
+            If MessageBox.Show(ex.Message + Chr(13) + Chr(10) + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis",
+                                   MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                Me.FirmenstammBindingSource.CancelEdit()
+                Me.Test1DataSet.RejectChanges()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
 
