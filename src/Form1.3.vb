@@ -59,8 +59,8 @@ Partial Public Class Form1
 
             Dim m As Integer
             Dim j As Integer
-            Integer.TryParse(MFreibetragTextBox.Text, m)
-            Integer.TryParse(JFreibetragTextBox.Text, j)
+            Integer.TryParse(MFreibetragTextBox.Text, NumberStyles.Number, CultureInfo.CurrentCulture, m)
+            Integer.TryParse(JFreibetragTextBox.Text, NumberStyles.Number, CultureInfo.CurrentCulture, j)
             ' The factor procedure and allowances exclude each other. Here the allowances are
             ' cleared without setting e.Cancel, so focus may leave the factor box.
             If m > 0 Or j > 0 Then
@@ -247,8 +247,8 @@ Partial Public Class Form1
         If SteuerklasseComboBox.SelectedIndex = 6 Then
             Dim m As Integer
             Dim j As Integer
-            Integer.TryParse(MFreibetragTextBox.Text, m)
-            Integer.TryParse(JFreibetragTextBox.Text, j)
+            Integer.TryParse(MFreibetragTextBox.Text, NumberStyles.Number, CultureInfo.CurrentCulture, m)
+            Integer.TryParse(JFreibetragTextBox.Text, NumberStyles.Number, CultureInfo.CurrentCulture, j)
             If m < 0 Or j < 0 Then
                 MessageBox.Show("Kein Hinzurechnungsbetrag bei Steuerklasse 6 !",
                                 "Plausiprüfung",
@@ -925,8 +925,11 @@ Partial Public Class Form1
                 End If
             End If
         Catch ex As System.Data.NoNullAllowedException
-            'Eingaben wurden bereits gelöscht
-
+            If MessageBox.Show(ex.Message + vbCrLf + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                Me.PersonalstammBindingSource.CancelEdit()
+                Me.Test1DataSet.RejectChanges()
+                Me.PersonalstammBindingSource.ResetBindings(False)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
