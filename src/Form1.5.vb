@@ -367,7 +367,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         ' The cursor is reset after the Try block, so it also returns to normal when the report
         ' fails.
@@ -387,7 +387,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -403,7 +403,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
     End Sub
 
@@ -433,7 +433,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -469,7 +469,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -484,7 +484,7 @@ Partial Public Class Form1
             ReportViewer1.LocalReport.SetParameters(prmArray)
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -575,7 +575,7 @@ Partial Public Class Form1
             viewer.LocalReport.SetParameters(parameter)
             viewer.RefreshReport()
         Catch ex As Exception
-            MessageBox.Show(ex.InnerException.ToString)
+            MessageBox.Show(If(ex.InnerException, ex).ToString)
         End Try
         Cursor.Current = Cursors.Default
     End Sub
