@@ -70,6 +70,10 @@ Public Class KKstamm
             If Me.Test1DataSet.HasChanges() Then
                 If MessageBox.Show("Daten wurden geändert " + vbCrLf + "Möchten Sie die Änderungen speichern ?", "Hinweis", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     updateKKstamm()
+                    If Me.Test1DataSet.HasChanges() Then
+                        e.Cancel = True
+                        Return
+                    End If
                     Form1.Reload()
                     ' Reload has just run, so the flag is reset to keep the check below from
                     ' reloading a second time.
@@ -148,7 +152,7 @@ Public Class KKstamm
         If Me.KKnummerTextBox.Text = "1" Then
             Me.BindingNavigatorDeleteItem.Enabled = False
         Else
-            Me.BindingNavigatorDeleteItem.Enabled = True
+            Me.BindingNavigatorDeleteItem.Enabled = Me.KKstammBindingSource.Count <> 1
         End If
 
 
