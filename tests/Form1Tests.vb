@@ -214,6 +214,22 @@ Public Class Form1Tests
         Assert.Empty(Programm.Meldungen)
     End Sub
 
+    ' Geboren am 1. Januar 1959: 64 vollendet am 31.12.2022, also Altersentlastung 2023. Die Abfindung
+    ' wird nach der Fünftelregelung versteuert; ihr Soli entfällt nur, wenn ihre Steuer plus die
+    ' Jahressteuer die Freigrenze nicht übersteigt.
+    <Fact>
+    Public Sub VorschauGibtAltersentlastungAbDemErstenJanuarUndSoliAufDieAbfindung()
+        Dim f = Starten()
+        AktuelleZeile(f).Geburtsdatum = New Date(1959, 1, 1)
+        AktuelleZeile(f).Abfindung = 100000
+        f.AbrechnungDateTimePicker.Value = New Date(2023, 3, 15)
+        Application.DoEvents()
+
+        Dim r = Rechnung(f)
+        Assert.True(r.alte > 0)
+        Assert.True(r.solzv > 0)
+    End Sub
+
     <Fact>
     Public Sub EchtabrechnungLegtJeMitarbeiterDieZeilenAnUndDerMonatIstDannGesperrt()
         Dim f = Starten()
@@ -310,6 +326,25 @@ Public Class Form1Tests
         Application.DoEvents()
         Assert.Equal(3, Gelesen().Firmenstamm.Count)
         Assert.Contains(CObj(neu.Firmennummer), f.FirmennummerComboBox.Items.Cast(Of Object)().ToList())
+    End Sub
+
+    <Fact>
+    Public Sub FirmenstammBleibtOffenWennDasSpeichernBeimSchliessenScheitert()
+        Starten()
+        Dim dlg As New Firmenstamm()
+        dlg.Show()
+        Application.DoEvents()
+        dlg.FirmennameTextBox.Select()
+        dlg.FirmennameTextBox.Text = "Geändert GmbH"
+        Verlassen(dlg.FirmennameTextBox)
+        ' PLGe.xml lässt sich nicht mehr schreiben.
+        File.Delete("PLGe.xml")
+        Directory.CreateDirectory("PLGe.xml")
+        Programm.Antworten(DialogResult.Yes)
+        dlg.Close()
+        Application.DoEvents()
+        Assert.True(dlg.Visible)
+        Assert.True(dlg.Test1DataSet.HasChanges())
     End Sub
 
     <Fact>
