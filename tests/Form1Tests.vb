@@ -144,7 +144,7 @@ Public Class Form1Tests
         Return ds
     End Function
 
-    ' Issue 4: jedes an PersonalstammBindingSource gebundene Feld zeigt den Wert der aktuellen Zeile.
+    ' Jedes an PersonalstammBindingSource gebundene Feld zeigt den Wert der aktuellen Zeile.
     <Fact>
     Public Sub JedesGebundeneFeldZeigtDenWertDesAktuellenMitarbeiters()
         Dim f = Starten()
@@ -258,7 +258,7 @@ Public Class Form1Tests
         Assert.False(f.ButtonEchtabrechnung.Enabled)
     End Sub
 
-    ' Issue 12: die Sicherungskopie des zweiten Monats enthält den ersten, weil vorher gespeichert wird.
+    ' Die Sicherungskopie des zweiten Monats enthält den ersten, weil vorher gespeichert wird.
     <Fact>
     Public Sub EchtabrechnungSpeichertVorDerSicherungskopie()
         Dim f = Starten()
@@ -302,7 +302,7 @@ Public Class Form1Tests
         Dim dlg As New Firmenstamm()
         dlg.Show()
         Application.DoEvents()
-        ' Issue 14: die Beschriftungen PLZ und Ort stehen in der Zeile ihres Felds.
+        ' Die Beschriftungen PLZ und Ort stehen in der Zeile ihres Felds.
         For Each feld In {dlg.PlzTextBox, dlg.OrtTextBox}
             Dim tabelle = CType(feld.Parent, TableLayoutPanel)
             Assert.Equal(tabelle.GetRow(feld), tabelle.GetRow(Steuerelement(dlg, feld.Name.Replace("TextBox", "Label"))))
@@ -362,7 +362,7 @@ Public Class Form1Tests
         Application.DoEvents()
         Dim neu = Gelesen().KKstamm.Single(Function(r) r.KKname = "Neue Kasse")
         Assert.Equal("Neue Kasse", f.dicKK(neu.KKnummer))
-        ' Issue 14: die leeren Zahlenfelder der neuen Kasse sind 0, die Listen vollständig.
+        ' Die leeren Zahlenfelder der neuen Kasse sind 0, die Listen vollständig.
         Assert.Equal(0.0, f.dicZu(neu.KKnummer))
         Assert.Equal(ComboBoxStyle.DropDownList, f.KKnummerComboBox.DropDownStyle)
 
@@ -396,7 +396,7 @@ Public Class Form1Tests
         dlg.Close()
     End Sub
 
-    ' Issue 14: über das Menü zweimal geöffnet, beim ersten Mal 2023 gewählt und mit OK geschlossen.
+    ' Über das Menü zweimal geöffnet, beim ersten Mal 2023 gewählt und mit OK geschlossen.
     <Fact>
     Public Sub GesetzlicheWerteOeffnenBeimZweitenMalWieBeimErsten()
         Dim f = Starten()
