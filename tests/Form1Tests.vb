@@ -2,8 +2,8 @@ Imports System.Reflection
 
 ' Das Hauptfenster durch den Start des Programms (Standardinstanz Form1 auf einer PLGe.xml, die der
 ' Test schreibt): gebundene Felder, Laden, Vorschau, Echtabrechnung, Speichern und Reload, die
-' Stammdaten-Dialoge, die gesetzlichen Werte, die Berichte von Form1.5.vb, die Abfrage, Anlegen,
-' Verwerfen und Löschen von Mitarbeitern und die Plausiprüfungen von Form1.3.vb.
+' Stammdaten-Dialoge, die gesetzlichen Werte, die Berichte von Form1.AnsichtenUndBerichte.vb, die Abfrage, Anlegen,
+' Verwerfen und Löschen von Mitarbeitern und die Plausiprüfungen von Form1.Plausipruefungen.vb.
 <Collection("Form1")>
 Public Class Form1Tests
     Implements IDisposable
@@ -513,7 +513,7 @@ Public Class Form1Tests
         Assert.DoesNotContain(f.PersonalstammBindingSource.Cast(Of DataRowView), Function(p) p("Vorname").ToString = "Clara")
     End Sub
 
-    ' Je Regelgruppe von Form1.3.vb eine falsche Eingabe: Beträge, Freibeträge, Steuer-ID.
+    ' Je Regelgruppe von Form1.Plausipruefungen.vb eine falsche Eingabe: Beträge, Freibeträge, Steuer-ID.
     <Theory>
     <InlineData("GehaltTextBox", "Gehalt", "-5", "Bitte nur positive Werte eingeben !")>
     <InlineData("JFreibetragTextBox", "JFreibetrag", "-100", "Die Freibeträge müssen beide positiv oder negativ sein !")>
