@@ -183,12 +183,12 @@ Public Class Firmenstamm
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
-        Dim dv107 As New DataView(Me.Test1DataSet.Personalstamm)
-        dv107.RowFilter = "Firmennummer = " + Me.FirmennummerTextBox.Text
+        Dim dv As New DataView(Me.Test1DataSet.Personalstamm)
+        dv.RowFilter = "Firmennummer = " + Me.FirmennummerTextBox.Text
 
         ' Delete only when no Personalstamm row refers to this Firmennummer. The removal is kept
         ' in memory until it is saved.
-        If dv107.Count = 0 Then
+        If dv.Count = 0 Then
             Try
                 Me.FirmenstammBindingSource.RemoveCurrent()
             Catch ex As Exception
