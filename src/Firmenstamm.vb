@@ -85,7 +85,7 @@ Public Class Firmenstamm
         Try
 
             If Me.Test1DataSet.HasChanges() Then
-                If MessageBox.Show("Daten wurden geändert " + Chr(13) + Chr(10) + "Möchten Sie die Änderungen speichern ?", "Hinweis",
+                If MessageBox.Show("Daten wurden geändert " + vbCrLf + "Möchten Sie die Änderungen speichern ?", "Hinweis",
                                       MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
 
                     updateFirmenstamm()
@@ -197,7 +197,7 @@ Public Class Firmenstamm
 
 
         Else
-            MessageBox.Show("Firmenstamm kann nicht gelöscht werden !" + Chr(13) + Chr(10) + "Mind. eine Persnr ist noch mit diesem Firmenstamm geschlüsselt.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Hand)
+            MessageBox.Show("Firmenstamm kann nicht gelöscht werden !" + vbCrLf + "Mind. eine Persnr ist noch mit diesem Firmenstamm geschlüsselt.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Hand)
 
         End If
 
@@ -210,7 +210,7 @@ Public Class Firmenstamm
             Me.FirmenstammBindingSource.EndEdit()
 
             If Me.Test1DataSet.HasChanges() Then
-                If MessageBox.Show("Daten wurden geändert " + Chr(13) + Chr(10) + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis",
+                If MessageBox.Show("Daten wurden geändert " + vbCrLf + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis",
                                        MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     Me.Test1DataSet.RejectChanges()
 
@@ -218,7 +218,7 @@ Public Class Firmenstamm
 
             End If
         Catch ex As NoNullAllowedException
-            If MessageBox.Show(ex.Message + Chr(13) + Chr(10) + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis",
+            If MessageBox.Show(ex.Message + vbCrLf + "Möchten Sie die Änderungen wirklich verwerfen ?", "Hinweis",
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Me.FirmenstammBindingSource.CancelEdit()
                 Me.Test1DataSet.RejectChanges()
