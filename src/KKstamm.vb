@@ -151,8 +151,8 @@ Public Class KKstamm
         ' The record with KKnummer "1" can never be deleted.
         If Me.KKnummerTextBox.Text = "1" Then
             Me.BindingNavigatorDeleteItem.Enabled = False
-        Else
-            Me.BindingNavigatorDeleteItem.Enabled = Me.KKstammBindingSource.Count <> 1
+        ElseIf Me.KKstammBindingSource.Count <> 1 Then
+            Me.BindingNavigatorDeleteItem.Enabled = True
         End If
 
 
