@@ -1,6 +1,6 @@
-' Ereignisse von Form1 aus shared/EVENTS.md (Form1.Plausipruefungen.vb), durch das laufende Programm: Farben beim
-' Eintragen, Namensprüfung, Beträge und Status bei TextChanged, Rückgängig, Jahr- und Monatsauswahl
-' des Lohnkontos, KUG, Registrierung und die Hilfedokumente.
+' Ereignisse von Form1 aus shared/EVENTS.md (Form1.Plausipruefungen.vb), durch das laufende
+' Programm: Farben beim Eintragen, Namensprüfung, Beträge und Status bei TextChanged, Rückgängig,
+' Jahr- und Monatsauswahl des Lohnkontos, KUG, Registrierung und die Hilfedokumente.
 <Collection("Form1")>
 Public Class Form1EreignisseTests
     Implements IDisposable

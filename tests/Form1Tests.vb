@@ -2,8 +2,9 @@ Imports System.Reflection
 
 ' Das Hauptfenster durch den Start des Programms (Standardinstanz Form1 auf einer PLGe.xml, die der
 ' Test schreibt): gebundene Felder, Laden, Vorschau, Echtabrechnung, Speichern und Reload, die
-' Stammdaten-Dialoge, die gesetzlichen Werte, die Berichte von Form1.AnsichtenUndBerichte.vb, die Abfrage, Anlegen,
-' Verwerfen und Löschen von Mitarbeitern und die Plausiprüfungen von Form1.Plausipruefungen.vb.
+' Stammdaten-Dialoge, die gesetzlichen Werte, die Berichte von Form1.AnsichtenUndBerichte.vb, die
+' Abfrage, Anlegen, Verwerfen und Löschen von Mitarbeitern und die Plausiprüfungen von
+' Form1.Plausipruefungen.vb.
 <Collection("Form1")>
 Public Class Form1Tests
     Implements IDisposable
