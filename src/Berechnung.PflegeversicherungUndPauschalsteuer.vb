@@ -110,7 +110,8 @@ Partial Public Class Berechnung
         End If
 
         ' Rates are set only for 2022 and 2023. In any other year every rate stays 0, so every
-        ' contribution below comes out 0.
+        ' contribution below comes out 0. From July 2023 the total rate is 3.4 % and the
+        ' surcharge 0.6 %.
         If Jahr = 2022 OrElse Jahr = 2023 Then
             PVarbeit = 1.525
             PVzuschuss = 1.525
@@ -121,6 +122,17 @@ Partial Public Class Berechnung
             pvBeitragglIstArbeitgeber = 1.0125
             pvBeitragglArbeitnehmer = 0.5125
             pvBeitragGleitZuschlag = 0.35 '(1.05 / 2)
+            If Jahr = 2023 And Monat >= 7 Then
+                PVarbeit = 1.7
+                PVzuschuss = 1.7
+                PVEinmal = 2.2
+                pvBeitragglEinmalArbeitgeber = 1.2
+                pvBeitragglArbeitgeber = 0.85
+                pvBeitragglLfdArbeitgeber = 0.85
+                pvBeitragglIstArbeitgeber = 1.1
+                pvBeitragglArbeitnehmer = 0.6
+                pvBeitragGleitZuschlag = 0.6
+            End If
         End If
 
         Select Case pvb

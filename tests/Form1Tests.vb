@@ -213,6 +213,11 @@ Public Class Form1Tests
         Assert.Equal(-39.0, CDbl(Vorschauzeile(f, "AV-AN-Anteil").Cells(2).Value), 2)
         Assert.True(f.ButtonEchtabrechnung.Enabled)
         Assert.Empty(Programm.Meldungen)
+        ' PV 1,525 % bis Juni 2023, ab Juli 1,7 %
+        Assert.Equal(-45.75, CDbl(Vorschauzeile(f, "PV-AN-Anteil").Cells(2).Value), 2)
+        f.AbrechnungDateTimePicker.Value = New Date(2023, 7, 15)
+        Application.DoEvents()
+        Assert.Equal(-51.0, CDbl(Vorschauzeile(f, "PV-AN-Anteil").Cells(2).Value), 2)
     End Sub
 
     ' Geboren am 1. Januar 1959: 64 vollendet am 31.12.2022, also Altersentlastung 2023. Die Abfindung
