@@ -150,7 +150,8 @@ Partial Public Class Form1
                                 ' year, and Giltbis is updated on each of them. When no exit is
                                 ' recorded, a row gets 31 December of its own Jahr. When an exit
                                 ' date exists, it is written only to the row of the exit year, and
-                                ' rows of other years are left as they are.
+                                ' rows of other years are left as they are. Changes below are
+                                ' recorded only in the row of the run year.
                                 For Each lstBeschRow As Test1DataSet.LstBeschRow In Test1DataSet.LstBesch.Rows
                                     If lstBeschRow.Persnr = PersStamm.PersNummer Then
                                         If IsDate(PersStamm.Austritt) = True Then
@@ -162,6 +163,7 @@ Partial Public Class Form1
                                         Else
                                             lstBeschRow.Giltbis = New DateTime(lstBeschRow.Jahr, 12, 31)
                                         End If
+                                        If lstBeschRow.Jahr <> AbrechnungDateTimePicker.Value.Year Then Continue For
                                         testiststkl1 = lstBeschRow.Stkl1
                                         testsollstkl1 = PersStamm.Steuerklasse
                                         testiststkl2 = lstBeschRow.Stkl2
@@ -1009,8 +1011,10 @@ Partial Public Class Form1
                             newLohnkontoRow.LSteuerklasse = PersStamm.Steuerklasse
                             newLohnkontoRow.LFaktor = PersStamm.Faktor
                             newLohnkontoRow.LKinderfreibetrag = PersStamm.Kinderfreibetrag
-                            ' Only the field matching the sign is written. The other keeps
-                            ' whatever it held before.
+                            ' Only the field matching the sign gets the amount. The other is
+                            ' set to 0, and a zero allowance sets both to 0.
+                            newLohnkontoRow.LJfrei = 0
+                            newLohnkontoRow.LHinzu = 0
                             If PersStamm.JFreibetrag > 0 Then
                                 newLohnkontoRow.LJfrei = PersStamm.JFreibetrag
                             End If

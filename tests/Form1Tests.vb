@@ -264,6 +264,40 @@ Public Class Form1Tests
         Assert.False(f.ButtonEchtabrechnung.Enabled)
     End Sub
 
+    ' Neue Steuerklasse und ein Jahresfreibetrag, der zur Hinzurechnung wird: nur die
+    ' Lohnsteuerbescheinigung des Abrechnungsjahres bekommt einen neuen Eintrag, und die Lohnkonten
+    ' des Jahres tragen die Hinzurechnung ohne den alten Freibetrag.
+    <Fact>
+    Public Sub EchtabrechnungTraegtAenderungenNurInsAbrechnungsjahrEin()
+        Dim f = Starten()
+        Dim vorjahr = f.Test1DataSet.LstBesch.NewLstBeschRow()
+        vorjahr.Jahr = 2022
+        vorjahr.Persnr = 1
+        vorjahr.Stkl1 = 1
+        vorjahr.Kifrei1 = 0.5
+        vorjahr.JFrei1 = 1200
+        vorjahr.Kirche1 = "----"
+        Leerwerte(vorjahr)
+        f.Test1DataSet.LstBesch.Rows.Add(vorjahr)
+        For Each monat In {3, 4}
+            f.AbrechnungDateTimePicker.Value = New Date(2023, monat, 15)
+            Application.DoEvents()
+            Zeigen(f.ButtonEchtabrechnung)
+            Programm.Antworten(DialogResult.Yes)
+            f.ButtonEchtabrechnung.PerformClick()
+            Application.DoEvents()
+            f.Test1DataSet.Personalstamm.FindByPersNummer(1).Steuerklasse = 3
+            f.Test1DataSet.Personalstamm.FindByPersNummer(1).JFreibetrag = -600
+        Next
+
+        Assert.Equal(99, vorjahr.Stkl2)
+        Assert.Equal(3, f.Test1DataSet.LstBesch.Single(Function(l) l.Persnr = 1 AndAlso l.Jahr = 2023).Stkl2)
+        For Each konto In f.Test1DataSet.Lohnkonto.Where(Function(k) k.Persnr = 1)
+            Assert.Equal(0, konto.LJfrei)
+            Assert.Equal(600, konto.LHinzu)
+        Next
+    End Sub
+
     ' Die Sicherungskopie des zweiten Monats enthält den ersten, weil vorher gespeichert wird.
     <Fact>
     Public Sub EchtabrechnungSpeichertVorDerSicherungskopie()
