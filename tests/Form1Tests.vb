@@ -139,6 +139,16 @@ Public Class Form1Tests
         Return CType(GetType(Form1).GetField("rechne", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Berechnung)
     End Function
 
+    ' Stellt den Abrechnungsmonat ein und führt die Echtabrechnung aus, die Rückfrage mit Ja.
+    Private Shared Sub Echtabrechnen(f As Form1, datum As Date)
+        f.AbrechnungDateTimePicker.Value = datum
+        Application.DoEvents()
+        Zeigen(f.ButtonEchtabrechnung)
+        Programm.Antworten(DialogResult.Yes)
+        f.ButtonEchtabrechnung.PerformClick()
+        Application.DoEvents()
+    End Sub
+
     Private Shared Function Gelesen() As Test1DataSet
         Dim ds As New Test1DataSet()
         ds.ReadXml("PLGe.xml")
@@ -239,12 +249,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub EchtabrechnungLegtJeMitarbeiterDieZeilenAnUndDerMonatIstDannGesperrt()
         Dim f = Starten()
-        f.AbrechnungDateTimePicker.Value = New Date(2023, 3, 15)
-        Application.DoEvents()
-        Zeigen(f.ButtonEchtabrechnung)
-        Programm.Antworten(DialogResult.Yes)
-        f.ButtonEchtabrechnung.PerformClick()
-        Application.DoEvents()
+        Echtabrechnen(f, New Date(2023, 3, 15))
 
         Assert.Single(Programm.Meldungen)
         For Each persnr In {1, 2}
@@ -279,16 +284,11 @@ Public Class Form1Tests
         vorjahr.Kirche1 = "----"
         Leerwerte(vorjahr)
         f.Test1DataSet.LstBesch.Rows.Add(vorjahr)
-        For Each monat In {3, 4}
-            f.AbrechnungDateTimePicker.Value = New Date(2023, monat, 15)
-            Application.DoEvents()
-            Zeigen(f.ButtonEchtabrechnung)
-            Programm.Antworten(DialogResult.Yes)
-            f.ButtonEchtabrechnung.PerformClick()
-            Application.DoEvents()
-            f.Test1DataSet.Personalstamm.FindByPersNummer(1).Steuerklasse = 3
-            f.Test1DataSet.Personalstamm.FindByPersNummer(1).JFreibetrag = -600
-        Next
+        Echtabrechnen(f, New Date(2023, 3, 15))
+        Dim anna = f.Test1DataSet.Personalstamm.FindByPersNummer(1)
+        anna.Steuerklasse = 3
+        anna.JFreibetrag = -600
+        Echtabrechnen(f, New Date(2023, 4, 15))
 
         Assert.Equal(99, vorjahr.Stkl2)
         Assert.Equal(3, f.Test1DataSet.LstBesch.Single(Function(l) l.Persnr = 1 AndAlso l.Jahr = 2023).Stkl2)
@@ -303,12 +303,7 @@ Public Class Form1Tests
     Public Sub EchtabrechnungSpeichertVorDerSicherungskopie()
         Dim f = Starten()
         For Each monat In {3, 4}
-            f.AbrechnungDateTimePicker.Value = New Date(2023, monat, 15)
-            Application.DoEvents()
-            Zeigen(f.ButtonEchtabrechnung)
-            Programm.Antworten(DialogResult.Yes)
-            f.ButtonEchtabrechnung.PerformClick()
-            Application.DoEvents()
+            Echtabrechnen(f, New Date(2023, monat, 15))
         Next
 
         Dim kopie As New Test1DataSet()
